@@ -1,0 +1,173 @@
+Imports System
+Imports System.Data
+Imports System.Windows.Forms
+
+Partial Public Class frmRadio
+    Inherits System.Windows.Forms.Form
+
+    Private Sub SaveReport(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim TP As DateTime
+        TP = Now
+
+        Dim SY As New PageDataAccess
+        Dim RetCode As Integer
+
+        Try
+
+            Dim Sql As String = StringResources.DecodeString(1981815102)
+            Sql &= StringResources.DecodeString(1981815269)
+            Sql &= StringResources.DecodeString(1981815295)
+            Sql = Sql & StringResources.DecodeString(1981827739) & NinthTextBox.Text
+            SY.ExecuteNonQuery(Sql, RetCode)
+
+            Sql = StringResources.DecodeString(1981815195)
+            Sql &= DbId
+            Sql = Sql & StringResources.DecodeString(1981830645) & FirstTextBox.Text.ToString & StringResources.DecodeString(1981830652)
+            Sql = Sql & StringResources.DecodeString(1981830645) & SecondTextBox.Text.ToString & StringResources.DecodeString(1981830652)
+            Sql = Sql & StringResources.DecodeString(1981830645) & RadioDataSet.Tables(0).Rows(MainBindingSource.Position).Item(4) & StringResources.DecodeString(1981830652)
+            Sql = Sql & StringResources.DecodeString(1981830645) & FourthTextBox.Text.ToString & StringResources.DecodeString(1981830652)
+            Sql = Sql & StringResources.DecodeString(1981830645) & FifthTextBox.Text.ToString & StringResources.DecodeString(1981830652)
+            Sql &= StringResources.DecodeString(1981833816)
+            Sql = Sql & StringResources.DecodeString(1981830645) & TP & StringResources.DecodeString(1981830652)
+            Sql &= StringResources.DecodeString(1981814836)
+            Sql = Sql & StringResources.DecodeString(1981830645) & TP & StringResources.DecodeString(1981830751)
+            SY.ExecuteNonQuery(Sql, RetCode)
+
+            ReloadRadioList(0)
+        Catch ex As Exception
+            Dim ErrorMsg As String = Nothing
+            ErrorLogger.ProcessExceptionAndLog(ex, ErrorMsg, AppFolder)
+            MessageBox.Show(ErrorMsg, AppName)
+        End Try
+
+    End Sub
+
+    Private Sub ShowOpenDb(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim frm As New frmOpenDB
+        frm.Show()
+        Me.Close()
+    End Sub
+
+    Private Sub ShowAbout(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Dim Msg As String = StringResources.DecodeString(1981814988) & AppVersion & StringResources.DecodeString(1981815003)
+        Msg = Msg & StringResources.DecodeString(1981815012) & AppCopyright
+        MessageBox.Show(Msg, AppName)
+
+    End Sub
+
+    Private Sub ExitApp(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        QuitProgram()
+    End Sub
+
+    Private Sub ShowRecords(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim I As Integer
+        Dim Ds As DataSet
+        Dim Msg As String, Sql As String
+        Dim S As New PageDataAccess
+        Msg = StringResources.DecodeString(1981815028)
+
+        Try
+            Sql = StringResources.DecodeString(1981814932) & DbId & StringResources.DecodeString(1981815773)
+            Ds = S.FillDataSet(Sql)
+            If Ds.Tables(0).Rows.Count = 0 Then
+                MessageBox.Show(StringResources.DecodeString(1981815365), AppName)
+                Exit Sub
+            End If
+            For I = 0 To Ds.Tables(0).Rows.Count - 1
+                Msg = Msg & Ds.Tables(0).Rows(I).Item(StringResources.DecodeString(1981815388)) & StringResources.DecodeString(1981815402) & Ds.Tables(0).Rows(I).Item(StringResources.DecodeString(1981815412)) & StringResources.DecodeString(1981815402) & Ds.Tables(0).Rows(I).Item(StringResources.DecodeString(1981830049)) & StringResources.DecodeString(1981828952)
+            Next
+            MessageBox.Show(Msg, AppName)
+        Catch ex As Exception
+            Dim ErrorMsg As String = Nothing
+            ErrorLogger.ProcessExceptionAndLog(ex, ErrorMsg, AppFolder)
+            MessageBox.Show(ErrorMsg, AppName)
+        End Try
+    End Sub
+
+    Private Sub ClearLog(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ClearErrorLog()
+    End Sub
+
+    Private Sub ConfirmRestart(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim Answer As Integer
+        Dim Msg As String = StringResources.DecodeString(1981815298)
+        Msg &= StringResources.DecodeString(1981815357)
+        Msg &= StringResources.DecodeString(1981815475)
+        Answer = MessageBox.Show(Msg, AppName, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
+        If Answer = System.Windows.Forms.DialogResult.No Then
+            Exit Sub
+        End If
+        Process.Start(AppFolder & StringResources.DecodeString(1981814096))
+        End
+    End Sub
+
+    Private Sub ResetLicense(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ResetRegistration()
+    End Sub
+
+    Private Sub ShowSearchHistory(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim S As frmSearchHistory
+        S = New frmSearchHistory
+        S.ShowDialog()
+        S = Nothing
+    End Sub
+
+    Private Sub ShowRadioSummary(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim S As New frmRadioSummary
+        S.ShowDialog()
+        S = Nothing
+    End Sub
+
+    Private Sub SaveSettings(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        SortField = EighthTextBox.Text
+        SortModel = SeventhTextBox.Text
+        SortSerialNo = SixthTextBox.Text
+        SortCustomerRef = FourteenthTextBox.Text
+        If SetSearchTextBox.Text = String.Empty Then
+            AmountPaid = 0
+        Else
+            AmountPaid = SetSearchTextBox.Text
+        End If
+        SortDatePurchased = ThirteenthTextBox.Text
+        SortSupplier = TwelfthTextBox.Text
+        SortNotes = EleventhTextBox.Text
+
+    End Sub
+
+    Private Sub LoadSettings(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If SortModel = Nothing Then
+            MessageBox.Show("Make a copy first using <Save a copy>", AppName)
+            Exit Sub
+        End If
+        EighthTextBox.Text = SortField
+        SeventhTextBox.Text = SortModel
+        SixthTextBox.Text = SortSerialNo
+        FourteenthTextBox.Text = SortCustomerRef
+        If AmountPaid = 0 Then
+            SetSearchTextBox.Text = String.Empty
+        Else
+            SetSearchTextBox.Text = AmountPaid
+        End If
+        ThirteenthTextBox.Text = SortDatePurchased
+        TwelfthTextBox.Text = SortSupplier
+        EleventhTextBox.Text = SortNotes
+
+    End Sub
+
+    Private Sub ShowRegistration(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim R As New frmRegistration
+        R.ShowDialog()
+        R = Nothing
+        RegistrationOk()
+    End Sub
+
+    Private Sub ShowPurchaseInfo(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim P As frmPurchaseInfo
+        P = New frmPurchaseInfo
+        P.ShowDialog()
+        P = Nothing
+
+    End Sub
+
+End Class

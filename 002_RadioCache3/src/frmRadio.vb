@@ -1,0 +1,75 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class frmRadio
+    Inherits System.Windows.Forms.Form
+
+    'Required by the Windows Form Designer
+    Private _components As System.ComponentModel.IContainer
+
+    Friend WithEvents mnuRadioMarkDefective As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuRadioMarkRepaired As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuMaintOpenBackupDB As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuMaintDBName As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents txtDefectiveReason As System.Windows.Forms.TextBox
+    Friend WithEvents lblDefectiveReason As System.Windows.Forms.Label
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuPhonesPrintCombined As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuPhonesPrintCombinedWithCell As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuPhonesPrintPhonesWithCell As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuGPSPrintList As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuGPSDisplayNextBattChg As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuEquipPrintList As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuMaintExportHTML As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuGPSBatteryChangeHistory As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuReportsSearchHistory As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuReportsRadioCount As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuTransfer As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTransferCopy As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTransferPaste As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHelpUpdateEmail As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHelpPurchaseInfo As System.Windows.Forms.ToolStripMenuItem
+
+    ''' <summary>
+    ''' Both data sets stay Nothing until something assigns them. Code that reads them before that
+    ''' must check for Nothing.
+    ''' </summary>
+    Private RadioDataSet As DataSet
+    Private _cacheDataSet As DataSet
+    ''' <summary>
+    ''' ArrayList stores items as Object, so every read needs a cast. An element of the wrong type
+    ''' is only caught at that cast, not when it is added.
+    ''' </summary>
+    Private RadioKeys As New ArrayList
+    ''' <summary>
+    ''' Starts as an empty string rather than Nothing, so string methods called on it cannot throw
+    ''' before anything assigns it.
+    ''' </summary>
+    Private SearchKeyword As String = String.Empty
+
+    ''' <summary>
+    ''' InitializeComponent creates every control declared above. Until it returns, each WithEvents
+    ''' field is Nothing, so any setup that touches a control must go after the call.
+    ''' </summary>
+    Public Sub New()
+
+        InitializeComponent()
+
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' Runs only when disposing is True, meaning an explicit Dispose call. On the finalizer
+        ' path, disposing is False, and other managed objects may already be finalized and must
+        ' not be touched. The Nothing check covers a form whose container was never created.
+        If disposing AndAlso _components IsNot Nothing Then
+            _components.Dispose()
+        End If
+        ' Called on both paths, after the owned components are released, so the base Form can free
+        ' its own resources even when disposing is False.
+        MyBase.Dispose(disposing)
+    End Sub
+
+End Class
