@@ -34,7 +34,7 @@ End Class
 
 ''' <summary>
 ''' Answers the forms a job opens, as a user would: each step acts on the next form shown, in the
-''' order given. Message boxes get no step: their text is kept in Messages and they are closed.
+''' order given; forms shown as windows, not dialogs, are left alone. Message boxes get no step: their text is kept in Messages and they are closed.
 ''' </summary>
 Public Class FormDriver
     Implements IDisposable
@@ -44,6 +44,8 @@ Public Class FormDriver
     Private WithEvents wTimer As New Timer With {.Interval = 100}
     Public ReadOnly Messages As New List(Of String)
     Public ReadOnly Shown As New List(Of String)
+    ''' <summary>Dialogs that only open others, left to themselves.</summary>
+    Public ReadOnly Ignore As New HashSet(Of String)
 
     Public Sub New(ByVal ParamArray aSteps() As Action(Of Form))
         For Each wStep In aSteps
@@ -54,7 +56,7 @@ Public Class FormDriver
 
     Private Sub wTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles wTimer.Tick
         For Each wForm As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
-            If Not wForm.Visible OrElse wSeen.Contains(wForm) Then Continue For
+            If Not wForm.Visible OrElse Not wForm.Modal OrElse wSeen.Contains(wForm) OrElse Ignore.Contains(wForm.GetType().Name) Then Continue For
             wSeen.Add(wForm)
             Shown.Add(wForm.GetType().Name)
             If wForm.GetType().Name = "MessageBoxForm" Then
@@ -134,4 +136,35 @@ Public Class SmtpSink
     Public Sub Wait()
         wWorker.Wait(5000)
     End Sub
+End Class
+
+''' <summary>
+''' Points the program's globals at new databases made from the shipped schemas, with the error
+''' log beside them.
+''' </summary>
+Public Class AppDb
+    Public ReadOnly Db As New TestDb("RadioCache3.sql")
+    Public ReadOnly Local As New TestDb("local.sql")
+    Public ReadOnly Server As New TestDb("server.sql")
+
+    Public Sub New()
+        RadioCache3.AppState.DataSource = Db.File
+        RadioCache3.AppState.AppFolder = Db.Folder
+        RadioCache3.AppState.LocalConnStr = Local.ConnStr
+        RadioCache3.AppState.ServerConnStr = Server.ConnStr
+    End Sub
+
+    ''' <summary>Runs the program's licence gate the first time, registering this computer.</summary>
+    Public Function FirstStart() As Integer
+        Using New FormDriver(AddressOf DorsaraRegistrationTests.Register)
+            Return RadioCache3.AppState.CheckLicence()
+        End Using
+    End Function
+
+    Public ReadOnly Property ErrorLog As String
+        Get
+            Dim wFile As String = Path.Combine(Db.Folder, "ErrorLog.TXT")
+            Return If(IO.File.Exists(wFile), IO.File.ReadAllText(wFile), "")
+        End Get
+    End Property
 End Class

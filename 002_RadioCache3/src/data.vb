@@ -251,7 +251,7 @@ Public NotInheritable Class PageDataAccess
 End Class
 
 Public NotInheritable Class SqlDataAccess
-    Public ConnectionString As String = "Data Source=YOUR_SERVER;Initial Catalog=YOUR_DATABASE;Integrated Security=True"
+    Public ConnectionString As String = "Data Source=" & DataSource
 
     Private transaction As SqlClient.SqlTransaction
     Private cn As SqlClient.SqlConnection

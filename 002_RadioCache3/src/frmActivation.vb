@@ -69,7 +69,7 @@ Public Class frmActivation
             Exit Sub
         End Try
         SaveGlobals(StringResources.DecodeString(1981833147), CStr(1))
-        Activated = CStr(1)
+        AppState.Activated = CStr(1)
         MessageBox.Show(StringResources.DecodeString(1981833119), AppName1)
         VoxTimer().Enabled = False
         Me.Close()

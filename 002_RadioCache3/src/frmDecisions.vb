@@ -52,8 +52,8 @@ Public Class frmDecisions
 
     Private Sub btnContinue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnContinue.Click
 
-        Dim frmNext As frmStartUp
-        frmNext = New frmStartUp
+        Dim frmNext As frmRadio
+        frmNext = New frmRadio
         frmNext.Show()
 
         Me.Close()

@@ -18,7 +18,7 @@ Public Class frmPrintRadioTypeSelection
             DgRadioType.Columns.Insert(0, New DataGridViewCheckBoxColumn)
 
             DgRadioType.DataSource = MyDataSet
-            DgRadioType.DataMember = "Radio_Type"
+            DgRadioType.DataMember = MyDataSet.Tables(0).TableName
 
             DgRadioType.Columns(0).HeaderText = "Print?"
             DgRadioType.Columns(1).Width = 300

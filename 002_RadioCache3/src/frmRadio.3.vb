@@ -33,7 +33,7 @@ Partial Public Class frmRadio
             Sql = Sql & StringResources.DecodeString(1981830645) & TP & StringResources.DecodeString(1981830751)
             SY.ExecuteNonQuery(Sql, RetCode)
 
-            ReloadRadioList(0)
+            FillRadioDataset(0)
         Catch ex As Exception
             Dim ErrorMsg As String = Nothing
             ErrorLogger.ProcessExceptionAndLog(ex, ErrorMsg, AppFolder)

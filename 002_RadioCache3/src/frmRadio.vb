@@ -72,4 +72,49 @@ Partial Public Class frmRadio
         MyBase.Dispose(disposing)
     End Sub
 
+    ''' <summary>
+    ''' Asks for the incident to work on; frmIncident sets AppState.incidentId.
+    ''' </summary>
+    Private Sub ShowIncidentForm()
+        Dim frm As New frmIncident
+        frm.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Closes the main window; the program ends when its last form is closed.
+    ''' </summary>
+    Private Sub QuitProgram()
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Empties the error log that ErrorLogger writes in AppFolder.
+    ''' </summary>
+    Private Sub ClearErrorLog()
+        Try
+            System.IO.File.WriteAllText(AppFolder & "\ErrorLog.TXT", String.Empty)
+        Catch ex As Exception
+            Dim msg As String = Nothing
+            ErrorLogger.ProcessExceptionAndLog(ex, msg, AppFolder)
+            MessageBox.Show(msg, AppName)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Marks this computer unregistered in DORSARA's local table, so the next start registers it
+    ''' with the server again. The install date and the trial stay as they are.
+    ''' </summary>
+    Private Sub ResetRegistration()
+        If New Registration2().UpdateSystemTable_Registered(LocalConnStr, AppFolder, "N") Then
+            MessageBox.Show("This computer will be registered again at the next start.", AppName)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' True when DORSARA's local table says this computer is registered.
+    ''' </summary>
+    Private Function RegistrationOk() As Boolean
+        Return New Registration2().CheckRegistered(LocalConnStr, AppFolder)
+    End Function
+
 End Class
