@@ -46,6 +46,8 @@ Public Class FormDriver
     Public ReadOnly Shown As New List(Of String)
     ''' <summary>Dialogs that only open others, left to themselves.</summary>
     Public ReadOnly Ignore As New HashSet(Of String)
+    ''' <summary>Windows (forms not shown as dialogs) that get steps all the same.</summary>
+    Public ReadOnly Windows As New HashSet(Of String)
 
     Public Sub New(ByVal ParamArray aSteps() As Action(Of Form))
         For Each wStep In aSteps
@@ -56,7 +58,7 @@ Public Class FormDriver
 
     Private Sub wTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles wTimer.Tick
         For Each wForm As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
-            If Not wForm.Visible OrElse Not wForm.Modal OrElse wSeen.Contains(wForm) OrElse Ignore.Contains(wForm.GetType().Name) Then Continue For
+            If Not wForm.Visible OrElse Not (wForm.Modal OrElse Windows.Contains(wForm.GetType().Name)) OrElse wSeen.Contains(wForm) OrElse Ignore.Contains(wForm.GetType().Name) Then Continue For
             wSeen.Add(wForm)
             Shown.Add(wForm.GetType().Name)
             If wForm.GetType().Name = "MessageBoxForm" Then
