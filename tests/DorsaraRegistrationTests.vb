@@ -9,9 +9,13 @@ Public Class DorsaraRegistrationTests
     Private ReadOnly wCode As String = CStr(wFc.GetMacAddr()(0)).Replace(":", "")
 
     Public Shared Sub Register(ByVal aForm As Form)
+        Register(aForm, "Bend")
+    End Sub
+
+    Public Shared Sub Register(ByVal aForm As Form, ByVal aCity As String)
         FormDriver.SetText(aForm, "txtFirstName", "Ann")
         FormDriver.SetText(aForm, "txtLastName", "O'Lee")
-        FormDriver.SetText(aForm, "txtCity", "Bend")
+        FormDriver.SetText(aForm, "txtCity", aCity)
         FormDriver.Find(Of ComboBox)(aForm, "cmbState").SelectedIndex = 5
         FormDriver.SetText(aForm, "txtEmail", "ann@example.org")
         FormDriver.Click(aForm, "btnRegister")

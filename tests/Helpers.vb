@@ -80,6 +80,10 @@ Public Class FormDriver
         Find(Of Control)(aForm, aName).Text = aText
     End Sub
 
+    Public Shared Sub CloseForm(ByVal aForm As Form)
+        aForm.Close()
+    End Sub
+
     Public Shared Sub Click(ByVal aForm As Form, ByVal aName As String)
         Find(Of Button)(aForm, aName).PerformClick()
     End Sub

@@ -12,10 +12,6 @@ Public Class StartTests
     Private Shared Sub Nothing_(ByVal aForm As Form)
     End Sub
 
-    Private Shared Sub Close(ByVal aForm As Form)
-        aForm.Close()
-    End Sub
-
     Private Sub ExpireTrial()
         wApp.FirstStart()
         wApp.Local.Execute("update system set activationCode='" & CheckActivationCode(Format(Today.AddDays(-1), "MM/dd/yyyy")) & "'")
@@ -24,7 +20,7 @@ Public Class StartTests
     <Fact>
     Public Sub FirstStartRegistersThenRemindsThenOpensTheMainWindow()
         bg = 1
-        Using wDriver As New FormDriver(AddressOf DorsaraRegistrationTests.Register, AddressOf Nothing_, AddressOf Close, AddressOf Close)
+        Using wDriver As New FormDriver(AddressOf DorsaraRegistrationTests.Register, AddressOf Nothing_, AddressOf FormDriver.CloseForm, AddressOf FormDriver.CloseForm)
             wDriver.Windows.Add("frmRadio")
             RunProgram()
             Assert.Equal({"frmRegistrationNew", "frmPurchaseReminder", "frmIncident", "MessageBoxForm", "frmRadio"}, wDriver.Shown.ToArray())
@@ -52,7 +48,7 @@ Public Class StartTests
                                             wActivation.ActivationCodeBox.Text = "WRONG-CODE"
                                             wActivation.ActivateButton.PerformClick()
                                             wActivation.CloseButton.PerformClick()
-                                        End Sub, AddressOf Close)
+                                        End Sub, AddressOf FormDriver.CloseForm)
             wDriver.Windows.Add("frmDecisions")
             RunProgram()
             Assert.Equal({"MessageBoxForm", "frmDecisions", "frmActivation", "MessageBoxForm", "frmPurchaseInfo"}, wDriver.Shown.ToArray())

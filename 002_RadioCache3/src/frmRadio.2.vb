@@ -6,7 +6,7 @@ Partial Public Class frmRadio
     ''' <summary>
     ''' End stops the whole application at once, so no form closing events run.
     ''' </summary>
-    Private Sub btn_Close(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_Close(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstButton.Click
         End
     End Sub
 
@@ -127,7 +127,7 @@ Partial Public Class frmRadio
             MessageBox.Show(msg, CONSTANT_MSG_TITLE)
         End Try
     End Sub
-    Private Sub FillRadioBy_ProgramName()
+    Private Sub FillRadioBy_ProgramName() Handles SetSourceComboBox.DropDown
         Dim I As Integer
         Dim Data As String
 
@@ -155,7 +155,7 @@ Partial Public Class frmRadio
         End Try
     End Sub
 
-    Private Sub FillRadioBy_StationName()
+    Private Sub FillRadioBy_StationName() Handles SetTargetComboBox.DropDown
         Dim I As Integer
         Dim Data As String
 
@@ -184,21 +184,21 @@ Partial Public Class frmRadio
     ''' <summary>
     ''' This rebuilds FirstComboBox from a fresh view 0 query, which also rebinds the entry fields.
     ''' </summary>
-    Private Sub MenuView_Program_DateStation(sender As Object, e As EventArgs)
+    Private Sub MenuView_Program_DateStation(sender As Object, e As EventArgs) Handles SetPlayMenuItem.Click
         Call FillRadioGrid()
     End Sub
 
-    Private Sub RadioGrid_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioGrid_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstComboBox.SelectedIndexChanged
         ' FirstComboBox gets one item per row of RadioDataSet, in row order, so its index is used
         ' directly as the binding position without a key lookup.
         MainBindingSource.Position = FirstComboBox.SelectedIndex
     End Sub
 
-    Private Sub cmbEname_List_SelectIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cmbEname_List_SelectIndexChanged(sender As Object, e As EventArgs) Handles SecondComboBox.DropDown
         Call FillRadioBy_Ename()
     End Sub
 
-    Private Sub cmbEname_List_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbEname_List_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondComboBox.SelectedIndexChanged
         ' Clearing the list resets the selection to -1 and raises this event, so that case is
         ' skipped here.
         If SecondComboBox.SelectedIndex = -1 Then Exit Sub

@@ -5,7 +5,7 @@ Imports System.Windows.Forms
 Partial Public Class frmRadio
     Inherits System.Windows.Forms.Form
 
-    Private Sub SaveReport(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SaveReport(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetSelectAllMenuItem.Click
         Dim TP As DateTime
         TP = Now
 
@@ -42,13 +42,13 @@ Partial Public Class frmRadio
 
     End Sub
 
-    Private Sub ShowOpenDb(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowOpenDb(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem7_3.Click
         Dim frm As New frmOpenDB
         frm.Show()
         Me.Close()
     End Sub
 
-    Private Sub ShowAbout(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowAbout(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetAboutMenuItem.Click
 
         Dim Msg As String = StringResources.DecodeString(1981814988) & AppVersion & StringResources.DecodeString(1981815003)
         Msg = Msg & StringResources.DecodeString(1981815012) & AppCopyright
@@ -56,11 +56,11 @@ Partial Public Class frmRadio
 
     End Sub
 
-    Private Sub ExitApp(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ExitApp(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondMenuItem.Click
         QuitProgram()
     End Sub
 
-    Private Sub ShowRecords(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowRecords(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EleventhMenuItem.Click
         Dim I As Integer
         Dim Ds As DataSet
         Dim Msg As String, Sql As String
@@ -85,11 +85,11 @@ Partial Public Class frmRadio
         End Try
     End Sub
 
-    Private Sub ClearLog(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ClearLog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetLogMenuItem.Click
         ClearErrorLog()
     End Sub
 
-    Private Sub ConfirmRestart(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ConfirmRestart(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem9_12.Click
         Dim Answer As Integer
         Dim Msg As String = StringResources.DecodeString(1981815298)
         Msg &= StringResources.DecodeString(1981815357)
@@ -102,24 +102,24 @@ Partial Public Class frmRadio
         End
     End Sub
 
-    Private Sub ResetLicense(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ResetLicense(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem9_11.Click
         ResetRegistration()
     End Sub
 
-    Private Sub ShowSearchHistory(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowSearchHistory(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem8_3.Click
         Dim S As frmSearchHistory
         S = New frmSearchHistory
         S.ShowDialog()
         S = Nothing
     End Sub
 
-    Private Sub ShowRadioSummary(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowRadioSummary(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem8_4.Click
         Dim S As New frmRadioSummary
         S.ShowDialog()
         S = Nothing
     End Sub
 
-    Private Sub SaveSettings(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SaveSettings(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2_14.Click
         SortField = EighthTextBox.Text
         SortModel = SeventhTextBox.Text
         SortSerialNo = SixthTextBox.Text
@@ -135,7 +135,7 @@ Partial Public Class frmRadio
 
     End Sub
 
-    Private Sub LoadSettings(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LoadSettings(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2_15.Click
         If SortModel = Nothing Then
             MessageBox.Show("Make a copy first using <Save a copy>", AppName)
             Exit Sub
@@ -155,14 +155,14 @@ Partial Public Class frmRadio
 
     End Sub
 
-    Private Sub ShowRegistration(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowRegistration(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetSettingsMenuItem.Click
         Dim R As New frmRegistration
         R.ShowDialog()
         R = Nothing
         RegistrationOk()
     End Sub
 
-    Private Sub ShowPurchaseInfo(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowPurchaseInfo(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetPreviewMenuItem.Click
         Dim P As frmPurchaseInfo
         P = New frmPurchaseInfo
         P.ShowDialog()
