@@ -29,8 +29,12 @@ Namespace Global.System.Data.OleDb
             Inner.Close()
         End Sub
 
+        ''' <summary>
+        ''' A deferred transaction locks only the databases it touches; an immediate one would lock the
+        ''' file twice, as main and as dbo, and wait on itself.
+        ''' </summary>
         Public Function BeginTransaction() As OleDbTransaction
-            Return New OleDbTransaction(Inner.BeginTransaction())
+            Return New OleDbTransaction(Inner.BeginTransaction(True))
         End Function
     End Class
 

@@ -13,7 +13,7 @@ Namespace Global.System.Data.SqlClient
         End Sub
 
         Public Shadows Function BeginTransaction() As SqlTransaction
-            Return New SqlTransaction(Inner.BeginTransaction())
+            Return New SqlTransaction(Inner.BeginTransaction(True))
         End Function
     End Class
 

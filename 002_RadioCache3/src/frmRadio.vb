@@ -75,7 +75,7 @@ Partial Public Class frmRadio
     ''' <summary>
     ''' Asks for the incident to work on; frmIncident sets AppState.incidentId.
     ''' </summary>
-    Private Sub ShowIncidentForm()
+    Private Sub ShowIncidentForm() Handles FourthMenuItem.Click
         Dim frm As New frmIncident
         frm.ShowDialog()
     End Sub
@@ -116,5 +116,37 @@ Partial Public Class frmRadio
     Private Function RegistrationOk() As Boolean
         Return New Registration2().CheckRegistered(LocalConnStr, AppFolder)
     End Function
+
+    ''' <summary>
+    ''' Opens frmAddRadio in the mode of the menu item chosen: add, delete, edit, view or transfer.
+    ''' </summary>
+    Private Sub ShowAddRadio(ByVal sender As Object, ByVal e As EventArgs) Handles EighthMenuItem.Click, SeventhMenuItem.Click, SetIndexMenuItem.Click, RadioHistoryOptionsToolStripMenuItem.Click, SetStationMenuItem.Click
+        Dim frm As New frmAddRadio
+        If sender Is SeventhMenuItem Then frm.parmEditMode = "DELETE"
+        If sender Is SetIndexMenuItem Then frm.parmEditMode = "EDIT"
+        If sender Is RadioHistoryOptionsToolStripMenuItem Then frm.parmEditMode = "VIEW"
+        If sender Is SetStationMenuItem Then frm.parmEditMode = "TRANSFER"
+        frm.ShowDialog()
+    End Sub
+
+    Private Sub ShowEquipList(ByVal sender As Object, ByVal e As EventArgs) Handles SixthMenuItem.Click
+        Dim frm As New frmEquipList
+        frm.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Opens frmCell to update the radios of the current radio cache.
+    ''' </summary>
+    Private Sub ShowCell(ByVal sender As Object, ByVal e As EventArgs) Handles FifthMenuItem.Click
+        Dim frm As New frmCell
+        frm.parmUpdateCell = True
+        frm.parmRadioCache = FirstTextBox.Text
+        frm.ShowDialog()
+    End Sub
+
+    Private Sub ShowPrintRadioTypeSelection(ByVal sender As Object, ByVal e As EventArgs) Handles SetOpenMenuItem.Click
+        Dim frm As New frmPrintRadioTypeSelection
+        frm.ShowDialog()
+    End Sub
 
 End Class
