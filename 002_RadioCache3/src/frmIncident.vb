@@ -36,12 +36,21 @@ Public Class frmIncident
         End Try
     End Sub
 
-    Private Sub SelectButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SelectButton.Click
+    ''' <summary>
+    ''' The id of the incident chosen in the list, or 0 after telling the user to choose one.
+    ''' </summary>
+    Private Function ChosenIncidentId() As Integer
         If IncidentGrid.CurrentRow Is Nothing Then
             MessageBox.Show("Choose an incident first.", AppName)
-            Exit Sub
+            Return 0
         End If
-        incidentId = CInt(IncidentGrid.CurrentRow.Cells(0).Value)
+        Return CInt(IncidentGrid.CurrentRow.Cells(0).Value)
+    End Function
+
+    Private Sub SelectButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SelectButton.Click
+        Dim id As Integer = ChosenIncidentId()
+        If id = 0 Then Exit Sub
+        incidentId = id
         gi_Menu = 1
         Close()
     End Sub
@@ -51,11 +60,8 @@ Public Class frmIncident
     End Sub
 
     Private Sub EditButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles EditButton.Click
-        If IncidentGrid.CurrentRow Is Nothing Then
-            MessageBox.Show("Choose an incident first.", AppName)
-            Exit Sub
-        End If
-        ShowIncidentEdit("Edit", CInt(IncidentGrid.CurrentRow.Cells(0).Value))
+        Dim id As Integer = ChosenIncidentId()
+        If id <> 0 Then ShowIncidentEdit("Edit", id)
     End Sub
 
     Private Sub ShowIncidentEdit(ByVal aMode As String, ByVal aIncidentId As Integer)
