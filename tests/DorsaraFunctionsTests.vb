@@ -81,12 +81,12 @@ Public Class DorsaraFunctionsTests
 
     <Fact>
     Public Sub EncryptionRoundTripsAndDependsOnTheKey()
-        Dim wCode As String = wFc.EncryptData("02FC00000001")
-        Assert.NotEqual("02FC00000001", wCode)
-        Assert.Equal(wCode, wFc.EncryptData("02FC00000001"))
-        Assert.Equal("02FC00000001", wFc.DecryptData(wCode))
+        Dim wCode As String = wFc.EncryptData("12 radios in cache")
+        Assert.NotEqual("12 radios in cache", wCode)
+        Assert.Equal(wCode, wFc.EncryptData("12 radios in cache"))
+        Assert.Equal("12 radios in cache", wFc.DecryptData(wCode))
         Dim wOther As New Functions With {.parmIV = "test-iv", .parmKey = "other-key"}
-        Assert.NotEqual(wCode, wOther.EncryptData("02FC00000001"))
+        Assert.NotEqual(wCode, wOther.EncryptData("12 radios in cache"))
     End Sub
 
     <Fact>

@@ -168,9 +168,9 @@ Public Class DorsaraRegistrationTests
         Assert.True(wReg.CompareDataVersions(wLocal.ConnStr, wLocal.Folder, "1"))
         Using wDriver As New FormDriver()
             Assert.False(wReg.CompareDataVersions(wLocal.ConnStr, wLocal.Folder, "2"))
-            wReg.UpdateTrialDate(wLocal.ConnStr, wLocal.Folder, wFc.EncryptData("01/31/2030"))
+            wReg.UpdateTrialDate(wLocal.ConnStr, wLocal.Folder, wFc.EncryptData("01/31/2020"))
             wReg.DisplayTrialEndDate(wLocal.ConnStr, wLocal.Folder, IV, Key)
-            Assert.Equal("You trial will end on 01/31/2030", wDriver.Messages(1))
+            Assert.Equal("You trial will end on 01/31/2020", wDriver.Messages(1))
         End Using
         Assert.Null(wReg.ReadSystemTable("Data Source=/nonexistent/local.db", wLocal.Folder))
     End Sub

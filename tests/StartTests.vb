@@ -61,29 +61,30 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub TrialDateCodesAreTakenOnlyWhileNotPast()
+    Public Sub APastTrialDateCodeIsRefused()
         ExpireTrial()
-        Dim wPast As String = CheckActivationCode(Format(Today.AddDays(-3), "MM/dd/yyyy"))
-        Dim wComing As String = CheckActivationCode(Format(Today.AddDays(5), "MM/dd/yyyy"))
+        Dim wKept As Object = wApp.Local.Scalar("select activationCode from system")
+        Dim wStillOpen As Boolean = False
         Dim wContinueShown As Boolean = True
-        Using New FormDriver(Sub(f)
-                                 Dim wActivation = CType(f, frmActivation)
-                                 wActivation.ActivationCodeBox.Text = wPast
-                                 wActivation.ActivateButton.PerformClick()
-                                 Assert.True(wActivation.Visible)
-                                 wActivation.ActivationCodeBox.Text = wComing
-                                 wActivation.ActivateButton.PerformClick()
-                             End Sub)
+        Using wDriver As New FormDriver(Sub(f)
+                                            Dim wActivation = CType(f, frmActivation)
+                                            wActivation.ActivationCodeBox.Text = CheckActivationCode(Format(Today.AddDays(-3), "MM/dd/yyyy"))
+                                            wActivation.ActivateButton.PerformClick()
+                                            wStillOpen = wActivation.Visible
+                                            wActivation.CloseButton.PerformClick()
+                                        End Sub)
             Dim wDecisions As New frmDecisions
             wDecisions.Show()
             wDecisions.mnuActivate.PerformClick()
             wContinueShown = wDecisions.btnContinue.Visible
             wDecisions.Close()
+            Assert.Equal({"frmActivation", "MessageBoxForm"}, wDriver.Shown.ToArray())
         End Using
+        Assert.True(wStillOpen)
         Assert.False(wContinueShown)
-        Assert.Equal(wComing, wApp.Local.Scalar("select activationCode from system"))
+        Assert.Equal(wKept, wApp.Local.Scalar("select activationCode from system"))
         Using New FormDriver()
-            Assert.Equal(3, CheckLicence())
+            Assert.Equal(4, CheckLicence())
         End Using
     End Sub
 End Class

@@ -161,11 +161,8 @@ Public Module AppState
         End Get
     End Property
 
-    Public ReadOnly Property TrialDays As Integer
-        Get
-            Return GetSettings().TrialDays
-        End Get
-    End Property
+    ''' <summary>The days of the trial, counted from the first run.</summary>
+    Public Const TrialDays As Integer = 30
 
     ''' <summary>The activation code that DORSARA takes for aComputerCode.</summary>
     Public Function CheckActivationCode(ByVal aComputerCode As String) As String

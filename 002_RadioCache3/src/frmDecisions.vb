@@ -1,5 +1,5 @@
 ''' <summary>
-''' Continue starts hidden and is the only way on to frmStartUp.
+''' Continue starts hidden and is the only way on to the main window, frmRadio.
 ''' </summary>
 Public Class frmDecisions
 

@@ -54,13 +54,5 @@ Namespace My
                 Return CType(Me("ApplicationId"), String)
             End Get
         End Property
-
-        ''' <summary>The days of the trial, counted from the first run.</summary>
-        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("30")> _
-        Public ReadOnly Property TrialDays() As Integer
-            Get
-                Return CType(Me("TrialDays"), Integer)
-            End Get
-        End Property
     End Class
 End Namespace
