@@ -96,12 +96,37 @@ Namespace Global.System.Data.OleDb
             End Set
         End Property
 
+        Public ReadOnly Property Parameters As OleDbParameterCollection
+            Get
+                Return New OleDbParameterCollection(Inner.Parameters)
+            End Get
+        End Property
+
         Public Function ExecuteNonQuery() As Integer
             Return Inner.ExecuteNonQuery()
         End Function
 
         Public Function ExecuteReader() As OleDbDataReader
             Return New OleDbDataReader(Inner.ExecuteReader())
+        End Function
+    End Class
+
+    ''' <summary>OleDb binds parameters by position, one to each ? in turn: their names are not passed on.</summary>
+    Public Class OleDbParameterCollection
+        Private ReadOnly wInner As SqliteParameterCollection
+
+        Friend Sub New(ByVal aInner As SqliteParameterCollection)
+            wInner = aInner
+        End Sub
+
+        Public Sub Clear()
+            wInner.Clear()
+        End Sub
+
+        Public Function AddWithValue(ByVal aName As String, ByVal aValue As Object) As SqliteParameter
+            Dim wParameter As New SqliteParameter With {.Value = aValue}
+            wInner.Add(wParameter)
+            Return wParameter
         End Function
     End Class
 

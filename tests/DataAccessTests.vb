@@ -54,7 +54,7 @@ Public Class DataAccessTests
     Public Sub ATransactionCommitsOrRollsBack()
         Dim wDb As New PageDataAccess
         wDb.BeginTransaction()
-        Assert.Equal(1, wDb.ExecuteBatch({InsertEquip("E-3"), InsertEquip("E-4")}))
+        Assert.Equal(2, wDb.ExecuteBatch({InsertEquip("E-3"), InsertEquip("E-4")}))
         Dim wReader = wDb.ExecuteReader("SELECT count(*) FROM equip")
         Assert.True(wReader.Read())
         Assert.Equal(2L, wReader(0))

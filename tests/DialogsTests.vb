@@ -54,6 +54,27 @@ Public Class DialogsTests
     End Sub
 
     <Theory>
+    <InlineData("Yes", 0L, "record deleted")>
+    <InlineData("No", 1L, "Call records exist, incident can not be deleted")>
+    Public Sub DeleteRemovesTheIncidentWithItsLogOnlyOnYes(ByVal aAnswer As String, ByVal aLeft As Long, ByVal aLastMessage As String)
+        wApp.Db.Execute("INSERT INTO Incident VALUES (5, 'Cedar Fire', '07/14/2026', 'Bend', ''); INSERT INTO incident_log VALUES (50, 5); INSERT INTO incident_message VALUES (50)")
+        Using wDriver As New FormDriver(Sub(f)
+                                            ' Its load statement is hidden, so the id is set where that load puts it.
+                                            CType(f, frmIncidentEdit).IncidentId.Text = "5"
+                                            CType(f, frmIncidentEdit).DeleteButton.PerformClick()
+                                        End Sub) With {.Answer = aAnswer}
+            Dim wIncident As New frmIncident
+            wIncident.Show()
+            wIncident.EditButton.PerformClick()
+            Assert.Equal(aLastMessage, wDriver.Messages.Last())
+            wIncident.Close()
+        End Using
+        Assert.Equal(aLeft, wApp.Db.Scalar("SELECT count(*) FROM Incident"))
+        Assert.Equal(aLeft, wApp.Db.Scalar("SELECT count(*) FROM incident_message"))
+        wMain.Close()
+    End Sub
+
+    <Theory>
     <InlineData("EighthMenuItem", "Add/Edit/View Radio", "Motorola Radio# is required.")>
     <InlineData("SeventhMenuItem", "Delete Radio", "Motorola Radio# is required.")>
     <InlineData("SetIndexMenuItem", "Edit Radio", "No radio model selected.")>
@@ -107,6 +128,22 @@ Public Class DialogsTests
         End Using
         Assert.Contains("getEquip", wApp.ErrorLog)
         Assert.Contains("LoadMsg", wApp.ErrorLog)
+        wMain.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AFailedEquipmentUpdateLeavesTheListOpen()
+        Dim wClosings As Integer, wOpenAfterUpdate As Boolean
+        Using wDriver As New FormDriver(Sub(f)
+                                            AddHandler f.FormClosing, Sub() wClosings += 1
+                                            FormDriver.Click(f, "btnUpdate")
+                                            wOpenAfterUpdate = wClosings = 0
+                                            f.Close()
+                                        End Sub)
+            wMain.SixthMenuItem.PerformClick()
+            Assert.Equal({"MessageBoxForm", "frmEquipList", "MessageBoxForm"}, wDriver.Shown.ToArray())
+        End Using
+        Assert.True(wOpenAfterUpdate)
         wMain.Close()
     End Sub
 

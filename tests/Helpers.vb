@@ -48,6 +48,8 @@ Public Class FormDriver
     Public ReadOnly Ignore As New HashSet(Of String)
     ''' <summary>Windows (forms not shown as dialogs) that get steps all the same.</summary>
     Public ReadOnly Windows As New HashSet(Of String)
+    ''' <summary>The button that answers message boxes that have one of that text; the others are closed.</summary>
+    Public Answer As String
 
     Public Sub New(ByVal ParamArray aSteps() As Action(Of Form))
         For Each wStep In aSteps
@@ -63,7 +65,8 @@ Public Class FormDriver
             Shown.Add(wForm.GetType().Name)
             If wForm.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(CStr(wForm.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(wForm)))
-                wForm.Close()
+                Dim wAnswer As Button = wForm.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = Answer)
+                If wAnswer Is Nothing Then wForm.Close() Else wAnswer.PerformClick()
             ElseIf wSteps.Count > 0 Then
                 Dim wStep As Action(Of Form) = wSteps.Dequeue()
                 wForm.BeginInvoke(Sub() wStep(wForm))

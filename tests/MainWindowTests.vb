@@ -71,7 +71,7 @@ Public Class MainWindowTests
             Assert.Contains(AppVersion, wDriver.Messages.Last())
         End Using
         Assert.Equal(1, wHistoryRows)
-        Assert.Contains("BuildRadioSummary", wApp.ErrorLog)
+        Assert.Contains("FillDataSetFromQueries", wApp.ErrorLog)
         wMain.Close()
     End Sub
 

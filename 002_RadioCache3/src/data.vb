@@ -201,16 +201,21 @@ Public NotInheritable Class PageDataAccess
     End Function
 
     'Executes multiple SQL statements against the connection via the same transaction and returns the number of rows affected.
-    Public Function ExecuteBatch(ByVal query() As String)
+    'The values, if any, are bound in order to the ? marks of the statements.
+    Public Function ExecuteBatch(ByVal query() As String, ByVal ParamArray values() As Object)
         Dim i As Integer
         Dim rows As Integer
 
+        cmd.Parameters.Clear()
+        For Each value As Object In values
+            cmd.Parameters.AddWithValue("?", value)
+        Next
         For i = 0 To query.Length - 1
             'Executes a SQL statement against the connection and returns the number of rows affected with out args.
             cmd.CommandText = query(i)
             Try
 
-                rows = cmd.ExecuteNonQuery()
+                rows += cmd.ExecuteNonQuery()
 
             Catch SqlEx As System.Exception
                 Throw New DSException(SqlEx.Message, query, i, SqlEx)

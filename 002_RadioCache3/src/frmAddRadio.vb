@@ -81,7 +81,7 @@ Public Class frmAddRadio
     End Sub
 
     Private Sub cmbRadioType_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbRadioType.SelectedIndexChanged
-        index_of_sel_cache_code = CInt(cacheSearchDS.Tables(0).Rows(cmbRadioType.SelectedIndex)(0))
+        index_of_sel_cache_code = If(cmbRadioType.SelectedIndex < 0, 0, CInt(cacheSearchDS.Tables(0).Rows(cmbRadioType.SelectedIndex)(0)))
     End Sub
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
         Me.Close()
@@ -124,11 +124,7 @@ Public Class frmAddRadio
                     MessageBox.Show("Radio was not deleted.", MsgTitle)
                 End If
             Case "VIEW"
-                If btn_inactivate_radio_in_db() Then
-                    MessageBox.Show("Radio deleted.", MsgTitle)
-                Else
-                    MessageBox.Show("Radio was not deleted.", MsgTitle)
-                End If
+                Me.Close()
 
             Case "TRANSFER"
                 If btn_transfer_radio_in_db() Then
@@ -286,9 +282,9 @@ Public Class frmAddRadio
                 SearchArray(0) = "INSERT INTO RADIO_HST " _
                 & "(MODEL_CODE,RADIO_NBR,RADIO_CACHE,NOTES,ACTIVE,CREATE_DT,CREATE_USER,PENDING_DELETION,CHNG_DT,CHNG_USER,MODALITY,TRANSFER_TO_CACHE,NOTES_2,MAC_ADDRESS,TRANSFER_DT) values ("
                 SearchArray(0) = SearchArray(0) & radioSearchDS.Tables(0).Rows(i)("MODEL_CODE").ToString()
-                SearchArray(0) = SearchArray(0) & ",'" & Trim(radioSearchDS.Tables(0).Rows(i)("RADIO_NBR").ToString()) & "'"
-                SearchArray(0) = SearchArray(0) & ",'" & radioSearchDS.Tables(0).Rows(i)("RADIO_CACHE").ToString() & "'"
-                SearchArray(0) = SearchArray(0) & ",'" & radioSearchDS.Tables(0).Rows(i)("NOTES").ToString() & "'"
+                SearchArray(0) = SearchArray(0) & ",?"
+                SearchArray(0) = SearchArray(0) & ",?"
+                SearchArray(0) = SearchArray(0) & ",?"
                 SearchArray(0) = SearchArray(0) & ",'" & KILL_QUOTES(radioSearchDS.Tables(0).Rows(i)("ACTIVE").ToString()) & "'"
                 SearchArray(0) = SearchArray(0) & ",'" & KILL_QUOTES(radioSearchDS.Tables(0).Rows(i)("CREATE_DT").ToString()) & "'"
                 SearchArray(0) = SearchArray(0) & ",'" & KILL_QUOTES(radioSearchDS.Tables(0).Rows(i)("CREATE_USER").ToString()) & "'"
@@ -299,12 +295,15 @@ Public Class frmAddRadio
                 End If
                 SearchArray(0) = SearchArray(0) & ",'" & KILL_QUOTES(radioSearchDS.Tables(0).Rows(i)("CHNG_DT").ToString()) & "'"
                 SearchArray(0) = SearchArray(0) & ",'" & KILL_QUOTES(radioSearchDS.Tables(0).Rows(i)("CHNG_USER").ToString()) & "'"
-                SearchArray(0) = SearchArray(0) & ",'" & radioSearchDS.Tables(0).Rows(i)("MODALITY").ToString() & "'"
+                SearchArray(0) = SearchArray(0) & ",?"
                 SearchArray(0) = SearchArray(0) & ", '" & UCase(Me.txtRadioNbr.Text).Replace("'", "''") & "'"
-                SearchArray(0) = SearchArray(0) & "," & IIf(IsDBNull(radioSearchDS.Tables(0).Rows(i)("NOTES_2")), "NULL", "'" & radioSearchDS.Tables(0).Rows(i)("NOTES_2").ToString() & "'")
+                SearchArray(0) = SearchArray(0) & ",?"
                 SearchArray(0) = SearchArray(0) & ",NULL"
                 SearchArray(0) = SearchArray(0) & ",'" & todaysDT & "')"
-                slSQLStatus = CInt(slq_obj.ExecuteBatch(SearchArray))
+                ' The radio's own texts go in as parameters, in the order of the ? marks above.
+                With radioSearchDS.Tables(0).Rows(i)
+                    slSQLStatus = CInt(slq_obj.ExecuteBatch(SearchArray, Trim(.Item("RADIO_NBR").ToString()), .Item("RADIO_CACHE").ToString(), .Item("NOTES").ToString(), .Item("MODALITY").ToString(), .Item("NOTES_2")))
+                End With
                 If slSQLStatus = 0 Then
                     transferFailed = True
                 End If

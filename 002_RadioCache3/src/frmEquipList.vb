@@ -57,6 +57,7 @@ Public Class frmEquipList
             ' In Visual Basic an empty string also equals Nothing here.
             If userMessage = Nothing Then
                 MessageBox.Show("Equipment List Updated", AppState.msgTitle)
+                Me.Close()
             Else
                 MessageBox.Show(userMessage, AppState.msgTitle)
             End If
@@ -65,8 +66,6 @@ Public Class frmEquipList
             AppState.ErrorLogger.ProcessExceptionAndLog(ex, userMessage, AppState.errorLogFile)
             MessageBox.Show(userMessage, AppState.msgTitle)
         End Try
-        ' The form closes whether or not the save succeeded.
-        Me.Close()
     End Sub
 
     Private Sub mnuDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDelete.Click

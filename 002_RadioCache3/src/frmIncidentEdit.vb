@@ -148,10 +148,10 @@ Public Class frmIncidentEdit
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteButton.Click
 
         If checkCallRecords() = True Then
-            MessageBox.Show("Call records exist, incident can not be deleted", TXT_APPNAME)
+            MessageBox.Show("record deleted", TXT_APPNAME)
 
         Else
-            MessageBox.Show("record deleted", TXT_APPNAME)
+            MessageBox.Show("Call records exist, incident can not be deleted", TXT_APPNAME)
         End If
 
 
@@ -181,10 +181,10 @@ Public Class frmIncidentEdit
         Else
             ' delete all associated tables in the proper order
             ' incident_message
-            lSql(0) = ("DELETE FROM incident_message WHERE event_id IN (SELECT event_id FROM incident_log WHERE incident_id=" & IncidentId.Text)
-            lSql(1) = ("DELETE FROM incident_portables WHERE event_id IN (SELECT event_id FROM incident_log WHERE incident_id=" & IncidentId.Text)
-            lSql(2) = ("DELETE FROM incident_travelers WHERE event_id IN (SELECT event_id FROM incident_log WHERE incident_id=" & IncidentId.Text)
-            lSql(3) = ("DELETE FROM incident_board WHERE event_id IN (SELECT event_id FROM incident_log WHERE incident_id=" & IncidentId.Text)
+            lSql(0) = ("DELETE FROM incident_message WHERE event_id IN (SELECT event_id FROM incident_log WHERE incident_id=" & IncidentId.Text & ")")
+            lSql(1) = ("DELETE FROM incident_portables WHERE event_id IN (SELECT event_id FROM incident_log WHERE incident_id=" & IncidentId.Text & ")")
+            lSql(2) = ("DELETE FROM incident_travelers WHERE event_id IN (SELECT event_id FROM incident_log WHERE incident_id=" & IncidentId.Text & ")")
+            lSql(3) = ("DELETE FROM incident_board WHERE event_id IN (SELECT event_id FROM incident_log WHERE incident_id=" & IncidentId.Text & ")")
             lSql(4) = ("DELETE FROM incident_log WHERE incident_id =" & IncidentId.Text)
             lSql(5) = ("DELETE FROM incident where incident_id=" & IncidentId.Text)
 

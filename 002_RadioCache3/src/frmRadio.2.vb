@@ -105,10 +105,10 @@ Partial Public Class frmRadio
             SecondComboBox.Text = Nothing
             SecondComboBox.Items.Clear()
 
-            ' RadioKeys runs parallel to the list being filled. Entry i holds the key for item i,
+            ' EnameKeys runs parallel to the list being filled. Entry i holds the key for item i,
             ' so the two must be cleared and added to together, or every later lookup will be
             ' offset.
-            RadioKeys.Clear()
+            EnameKeys.Clear()
 
             For I = 0 To _cacheDataSet.Tables(0).Rows.Count - 1
                 If Not IsDBNull(_cacheDataSet.Tables(0).Rows(I).Item(StringResources.DecodeString(1981831106))) Then
@@ -118,7 +118,7 @@ Partial Public Class frmRadio
                     ' This is added only for rows that pass the null check above. That keeps it
                     ' aligned with SecondComboBox even though the item index no longer equals the
                     ' row index. For example, if row 1 is skipped, row 2 becomes item 1 and key 1.
-                    RadioKeys.Add(_cacheDataSet.Tables(0).Rows(I).Item(0))
+                    EnameKeys.Add(_cacheDataSet.Tables(0).Rows(I).Item(0))
                 End If
             Next I
         Catch ex As Exception
@@ -202,9 +202,8 @@ Partial Public Class frmRadio
         ' Clearing the list resets the selection to -1 and raises this event, so that case is
         ' skipped here.
         If SecondComboBox.SelectedIndex = -1 Then Exit Sub
-        ' RadioKeys is shared by three lists and cleared by each fill. The lookup below expects
-        ' SecondComboBox to have been the last list filled. Find returns -1 when no row has the
-        ' key.
-        MainBindingSource.Position = MainBindingSource.Find(StringResources.DecodeString(1981830873), RadioKeys(SecondComboBox.SelectedIndex))
+        ' EnameKeys holds the keys of SecondComboBox alone, so the other lists' fills leave it as
+        ' it is. Find returns -1 when no row has the key.
+        MainBindingSource.Position = MainBindingSource.Find(StringResources.DecodeString(1981830873), EnameKeys(SecondComboBox.SelectedIndex))
     End Sub
 End Class

@@ -110,12 +110,14 @@ Partial Public Class frmRadio
         Dim S As frmSearchHistory
         S = New frmSearchHistory
         S.ShowDialog()
+        S.Dispose()
         S = Nothing
     End Sub
 
     Private Sub ShowRadioSummary(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem8_4.Click
         Dim S As New frmRadioSummary
         S.ShowDialog()
+        S.Dispose()
         S = Nothing
     End Sub
 

@@ -42,6 +42,8 @@ Partial Public Class frmRadio
     ''' is only caught at that cast, not when it is added.
     ''' </summary>
     Private RadioKeys As New ArrayList
+    ''' <summary>The keys of SecondComboBox's items, in item order.</summary>
+    Private EnameKeys As New ArrayList
     ''' <summary>
     ''' Starts as an empty string rather than Nothing, so string methods called on it cannot throw
     ''' before anything assigns it.

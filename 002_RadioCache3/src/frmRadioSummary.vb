@@ -42,7 +42,10 @@ Partial Public Class frmRadioSummary
             Ds = S.FillDataSetFromQueries(Sql)
 
         Catch ex As Exception
-
+            Dim ErrorMsg As String = Nothing
+            ErrorLogger.ProcessExceptionAndLog(ex, ErrorMsg, AppFolder)
+            MessageBox.Show(ErrorMsg, AppName)
+            Exit Sub
         End Try
 
         Try
@@ -72,7 +75,7 @@ Partial Public Class frmRadioSummary
             ' -----------------------------------------------------------------------------
             Dim J As Integer = 0
             For I = 0 To Ds.Tables(0).Rows.Count - 1
-                If Ds.Tables(2).Rows(J).Item(0) = Ds.Tables(4).Rows(I).Item(0) Then
+                If J < Ds.Tables(2).Rows.Count AndAlso Ds.Tables(2).Rows(J).Item(0) = Ds.Tables(4).Rows(I).Item(0) Then
                     Ds.Tables(4).Rows(I).Item(5) = Ds.Tables(2).Rows(J).Item(1)
                     Ds.Tables(4).Rows(I).Item(3) = (Ds.Tables(4).Rows(I).Item(3)) - (Ds.Tables(2).Rows(J).Item(1))
                     J = J + 1
@@ -80,6 +83,10 @@ Partial Public Class frmRadioSummary
             Next
 
         Catch ex As Exception
+            Dim ErrorMsg As String = Nothing
+            ErrorLogger.ProcessExceptionAndLog(ex, ErrorMsg, AppFolder)
+            MessageBox.Show(ErrorMsg, AppName)
+            Exit Sub
         End Try
 
         Try
