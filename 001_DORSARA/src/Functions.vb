@@ -99,8 +99,8 @@ Public Class Functions
     ''' failure instead of throwing.
     ''' </summary>
     Public Function SendEmailFixed(ByVal aBody As String) As String
-        Dim wMail As MailMessage
-        Dim wServer As SmtpClient
+        Dim wMail As MailMessage = Nothing
+        Dim wServer As SmtpClient = Nothing
         Dim wError As String = Nothing
         Dim wOrigError As String
 
@@ -117,6 +117,9 @@ Public Class Functions
             wOrigError = ProcessException(ex, wError)
             wOrigError = "************* SendEmailFixed Exception ******************" & vbNewLine & wOrigError
             Return wOrigError
+        Finally
+            If wMail IsNot Nothing Then wMail.Dispose()
+            If wServer IsNot Nothing Then wServer.Dispose()
         End Try
 
         Return Nothing
@@ -124,8 +127,8 @@ Public Class Functions
     End Function
 
     Public Function SendEmailTo(ByVal aTo As String, ByVal aFrom As String, ByVal aSubject As String, ByVal aBody As String, ByVal aEmailServer As String) As String
-        Dim wMail As MailMessage
-        Dim wServer As SmtpClient
+        Dim wMail As MailMessage = Nothing
+        Dim wServer As SmtpClient = Nothing
         Dim wError As String = Nothing
         Dim wOrigError As String
 
@@ -141,6 +144,9 @@ Public Class Functions
             wOrigError = ProcessException(ex, wError)
             wOrigError = "************* SendEmailTo Exception ******************" & vbNewLine & wOrigError
             Return wOrigError
+        Finally
+            If wMail IsNot Nothing Then wMail.Dispose()
+            If wServer IsNot Nothing Then wServer.Dispose()
         End Try
 
         Return Nothing
@@ -426,7 +432,7 @@ Public Class Functions
         Dim wOrigError As String
         Dim wError As String = Nothing
         Dim wFileStream As FileStream
-        Dim wStreamWriter As StreamWriter
+        Dim wStreamWriter As StreamWriter = Nothing
         Dim wTextLine, wErrMsg As String
 
         ' FileMode.Append creates ERRORLOG.TXT when it does not exist.
@@ -469,6 +475,8 @@ Public Class Functions
             wErrMsg = wErrMsg & "SQL: " & aSQL & vbNewLine
             Return wErrMsg
         Catch ex As System.Exception
+            ' Releases the file when a write above failed, so the next call can open it.
+            If wStreamWriter IsNot Nothing Then wStreamWriter.Close()
             wOrigError = ProcessException(ex, wError)
             wOrigError = "************* WriteErrorLog Exception ******************" & vbNewLine & wOrigError
             Return wOrigError
@@ -619,8 +627,8 @@ Public Class Functions
         Catch ex2 As System.Exception
             ' Whatever was built before the failure is kept and placed after this header.
             wError2 = "Error in ProcessException..." & vbNewLine
-            wError2 = wError2 & ex.Message & vbNewLine
-            wError2 = wError2 & Trim(ex.StackTrace) & vbNewLine
+            wError2 = wError2 & ex2.Message & vbNewLine
+            wError2 = wError2 & Trim(ex2.StackTrace) & vbNewLine
             wError2 = wError2 & "*************** Stack Trace before this error *****************" & vbNewLine
             wError = wError2 & wError
         End Try

@@ -45,6 +45,9 @@ Public Class renvobexEmail
                 wError = wError & vbNewLine & ex.InnerException.ToString
             End If
             Return wError
+        Finally
+            wmail.Dispose()
+            wserver.Dispose()
         End Try
         Return Nothing
     End Function
