@@ -13,14 +13,14 @@ Public Module AppState
     End Function
 
     ''' <summary>The folder of the error log.</summary>
-    Public AppFolder As String = SettingPath(GetSettings().LogFolder)
+    Public AppFolder As String = SettingPath(My.Settings.LogFolder)
     ''' <summary>RadioCache3's database file, for PageDataAccess and SqlDataAccess.</summary>
-    Public DataSource As String = SettingPath(GetSettings().DatabaseFile)
+    Public DataSource As String = SettingPath(My.Settings.DatabaseFile)
     ''' <summary>Named in PageDataAccess's connection string; the OleDb stand-in ignores it.</summary>
     Public Const Provider As String = "Microsoft.ACE.OLEDB.12.0"
     ''' <summary>DORSARA's local database and the registration server's.</summary>
-    Public LocalConnStr As String = "Data Source=" & SettingPath(GetSettings().LocalDatabaseFile)
-    Public ServerConnStr As String = "Data Source=" & SettingPath(GetSettings().ServerDatabaseFile)
+    Public LocalConnStr As String = "Data Source=" & SettingPath(My.Settings.LocalDatabaseFile)
+    Public ServerConnStr As String = "Data Source=" & SettingPath(My.Settings.ServerDatabaseFile)
 
     Public ReadOnly Property DESIGN_MODE As String
         Get
@@ -140,7 +140,7 @@ Public Module AppState
     ''' activated. The first run registers this computer and starts the trial.
     ''' </summary>
     Public Function CheckLicence() As Integer
-        Return New Registration2().CheckRegistration(ServerConnStr, LocalConnStr, AppFolder, GetSettings().ApplicationId, EncIV, EncKey, TrialDays)
+        Return New Registration2().CheckRegistration(ServerConnStr, LocalConnStr, AppFolder, My.Settings.ApplicationId, EncIV, EncKey, TrialDays)
     End Function
 
     ''' <summary>This computer's code, as DORSARA keeps it.</summary>

@@ -24,7 +24,7 @@ Public Class frmRegistration
     Private Function SaveRegistration(ByVal aFirstName As String, ByVal aLastName As String, ByVal aCity As String, ByVal aState As String, ByVal aEmail As String) As String
         Dim reg As New Registration
         Dim code As String = OrgCode
-        Dim applId As String = GetSettings().ApplicationId
+        Dim applId As String = My.Settings.ApplicationId
         Dim ok As Boolean
         Try
             ok = reg.UpdateSystemTable_ClientInfo(LocalConnStr, AppFolder, aFirstName, aLastName, aCity, aState, aEmail)

@@ -3,13 +3,15 @@ Option Explicit On
 
 Imports System
 
+Namespace My.Resources
+
 '''<summary>
 '''  A strongly-typed resource class, for looking up localized strings, etc.
 '''</summary>
 <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "4.0.0.0"),  _
  Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
  Global.Microsoft.VisualBasic.HideModuleNameAttribute()>  _
-Friend Module Resources2
+Friend Module Resources
 
     Private resourceMan As Global.System.Resources.ResourceManager
 
@@ -18,23 +20,28 @@ Friend Module Resources2
     '''<summary>
     '''  Returns the cached ResourceManager instance used by this class.
     '''</summary>
-    Friend Function GetResourceManager() As Global.System.Resources.ResourceManager
-        If Object.ReferenceEquals(resourceMan, Nothing) Then
-            Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("DORSARA.Resources", GetType(Resources2).Assembly)
-            resourceMan = temp
-        End If
-        Return resourceMan
-    End Function
-
-    Friend Function GetResourceCulture() As Global.System.Globalization.CultureInfo
-        Return resourceCulture
-    End Function
+    Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+        Get
+            If Object.ReferenceEquals(resourceMan, Nothing) Then
+                Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("RadioCache3.Resources", GetType(Resources).Assembly)
+                resourceMan = temp
+            End If
+            Return resourceMan
+        End Get
+    End Property
 
     '''<summary>
     '''  Overrides the current thread's CurrentUICulture property for all
     '''  resource lookups using this strongly typed resource class.
     '''</summary>
-    Friend Sub SetResourceCulture(ByVal value As Global.System.Globalization.CultureInfo)
-        resourceCulture = value
-    End Sub
+    Friend Property Culture() As Global.System.Globalization.CultureInfo
+        Get
+            Return resourceCulture
+        End Get
+        Set
+            resourceCulture = value
+        End Set
+    End Property
 End Module
+
+End Namespace
