@@ -45,7 +45,7 @@ Public Class DialogsTests
     Public Sub EditJobOptionsOpensTheIncidentListAndCancelKeepsTheIncident()
         incidentId = 4
         Using wDriver As New FormDriver(AddressOf FormDriver.CloseForm)
-            wMain.FourthMenuItem.PerformClick()
+            wMain.mnu_EditJob.PerformClick()
             Assert.Equal({"frmIncident"}, wDriver.Shown.ToArray())
         End Using
         Assert.Equal(0, gi_Menu)
@@ -75,11 +75,11 @@ Public Class DialogsTests
     End Sub
 
     <Theory>
-    <InlineData("EighthMenuItem", "Add/Edit/View Radio", "Motorola Radio# is required.")>
-    <InlineData("SeventhMenuItem", "Delete Radio", "Motorola Radio# is required.")>
-    <InlineData("SetIndexMenuItem", "Edit Radio", "No radio model selected.")>
+    <InlineData("AddRecordToolStripMenuItem1", "Add/Edit/View Radio", "Motorola Radio# is required.")>
+    <InlineData("DeleteCurrentRecordToolStripMenuItem", "Delete Radio", "Motorola Radio# is required.")>
+    <InlineData("RadioItemsOptionToolStripMenuItem", "Edit Radio", "No radio model selected.")>
     <InlineData("RadioHistoryOptionsToolStripMenuItem", "View Radio", "No radio model selected.")>
-    <InlineData("SetStationMenuItem", "Transfer Radio", "Enter the new Radio Cache# for the transfer.")>
+    <InlineData("CheckinToolStripMenuItem1", "Transfer Radio", "Enter the new Radio Cache# for the transfer.")>
     Public Sub AddRadioOpensInTheModeOfItsMenuAndRefusesWhatIsMissing(ByVal aMenu As String, ByVal aTitle As String, ByVal aRefusal As String)
         Dim wTitle As String = Nothing
         Using wDriver As New FormDriver(Sub(f)
@@ -110,9 +110,9 @@ Public Class DialogsTests
                                  wPrint.BtnPrint.PerformClick()
                              End Sub,
                              Sub(f) CType(f, frmPrintRadioTypeSelection).BtnPrint.PerformClick())
-            wMain.SetOpenMenuItem.PerformClick()
+            wMain.QuickListReportToolStripMenuItem.PerformClick()
             Assert.Equal("(3,7)", SelectedRadioTypes)
-            wMain.SetOpenMenuItem.PerformClick()
+            wMain.QuickListReportToolStripMenuItem.PerformClick()
             Assert.Null(SelectedRadioTypes)
         End Using
         Assert.Equal({"Base Station", "Handheld UHF", "Handheld VHF", "Mobile VHF"}, wListed.ToArray())
@@ -122,8 +122,8 @@ Public Class DialogsTests
     <Fact>
     Public Sub EquipmentAndCellListsOpenForTheCurrentIncidentOrCache()
         Using wDriver As New FormDriver(AddressOf FormDriver.CloseForm, AddressOf FormDriver.CloseForm)
-            wMain.SixthMenuItem.PerformClick()
-            wMain.FifthMenuItem.PerformClick()
+            wMain.mnu_EditGrid.PerformClick()
+            wMain.mnu_EditRadio.PerformClick()
             Assert.Equal({"MessageBoxForm", "frmEquipList", "MessageBoxForm", "frmCell"}, wDriver.Shown.ToArray())
         End Using
         Assert.Contains("getEquip", wApp.ErrorLog)
@@ -140,7 +140,7 @@ Public Class DialogsTests
                                             wOpenAfterUpdate = wClosings = 0
                                             f.Close()
                                         End Sub)
-            wMain.SixthMenuItem.PerformClick()
+            wMain.mnu_EditGrid.PerformClick()
             Assert.Equal({"MessageBoxForm", "frmEquipList", "MessageBoxForm"}, wDriver.Shown.ToArray())
         End Using
         Assert.True(wOpenAfterUpdate)

@@ -46,9 +46,9 @@ Public Class FormsTests
             Assert.Equal({"frmIncident", "MessageBoxForm"}, wDriver.Shown.ToArray())
             Assert.Contains("HandleFormLoad", wApp.ErrorLog)
         End Using
-        Assert.Equal(10, wMain.MainMenuStrip.Items.Count)
-        Assert.Equal("Exit", wMain.SecondMenuItem.Text)
-        Assert.All({wMain.ThirdToolButton, wMain.FourthToolButton, wMain.FifthToolButton, wMain.SixthToolButton, wMain.FirstToolButton, wMain.SecondToolButton}, Sub(b) Assert.Equal(16, b.Image.Width))
+        Assert.Equal(10, wMain.MenuStrip1.Items.Count)
+        Assert.Equal("Exit", wMain.mnu_Exit.Text)
+        Assert.All({wMain.BindingNavigatorMoveFirstItem, wMain.BindingNavigatorMovePreviousItem, wMain.BindingNavigatorMoveNextItem, wMain.BindingNavigatorMoveLastItem, wMain.BindingNavigatorAddNewItem, wMain.BindingNavigatorDeleteItem}, Sub(b) Assert.Equal(16, b.Image.Width))
         Assert.NotNull(wMain.Icon)
         wMain.Close()
     End Sub

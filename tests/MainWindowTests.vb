@@ -26,7 +26,7 @@ Public Class MainWindowTests
         Assert.Equal(7, incidentId)
         Assert.Equal(1, gi_Menu)
         Assert.True(wMain.Visible)
-        wMain.SecondMenuItem.PerformClick()
+        wMain.mnu_Exit.PerformClick()
         Assert.True(wMain.IsDisposed)
     End Sub
 
@@ -38,7 +38,7 @@ Public Class MainWindowTests
             Application.DoEvents()
             Assert.Equal("Make a copy first using <Save a copy>", wDriver.Messages.Last())
         End Using
-        Dim wBoxes = {wMain.EighthTextBox, wMain.SeventhTextBox, wMain.SixthTextBox, wMain.FourteenthTextBox, wMain.SetSearchTextBox, wMain.ThirteenthTextBox, wMain.TwelfthTextBox, wMain.EleventhTextBox}
+        Dim wBoxes = {wMain.Address2TextBox, wMain.PostalCodeTextBox, wMain.StateProvinceTextBox, wMain.txt_phone4, wMain.txt_MailCode, wMain.txt_phone3, wMain.txt_phone2, wMain.txt_phone1}
         Dim wTyped = {"Relay Hill", "HT1250", "SN-4471", "B", "12.5", "555-0101", "97701", "spare batteries"}
         For i = 0 To wBoxes.Length - 1
             wBoxes(i).Text = wTyped(i)
@@ -63,10 +63,10 @@ Public Class MainWindowTests
                                             wHistoryRows = FormDriver.Find(Of DataGridView)(f, "HistoryGrid").RowCount
                                             f.Close()
                                         End Sub, AddressOf FormDriver.CloseForm)
-            wMain.SetPreviewMenuItem.PerformClick()
+            wMain.MenuItem9_3.PerformClick()
             wMain.MenuItem8_3.PerformClick()
             wMain.MenuItem8_4.PerformClick()
-            wMain.SetAboutMenuItem.PerformClick()
+            wMain.MenuItem9_5.PerformClick()
             Assert.Equal({"frmPurchaseInfo", "frmSearchHistory", "MessageBoxForm", "frmRadioSummary", "MessageBoxForm"}, wDriver.Shown.ToArray())
             Assert.Contains(AppVersion, wDriver.Messages.Last())
         End Using
@@ -83,7 +83,7 @@ Public Class MainWindowTests
         End Using
         Using wDriver As New FormDriver(Sub(f) DorsaraRegistrationTests.Register(f, "Salem"))
             wDriver.Ignore.Add("frmRegistration")
-            wMain.SetSettingsMenuItem.PerformClick()
+            wMain.MenuItem9_1.PerformClick()
             Assert.Equal({"frmRegistrationNew", "MessageBoxForm"}, wDriver.Shown.ToArray())
             Assert.Equal("Registration saved.", wDriver.Messages.Single())
         End Using
@@ -98,7 +98,7 @@ Public Class MainWindowTests
         Using OpenMainWindow()
         End Using
         Assert.NotEqual("", wApp.ErrorLog)
-        wMain.SetLogMenuItem.PerformClick()
+        wMain.MenuItem7_1.PerformClick()
         Assert.Equal("", wApp.ErrorLog)
         wMain.Close()
     End Sub

@@ -5,7 +5,7 @@ Imports System.Windows.Forms
 Partial Public Class frmRadio
     Inherits System.Windows.Forms.Form
 
-    Private Sub SaveReport(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetSelectAllMenuItem.Click
+    Private Sub SaveReport(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddEnteryToClientHistoryLogToolStripMenuItem.Click
         Dim TP As DateTime
         TP = Now
 
@@ -17,16 +17,16 @@ Partial Public Class frmRadio
             Dim Sql As String = StringResources.DecodeString(1981815102)
             Sql &= StringResources.DecodeString(1981815269)
             Sql &= StringResources.DecodeString(1981815295)
-            Sql = Sql & StringResources.DecodeString(1981827739) & NinthTextBox.Text
+            Sql = Sql & StringResources.DecodeString(1981827739) & txt_JobNo.Text
             SY.ExecuteNonQuery(Sql, RetCode)
 
             Sql = StringResources.DecodeString(1981815195)
             Sql &= DbId
-            Sql = Sql & StringResources.DecodeString(1981830645) & FirstTextBox.Text.ToString & StringResources.DecodeString(1981830652)
-            Sql = Sql & StringResources.DecodeString(1981830645) & SecondTextBox.Text.ToString & StringResources.DecodeString(1981830652)
+            Sql = Sql & StringResources.DecodeString(1981830645) & txt_Client.Text.ToString & StringResources.DecodeString(1981830652)
+            Sql = Sql & StringResources.DecodeString(1981830645) & txt_UnitNo.Text.ToString & StringResources.DecodeString(1981830652)
             Sql = Sql & StringResources.DecodeString(1981830645) & RadioDataSet.Tables(0).Rows(MainBindingSource.Position).Item(4) & StringResources.DecodeString(1981830652)
-            Sql = Sql & StringResources.DecodeString(1981830645) & FourthTextBox.Text.ToString & StringResources.DecodeString(1981830652)
-            Sql = Sql & StringResources.DecodeString(1981830645) & FifthTextBox.Text.ToString & StringResources.DecodeString(1981830652)
+            Sql = Sql & StringResources.DecodeString(1981830645) & txt_Serial.Text.ToString & StringResources.DecodeString(1981830652)
+            Sql = Sql & StringResources.DecodeString(1981830645) & txt_End.Text.ToString & StringResources.DecodeString(1981830652)
             Sql &= StringResources.DecodeString(1981833816)
             Sql = Sql & StringResources.DecodeString(1981830645) & TP & StringResources.DecodeString(1981830652)
             Sql &= StringResources.DecodeString(1981814836)
@@ -48,7 +48,7 @@ Partial Public Class frmRadio
         Me.Close()
     End Sub
 
-    Private Sub ShowAbout(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetAboutMenuItem.Click
+    Private Sub ShowAbout(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem9_5.Click
 
         Dim Msg As String = StringResources.DecodeString(1981814988) & AppVersion & StringResources.DecodeString(1981815003)
         Msg = Msg & StringResources.DecodeString(1981815012) & AppCopyright
@@ -56,11 +56,11 @@ Partial Public Class frmRadio
 
     End Sub
 
-    Private Sub ExitApp(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondMenuItem.Click
+    Private Sub ExitApp(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_Exit.Click
         QuitProgram()
     End Sub
 
-    Private Sub ShowRecords(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EleventhMenuItem.Click
+    Private Sub ShowRecords(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioToolStripMenuItem.Click
         Dim I As Integer
         Dim Ds As DataSet
         Dim Msg As String, Sql As String
@@ -85,7 +85,7 @@ Partial Public Class frmRadio
         End Try
     End Sub
 
-    Private Sub ClearLog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetLogMenuItem.Click
+    Private Sub ClearLog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem7_1.Click
         ClearErrorLog()
     End Sub
 
@@ -122,18 +122,18 @@ Partial Public Class frmRadio
     End Sub
 
     Private Sub SaveSettings(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2_14.Click
-        SortField = EighthTextBox.Text
-        SortModel = SeventhTextBox.Text
-        SortSerialNo = SixthTextBox.Text
-        SortCustomerRef = FourteenthTextBox.Text
-        If SetSearchTextBox.Text = String.Empty Then
+        SortField = Address2TextBox.Text
+        SortModel = PostalCodeTextBox.Text
+        SortSerialNo = StateProvinceTextBox.Text
+        SortCustomerRef = txt_phone4.Text
+        If txt_MailCode.Text = String.Empty Then
             AmountPaid = 0
         Else
-            AmountPaid = SetSearchTextBox.Text
+            AmountPaid = txt_MailCode.Text
         End If
-        SortDatePurchased = ThirteenthTextBox.Text
-        SortSupplier = TwelfthTextBox.Text
-        SortNotes = EleventhTextBox.Text
+        SortDatePurchased = txt_phone3.Text
+        SortSupplier = txt_phone2.Text
+        SortNotes = txt_phone1.Text
 
     End Sub
 
@@ -142,29 +142,29 @@ Partial Public Class frmRadio
             MessageBox.Show("Make a copy first using <Save a copy>", AppName)
             Exit Sub
         End If
-        EighthTextBox.Text = SortField
-        SeventhTextBox.Text = SortModel
-        SixthTextBox.Text = SortSerialNo
-        FourteenthTextBox.Text = SortCustomerRef
+        Address2TextBox.Text = SortField
+        PostalCodeTextBox.Text = SortModel
+        StateProvinceTextBox.Text = SortSerialNo
+        txt_phone4.Text = SortCustomerRef
         If AmountPaid = 0 Then
-            SetSearchTextBox.Text = String.Empty
+            txt_MailCode.Text = String.Empty
         Else
-            SetSearchTextBox.Text = AmountPaid
+            txt_MailCode.Text = AmountPaid
         End If
-        ThirteenthTextBox.Text = SortDatePurchased
-        TwelfthTextBox.Text = SortSupplier
-        EleventhTextBox.Text = SortNotes
+        txt_phone3.Text = SortDatePurchased
+        txt_phone2.Text = SortSupplier
+        txt_phone1.Text = SortNotes
 
     End Sub
 
-    Private Sub ShowRegistration(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetSettingsMenuItem.Click
+    Private Sub ShowRegistration(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem9_1.Click
         Dim R As New frmRegistration
         R.ShowDialog()
         R = Nothing
         RegistrationOk()
     End Sub
 
-    Private Sub ShowPurchaseInfo(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetPreviewMenuItem.Click
+    Private Sub ShowPurchaseInfo(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem9_3.Click
         Dim P As frmPurchaseInfo
         P = New frmPurchaseInfo
         P.ShowDialog()

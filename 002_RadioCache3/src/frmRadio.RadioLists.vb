@@ -6,7 +6,7 @@ Partial Public Class frmRadio
     ''' <summary>
     ''' End stops the whole application at once, so no form closing events run.
     ''' </summary>
-    Private Sub btn_Close(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstButton.Click
+    Private Sub btn_Close(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
         End
     End Sub
 
@@ -16,22 +16,22 @@ Partial Public Class frmRadio
             Call ShowIncidentForm()
             ' All bindings use formatting. If any call above throws, the remaining fields stay
             ' unbound, because the Catch does not retry.
-            NinthTextBox.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981830873), True))
-            TenthTextBox.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981830721), True))
-            FirstTextBox.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981834825), True))
-            SecondTextBox.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981830931), True))
-            ThirdTextBox.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981834840), True))
-            FourthTextBox.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981829445), True))
-            FifthTextBox.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981829478), True))
-            SetNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981829386), True))
-            EighthTextBox.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981834857), True))
-            SeventhTextBox.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981834873), True))
-            SixthTextBox.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981834758), True))
-            FourteenthTextBox.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981834770), True))
-            SetSearchTextBox.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981834791), True))
-            ThirteenthTextBox.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981834808), True))
-            TwelfthTextBox.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981834949), True))
-            EleventhTextBox.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981829845), True))
+            txt_JobNo.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981830873), True))
+            CityTextBox.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981830721), True))
+            txt_Client.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981834825), True))
+            txt_UnitNo.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981830931), True))
+            txt_StyleID.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981834840), True))
+            txt_Serial.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981829445), True))
+            txt_End.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981829478), True))
+            txtSorting2.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981829386), True))
+            Address2TextBox.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981834857), True))
+            PostalCodeTextBox.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981834873), True))
+            StateProvinceTextBox.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981834758), True))
+            txt_phone4.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981834770), True))
+            txt_MailCode.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981834791), True))
+            txt_phone3.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981834808), True))
+            txt_phone2.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981834949), True))
+            txt_phone1.DataBindings.Add(New System.Windows.Forms.Binding(StringResources.DecodeString(1981835196), MainBindingSource, StringResources.DecodeString(1981829845), True))
 
         Catch ex As Exception
             ' ProcessExceptionAndLog fills msg, and that text is what the user sees. The form
@@ -74,7 +74,7 @@ Partial Public Class frmRadio
         Try
             Call FillRadioDataset(0)
 
-            FirstComboBox.Items.Clear()
+            cboProducts.Items.Clear()
 
 
             For I = 0 To RadioDataSet.Tables(0).Rows.Count - 1
@@ -85,7 +85,7 @@ Partial Public Class frmRadio
                 If Not IsDBNull(RadioDataSet.Tables(0).Rows(I).Item(StringResources.DecodeString(1981831106))) Then
                     Data &= StringResources.DecodeString(1981834972) & RadioDataSet.Tables(0).Rows(I).Item(StringResources.DecodeString(1981830962))
                 End If
-                FirstComboBox.Items.Add(Data)
+                cboProducts.Items.Add(Data)
             Next I
         Catch ex As Exception
             Dim msg As String = Nothing
@@ -102,8 +102,8 @@ Partial Public Class frmRadio
 
             ' Clearing Items does not reset text typed into an editable combo box, so the text is
             ' cleared first.
-            SecondComboBox.Text = Nothing
-            SecondComboBox.Items.Clear()
+            cboClient.Text = Nothing
+            cboClient.Items.Clear()
 
             ' EnameKeys runs parallel to the list being filled. Entry i holds the key for item i,
             ' so the two must be cleared and added to together, or every later lookup will be
@@ -114,9 +114,9 @@ Partial Public Class frmRadio
                 If Not IsDBNull(_cacheDataSet.Tables(0).Rows(I).Item(StringResources.DecodeString(1981831106))) Then
                     Data = _cacheDataSet.Tables(0).Rows(I).Item(StringResources.DecodeString(1981831106)) & StringResources.DecodeString(1981834972) & _cacheDataSet.Tables(0).Rows(I).Item(StringResources.DecodeString(1981830962))
                     Data &= StringResources.DecodeString(1981834983) & _cacheDataSet.Tables(0).Rows(I).Item(2) & StringResources.DecodeString(1981834964) & _cacheDataSet.Tables(0).Rows(I).Item(3)
-                    SecondComboBox.Items.Add(Data)
+                    cboClient.Items.Add(Data)
                     ' This is added only for rows that pass the null check above. That keeps it
-                    ' aligned with SecondComboBox even though the item index no longer equals the
+                    ' aligned with cboClient even though the item index no longer equals the
                     ' row index. For example, if row 1 is skipped, row 2 becomes item 1 and key 1.
                     EnameKeys.Add(_cacheDataSet.Tables(0).Rows(I).Item(0))
                 End If
@@ -127,14 +127,14 @@ Partial Public Class frmRadio
             MessageBox.Show(msg, CONSTANT_MSG_TITLE)
         End Try
     End Sub
-    Private Sub FillRadioBy_ProgramName() Handles SetSourceComboBox.DropDown
+    Private Sub FillRadioBy_ProgramName() Handles cboUserStamp.DropDown
         Dim I As Integer
         Dim Data As String
 
         Try
             Call FillRadioDataset(5)
 
-            SetSourceComboBox.Items.Clear()
+            cboUserStamp.Items.Clear()
             RadioKeys.Clear()
 
             For I = 0 To _cacheDataSet.Tables(0).Rows.Count - 1
@@ -144,7 +144,7 @@ Partial Public Class frmRadio
                     Data = _cacheDataSet.Tables(0).Rows(I).Item(StringResources.DecodeString(1981831123)) & StringResources.DecodeString(1981834964) & _cacheDataSet.Tables(0).Rows(I).Item(StringResources.DecodeString(1981831140)) & StringResources.DecodeString(1981834993) & _cacheDataSet.Tables(0).Rows(I).Item(StringResources.DecodeString(1981831106)) & StringResources.DecodeString(1981834972) & _cacheDataSet.Tables(0).Rows(I).Item(StringResources.DecodeString(1981830962))
                     Data &= StringResources.DecodeString(1981834983) & _cacheDataSet.Tables(0).Rows(I).Item(StringResources.DecodeString(1981830912)) & StringResources.DecodeString(1981834964) & _cacheDataSet.Tables(0).Rows(I).Item(StringResources.DecodeString(1981830931))
 
-                    SetSourceComboBox.Items.Add(Data)
+                    cboUserStamp.Items.Add(Data)
                     RadioKeys.Add(_cacheDataSet.Tables(0).Rows(I).Item(0))
                 End If
             Next I
@@ -155,14 +155,14 @@ Partial Public Class frmRadio
         End Try
     End Sub
 
-    Private Sub FillRadioBy_StationName() Handles SetTargetComboBox.DropDown
+    Private Sub FillRadioBy_StationName() Handles cbo_Sortquestion.DropDown
         Dim I As Integer
         Dim Data As String
 
         Try
             Call FillRadioDataset(6)
 
-            SetTargetComboBox.Items.Clear()
+            cbo_Sortquestion.Items.Clear()
             RadioKeys.Clear()
 
             ' This view has no null check, so every row gets an item and a key, and the item index
@@ -171,7 +171,7 @@ Partial Public Class frmRadio
 
                 Data = _cacheDataSet.Tables(0).Rows(I).Item(StringResources.DecodeString(1981829445)) & StringResources.DecodeString(1981834993) & _cacheDataSet.Tables(0).Rows(I).Item(StringResources.DecodeString(1981831106)) & StringResources.DecodeString(1981834972) & _cacheDataSet.Tables(0).Rows(I).Item(StringResources.DecodeString(1981830962))
                 Data &= StringResources.DecodeString(1981834983) & _cacheDataSet.Tables(0).Rows(I).Item(StringResources.DecodeString(1981830912)) & StringResources.DecodeString(1981834964) & _cacheDataSet.Tables(0).Rows(I).Item(StringResources.DecodeString(1981830931))
-                SetTargetComboBox.Items.Add(Data)
+                cbo_Sortquestion.Items.Add(Data)
                 RadioKeys.Add(_cacheDataSet.Tables(0).Rows(I).Item(0))
             Next I
         Catch ex As Exception
@@ -182,28 +182,28 @@ Partial Public Class frmRadio
     End Sub
 
     ''' <summary>
-    ''' This rebuilds FirstComboBox from a fresh view 0 query, which also rebinds the entry fields.
+    ''' This rebuilds cboProducts from a fresh view 0 query, which also rebinds the entry fields.
     ''' </summary>
-    Private Sub MenuView_Program_DateStation(sender As Object, e As EventArgs) Handles SetPlayMenuItem.Click
+    Private Sub MenuView_Program_DateStation(sender As Object, e As EventArgs) Handles GridToolStripMenuItem.Click
         Call FillRadioGrid()
     End Sub
 
-    Private Sub RadioGrid_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstComboBox.SelectedIndexChanged
-        ' FirstComboBox gets one item per row of RadioDataSet, in row order, so its index is used
+    Private Sub RadioGrid_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboProducts.SelectedIndexChanged
+        ' cboProducts gets one item per row of RadioDataSet, in row order, so its index is used
         ' directly as the binding position without a key lookup.
-        MainBindingSource.Position = FirstComboBox.SelectedIndex
+        MainBindingSource.Position = cboProducts.SelectedIndex
     End Sub
 
-    Private Sub cmbEname_List_SelectIndexChanged(sender As Object, e As EventArgs) Handles SecondComboBox.DropDown
+    Private Sub cmbEname_List_SelectIndexChanged(sender As Object, e As EventArgs) Handles cboClient.DropDown
         Call FillRadioBy_Ename()
     End Sub
 
-    Private Sub cmbEname_List_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondComboBox.SelectedIndexChanged
+    Private Sub cmbEname_List_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboClient.SelectedIndexChanged
         ' Clearing the list resets the selection to -1 and raises this event, so that case is
         ' skipped here.
-        If SecondComboBox.SelectedIndex = -1 Then Exit Sub
-        ' EnameKeys holds the keys of SecondComboBox alone, so the other lists' fills leave it as
+        If cboClient.SelectedIndex = -1 Then Exit Sub
+        ' EnameKeys holds the keys of cboClient alone, so the other lists' fills leave it as
         ' it is. Find returns -1 when no row has the key.
-        MainBindingSource.Position = MainBindingSource.Find(StringResources.DecodeString(1981830873), EnameKeys(SecondComboBox.SelectedIndex))
+        MainBindingSource.Position = MainBindingSource.Find(StringResources.DecodeString(1981830873), EnameKeys(cboClient.SelectedIndex))
     End Sub
 End Class

@@ -8,397 +8,397 @@ Partial Class frmRadio
     Private Sub InitializeComponent()
         Me._components = New System.ComponentModel.Container
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmRadio))
-        Me.FirstLabel = New System.Windows.Forms.Label
-        Me.SecondLabel = New System.Windows.Forms.Label
-        Me.ThirdLabel = New System.Windows.Forms.Label
-        Me.FourthLabel = New System.Windows.Forms.Label
-        Me.FifthLabel = New System.Windows.Forms.Label
-        Me.SixthLabel = New System.Windows.Forms.Label
-        Me.FirstTextBox = New System.Windows.Forms.TextBox
-        Me.SecondTextBox = New System.Windows.Forms.TextBox
-        Me.ThirdTextBox = New System.Windows.Forms.TextBox
-        Me.FourthTextBox = New System.Windows.Forms.TextBox
-        Me.FifthTextBox = New System.Windows.Forms.TextBox
-        Me.FirstComboBox = New System.Windows.Forms.ComboBox
-        Me.MainMenuStrip = New System.Windows.Forms.MenuStrip
-        Me.FirstMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.EleventhMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.lblclient = New System.Windows.Forms.Label
+        Me.lblunit = New System.Windows.Forms.Label
+        Me.lblstyle = New System.Windows.Forms.Label
+        Me.lblserial = New System.Windows.Forms.Label
+        Me.lblread = New System.Windows.Forms.Label
+        Me.lblend = New System.Windows.Forms.Label
+        Me.txt_Client = New System.Windows.Forms.TextBox
+        Me.txt_UnitNo = New System.Windows.Forms.TextBox
+        Me.txt_StyleID = New System.Windows.Forms.TextBox
+        Me.txt_Serial = New System.Windows.Forms.TextBox
+        Me.txt_End = New System.Windows.Forms.TextBox
+        Me.cboProducts = New System.Windows.Forms.ComboBox
+        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
+        Me.JobToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.RadioToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SetSeparator3 = New System.Windows.Forms.ToolStripSeparator
-        Me.SetPlayMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.GridToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SetSeparator4 = New System.Windows.Forms.ToolStripSeparator
-        Me.SecondMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ThirdMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.FourthMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.FifthMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnu_Exit = New System.Windows.Forms.ToolStripMenuItem
+        Me.EditToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnu_EditJob = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnu_EditRadio = New System.Windows.Forms.ToolStripMenuItem
         Me.FirstSeparator = New System.Windows.Forms.ToolStripSeparator
-        Me.SixthMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnu_EditGrid = New System.Windows.Forms.ToolStripMenuItem
         Me.SecondSeparator = New System.Windows.Forms.ToolStripSeparator
-        Me.SeventhMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.EighthMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.NinthMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.DeleteCurrentRecordToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AddRecordToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuItem2_8 = New System.Windows.Forms.ToolStripMenuItem
         Me.ThirdSeparator = New System.Windows.Forms.ToolStripSeparator
-        Me.SetPauseMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuItem2_10 = New System.Windows.Forms.ToolStripMenuItem
         Me.SetSeparator5 = New System.Windows.Forms.ToolStripSeparator
-        Me.SetRecordMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuItem2_12 = New System.Windows.Forms.ToolStripMenuItem
         Me.SetSeparator6 = New System.Windows.Forms.ToolStripSeparator
         Me.MenuItem2_14 = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuItem2_15 = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuSeparator2_16 = New System.Windows.Forms.ToolStripSeparator
-        Me.TenthMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuItem2_17 = New System.Windows.Forms.ToolStripMenuItem
         Me.WhatToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.mnu_PreviewClientReport = New System.Windows.Forms.ToolStripMenuItem
         Me.PreviewStatusReportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.SetFileMenu = New System.Windows.Forms.ToolStripMenuItem
-        Me.SetOpenMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.SetRefreshMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.SetToolsMenu = New System.Windows.Forms.ToolStripMenuItem
-        Me.SetSaveMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.SetExitMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.SetCopyMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.SetCutMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.SetRedoMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ImproveLogToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.QuickListReportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.FaxMessagesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SettingsToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnu_EmailOptions = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnu_CertSetup = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnu_Options = New System.Windows.Forms.ToolStripMenuItem
+        Me.DeleterOptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuItem5_5 = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator9 = New System.Windows.Forms.ToolStripSeparator
         Me.XMLReportSettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator8 = New System.Windows.Forms.ToolStripSeparator
-        Me.SetUndoMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.SetPasteMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.FormattingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnu_JobDetailOptions = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuItem5_11 = New System.Windows.Forms.ToolStripMenuItem
-        Me.SetHelpMenu = New System.Windows.Forms.ToolStripMenuItem
-        Me.SetSelectAllMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.PreviewRadioHistoryToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AddEnteryToClientHistoryLogToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SetSeparator7 = New System.Windows.Forms.ToolStripSeparator
-        Me.SetFindMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuItem6_3 = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuItem6_4 = New System.Windows.Forms.ToolStripMenuItem
-        Me.SetReplaceMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuItem6_5 = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuItem6_6 = New System.Windows.Forms.ToolStripMenuItem
-        Me.SetPrintMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuItem6_7 = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuItem6_8 = New System.Windows.Forms.ToolStripMenuItem
-        Me.SetThemeMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.SetLogMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuItem7 = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuItem7_1 = New System.Windows.Forms.ToolStripMenuItem
         Me.SetSeparator8 = New System.Windows.Forms.ToolStripSeparator
         Me.MenuItem7_3 = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuItem8 = New System.Windows.Forms.ToolStripMenuItem
-        Me.SetFavoritesMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnu_ByDateAscending = New System.Windows.Forms.ToolStripMenuItem
         Me.mnu_ByDateDescending = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuItem8_3 = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuItem8_4 = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuItem9 = New System.Windows.Forms.ToolStripMenuItem
-        Me.SetSettingsMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuItem9_1 = New System.Windows.Forms.ToolStripMenuItem
         Me.SetSeparator9 = New System.Windows.Forms.ToolStripSeparator
-        Me.SetPreviewMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuItem9_3 = New System.Windows.Forms.ToolStripMenuItem
         Me.SetSeparator10 = New System.Windows.Forms.ToolStripSeparator
-        Me.SetAboutMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.SetHelpMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuItem9_5 = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuItem9_6 = New System.Windows.Forms.ToolStripMenuItem
         Me.SetSeparator11 = New System.Windows.Forms.ToolStripSeparator
-        Me.SetContentsMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuItem9_8 = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuItem9_9 = New System.Windows.Forms.ToolStripMenuItem
         Me.SetSeparator12 = New System.Windows.Forms.ToolStripSeparator
         Me.MenuItem9_11 = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuItem9_12 = New System.Windows.Forms.ToolStripMenuItem
-        Me.SetEditMenu = New System.Windows.Forms.ToolStripMenuItem
-        Me.SetIndexMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ItemsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.RadioItemsOptionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SetSeparator1 = New System.Windows.Forms.ToolStripSeparator
         Me.RadioHistoryOptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.OPtionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.SetStopMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AddUserStampToCheckinToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuSeparator10_6 = New System.Windows.Forms.ToolStripSeparator
         Me.SetSeparator2 = New System.Windows.Forms.ToolStripSeparator
-        Me.SetStationMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.CheckinToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.MainGroupBox = New System.Windows.Forms.GroupBox
-        Me.SetSearchTextBox = New System.Windows.Forms.TextBox
+        Me.txt_MailCode = New System.Windows.Forms.TextBox
         Me.FourteenthLabel = New System.Windows.Forms.Label
         Me.FifteenthLabel = New System.Windows.Forms.Label
         Me.SixteenthLabel = New System.Windows.Forms.Label
         Me.SeventeenthLabel = New System.Windows.Forms.Label
         Me.TwelfthLabel = New System.Windows.Forms.Label
-        Me.EleventhTextBox = New System.Windows.Forms.TextBox
-        Me.TwelfthTextBox = New System.Windows.Forms.TextBox
-        Me.ThirteenthTextBox = New System.Windows.Forms.TextBox
-        Me.FourteenthTextBox = New System.Windows.Forms.TextBox
+        Me.txt_phone1 = New System.Windows.Forms.TextBox
+        Me.txt_phone2 = New System.Windows.Forms.TextBox
+        Me.txt_phone3 = New System.Windows.Forms.TextBox
+        Me.txt_phone4 = New System.Windows.Forms.TextBox
         Me.ThirteenthLabel = New System.Windows.Forms.Label
-        Me.SecondButton = New System.Windows.Forms.Button
-        Me.NinthLabel = New System.Windows.Forms.Label
-        Me.TenthTextBox = New System.Windows.Forms.TextBox
-        Me.TenthLabel = New System.Windows.Forms.Label
-        Me.EleventhLabel = New System.Windows.Forms.Label
-        Me.SixthTextBox = New System.Windows.Forms.TextBox
-        Me.SeventhTextBox = New System.Windows.Forms.TextBox
-        Me.EighthTextBox = New System.Windows.Forms.TextBox
-        Me.FirstButton = New System.Windows.Forms.Button
+        Me.cmdClearAddress2 = New System.Windows.Forms.Button
+        Me.LocationLabel = New System.Windows.Forms.Label
+        Me.CityTextBox = New System.Windows.Forms.TextBox
+        Me.districtLabel1 = New System.Windows.Forms.Label
+        Me.postal_codeLabel1 = New System.Windows.Forms.Label
+        Me.StateProvinceTextBox = New System.Windows.Forms.TextBox
+        Me.PostalCodeTextBox = New System.Windows.Forms.TextBox
+        Me.Address2TextBox = New System.Windows.Forms.TextBox
+        Me.cmdCancel = New System.Windows.Forms.Button
         Me.MainBindingNavigator = New System.Windows.Forms.BindingNavigator(Me._components)
         Me.MainBindingSource = New System.Windows.Forms.BindingSource(Me._components)
-        Me.FirstToolLabel = New System.Windows.Forms.ToolStripLabel
-        Me.ThirdToolButton = New System.Windows.Forms.ToolStripButton
-        Me.FourthToolButton = New System.Windows.Forms.ToolStripButton
+        Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel
+        Me.BindingNavigatorMoveFirstItem = New System.Windows.Forms.ToolStripButton
+        Me.BindingNavigatorMovePreviousItem = New System.Windows.Forms.ToolStripButton
         Me.FourthSeparator = New System.Windows.Forms.ToolStripSeparator
-        Me.FirstToolTextBox = New System.Windows.Forms.ToolStripTextBox
+        Me.BindingNavigatorPositionItem = New System.Windows.Forms.ToolStripTextBox
         Me.FifthSeparator = New System.Windows.Forms.ToolStripSeparator
-        Me.FifthToolButton = New System.Windows.Forms.ToolStripButton
-        Me.SixthToolButton = New System.Windows.Forms.ToolStripButton
+        Me.BindingNavigatorMoveNextItem = New System.Windows.Forms.ToolStripButton
+        Me.BindingNavigatorMoveLastItem = New System.Windows.Forms.ToolStripButton
         Me.SixthSeparator = New System.Windows.Forms.ToolStripSeparator
-        Me.FirstToolButton = New System.Windows.Forms.ToolStripButton
-        Me.SecondToolButton = New System.Windows.Forms.ToolStripButton
-        Me.NinthTextBox = New System.Windows.Forms.TextBox
-        Me.SecondComboBox = New System.Windows.Forms.ComboBox
+        Me.BindingNavigatorAddNewItem = New System.Windows.Forms.ToolStripButton
+        Me.BindingNavigatorDeleteItem = New System.Windows.Forms.ToolStripButton
+        Me.txt_JobNo = New System.Windows.Forms.TextBox
+        Me.cboClient = New System.Windows.Forms.ComboBox
         Me.SeventhLabel = New System.Windows.Forms.Label
         Me.EighthLabel = New System.Windows.Forms.Label
-        Me.SetStartButton = New System.Windows.Forms.Button
+        Me.cmdFindRadio = New System.Windows.Forms.Button
         Me.SetStatusLabel = New System.Windows.Forms.Label
-        Me.SetSourceComboBox = New System.Windows.Forms.ComboBox
-        Me.SetSourceLabel = New System.Windows.Forms.Label
-        Me.SetTargetComboBox = New System.Windows.Forms.ComboBox
-        Me.SetVolumeLabel = New System.Windows.Forms.Label
-        Me.SetPlayButton = New System.Windows.Forms.Button
-        Me.SetNameTextBox = New System.Windows.Forms.TextBox
+        Me.cboUserStamp = New System.Windows.Forms.ComboBox
+        Me.lbl_Total = New System.Windows.Forms.Label
+        Me.cbo_Sortquestion = New System.Windows.Forms.ComboBox
+        Me.lblUserstamp = New System.Windows.Forms.Label
+        Me.cmdSorting1 = New System.Windows.Forms.Button
+        Me.txtSorting2 = New System.Windows.Forms.TextBox
         Me.SetNameLabel = New System.Windows.Forms.Label
-        Me.SetFrequencyLabel = New System.Windows.Forms.Label
-        Me.SetFrequencyTextBox = New System.Windows.Forms.TextBox
+        Me.lblAdvancedQuery = New System.Windows.Forms.Label
+        Me.txt_JobCount = New System.Windows.Forms.TextBox
         Me.lbl_AdvancedQuery = New System.Windows.Forms.TextBox
         Me.txt_ResultsCount = New System.Windows.Forms.Label
-        Me.MainMenuStrip.SuspendLayout()
+        Me.MenuStrip1.SuspendLayout()
         Me.MainGroupBox.SuspendLayout()
         CType(Me.MainBindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.MainBindingNavigator.SuspendLayout()
         CType(Me.MainBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'FirstLabel
+        'lblclient
         '
-        Me.FirstLabel.AutoSize = True
-        Me.FirstLabel.Location = New System.Drawing.Point(12, 33)
-        Me.FirstLabel.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.FirstLabel.Name = "txtclient"
-        Me.FirstLabel.Size = New System.Drawing.Size(72, 13)
-        Me.FirstLabel.TabIndex = 0
-        Me.FirstLabel.Text = "Client Number"
+        Me.lblclient.AutoSize = True
+        Me.lblclient.Location = New System.Drawing.Point(12, 33)
+        Me.lblclient.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.lblclient.Name = "txtclient"
+        Me.lblclient.Size = New System.Drawing.Size(72, 13)
+        Me.lblclient.TabIndex = 0
+        Me.lblclient.Text = "Client Number"
         '
-        'SecondLabel
+        'lblunit
         '
-        Me.SecondLabel.AutoSize = True
-        Me.SecondLabel.Location = New System.Drawing.Point(12, 56)
-        Me.SecondLabel.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.SecondLabel.Name = "txtunit"
-        Me.SecondLabel.Size = New System.Drawing.Size(78, 13)
-        Me.SecondLabel.TabIndex = 3
-        Me.SecondLabel.Text = "Serial Number"
+        Me.lblunit.AutoSize = True
+        Me.lblunit.Location = New System.Drawing.Point(12, 56)
+        Me.lblunit.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.lblunit.Name = "txtunit"
+        Me.lblunit.Size = New System.Drawing.Size(78, 13)
+        Me.lblunit.TabIndex = 3
+        Me.lblunit.Text = "Serial Number"
         '
-        'ThirdLabel
+        'lblstyle
         '
-        Me.ThirdLabel.AutoSize = True
-        Me.ThirdLabel.Location = New System.Drawing.Point(12, 79)
-        Me.ThirdLabel.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.ThirdLabel.Name = "txtstyle"
-        Me.ThirdLabel.Size = New System.Drawing.Size(34, 13)
-        Me.ThirdLabel.TabIndex = 4
-        Me.ThirdLabel.Text = "Style:"
+        Me.lblstyle.AutoSize = True
+        Me.lblstyle.Location = New System.Drawing.Point(12, 79)
+        Me.lblstyle.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.lblstyle.Name = "txtstyle"
+        Me.lblstyle.Size = New System.Drawing.Size(34, 13)
+        Me.lblstyle.TabIndex = 4
+        Me.lblstyle.Text = "Style:"
         '
-        'FourthLabel
+        'lblserial
         '
-        Me.FourthLabel.AutoSize = True
-        Me.FourthLabel.Location = New System.Drawing.Point(11, 99)
-        Me.FourthLabel.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.FourthLabel.Name = "txtserial"
-        Me.FourthLabel.Size = New System.Drawing.Size(66, 13)
-        Me.FourthLabel.TabIndex = 5
-        Me.FourthLabel.Text = "Manuf S/N"
+        Me.lblserial.AutoSize = True
+        Me.lblserial.Location = New System.Drawing.Point(11, 99)
+        Me.lblserial.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.lblserial.Name = "txtserial"
+        Me.lblserial.Size = New System.Drawing.Size(66, 13)
+        Me.lblserial.TabIndex = 5
+        Me.lblserial.Text = "Manuf S/N"
         '
-        'FifthLabel
+        'lblread
         '
-        Me.FifthLabel.AutoSize = True
-        Me.FifthLabel.Location = New System.Drawing.Point(11, 137)
-        Me.FifthLabel.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.FifthLabel.Name = "txtread"
-        Me.FifthLabel.Size = New System.Drawing.Size(76, 13)
-        Me.FifthLabel.TabIndex = 6
-        Me.FifthLabel.Text = "Last Read Date"
+        Me.lblread.AutoSize = True
+        Me.lblread.Location = New System.Drawing.Point(11, 137)
+        Me.lblread.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.lblread.Name = "txtread"
+        Me.lblread.Size = New System.Drawing.Size(76, 13)
+        Me.lblread.TabIndex = 6
+        Me.lblread.Text = "Last Read Date"
         '
-        'SixthLabel
+        'lblend
         '
-        Me.SixthLabel.AutoSize = True
-        Me.SixthLabel.Location = New System.Drawing.Point(11, 113)
-        Me.SixthLabel.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.SixthLabel.Name = "txtend"
-        Me.SixthLabel.Size = New System.Drawing.Size(78, 13)
-        Me.SixthLabel.TabIndex = 7
-        Me.SixthLabel.Text = "12-Mon.EndDate"
+        Me.lblend.AutoSize = True
+        Me.lblend.Location = New System.Drawing.Point(11, 113)
+        Me.lblend.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.lblend.Name = "txtend"
+        Me.lblend.Size = New System.Drawing.Size(78, 13)
+        Me.lblend.TabIndex = 7
+        Me.lblend.Text = "12-Mon.EndDate"
         '
-        'FirstTextBox
+        'txt_Client
         '
-        Me.FirstTextBox.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.FirstTextBox.Location = New System.Drawing.Point(104, 31)
-        Me.FirstTextBox.Margin = New System.Windows.Forms.Padding(2)
-        Me.FirstTextBox.Name = "txt_Client"
-        Me.FirstTextBox.ReadOnly = True
-        Me.FirstTextBox.Size = New System.Drawing.Size(44, 20)
-        Me.FirstTextBox.TabIndex = 8
+        Me.txt_Client.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.txt_Client.Location = New System.Drawing.Point(104, 31)
+        Me.txt_Client.Margin = New System.Windows.Forms.Padding(2)
+        Me.txt_Client.Name = "txt_Client"
+        Me.txt_Client.ReadOnly = True
+        Me.txt_Client.Size = New System.Drawing.Size(44, 20)
+        Me.txt_Client.TabIndex = 8
         '
-        'SecondTextBox
+        'txt_UnitNo
         '
-        Me.SecondTextBox.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.SecondTextBox.Location = New System.Drawing.Point(104, 54)
-        Me.SecondTextBox.Margin = New System.Windows.Forms.Padding(2)
-        Me.SecondTextBox.Name = "txt_UnitNo"
-        Me.SecondTextBox.ReadOnly = True
-        Me.SecondTextBox.Size = New System.Drawing.Size(44, 20)
-        Me.SecondTextBox.TabIndex = 9
+        Me.txt_UnitNo.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.txt_UnitNo.Location = New System.Drawing.Point(104, 54)
+        Me.txt_UnitNo.Margin = New System.Windows.Forms.Padding(2)
+        Me.txt_UnitNo.Name = "txt_UnitNo"
+        Me.txt_UnitNo.ReadOnly = True
+        Me.txt_UnitNo.Size = New System.Drawing.Size(44, 20)
+        Me.txt_UnitNo.TabIndex = 9
         '
-        'ThirdTextBox
+        'txt_StyleID
         '
-        Me.ThirdTextBox.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.ThirdTextBox.Location = New System.Drawing.Point(104, 76)
-        Me.ThirdTextBox.Margin = New System.Windows.Forms.Padding(2)
-        Me.ThirdTextBox.Name = "txt_StyleID"
-        Me.ThirdTextBox.ReadOnly = True
-        Me.ThirdTextBox.Size = New System.Drawing.Size(146, 20)
-        Me.ThirdTextBox.TabIndex = 10
+        Me.txt_StyleID.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.txt_StyleID.Location = New System.Drawing.Point(104, 76)
+        Me.txt_StyleID.Margin = New System.Windows.Forms.Padding(2)
+        Me.txt_StyleID.Name = "txt_StyleID"
+        Me.txt_StyleID.ReadOnly = True
+        Me.txt_StyleID.Size = New System.Drawing.Size(146, 20)
+        Me.txt_StyleID.TabIndex = 10
         '
-        'FourthTextBox
+        'txt_Serial
         '
-        Me.FourthTextBox.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.FourthTextBox.Location = New System.Drawing.Point(104, 109)
-        Me.FourthTextBox.Margin = New System.Windows.Forms.Padding(2)
-        Me.FourthTextBox.Name = "txt_Serial"
-        Me.FourthTextBox.ReadOnly = True
-        Me.FourthTextBox.Size = New System.Drawing.Size(76, 20)
-        Me.FourthTextBox.TabIndex = 11
+        Me.txt_Serial.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.txt_Serial.Location = New System.Drawing.Point(104, 109)
+        Me.txt_Serial.Margin = New System.Windows.Forms.Padding(2)
+        Me.txt_Serial.Name = "txt_Serial"
+        Me.txt_Serial.ReadOnly = True
+        Me.txt_Serial.Size = New System.Drawing.Size(76, 20)
+        Me.txt_Serial.TabIndex = 11
         '
-        'FifthTextBox
+        'txt_End
         '
-        Me.FifthTextBox.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.FifthTextBox.Location = New System.Drawing.Point(104, 135)
-        Me.FifthTextBox.Margin = New System.Windows.Forms.Padding(2)
-        Me.FifthTextBox.Name = "txt_End"
-        Me.FifthTextBox.ReadOnly = True
-        Me.FifthTextBox.Size = New System.Drawing.Size(94, 20)
-        Me.FifthTextBox.TabIndex = 12
+        Me.txt_End.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.txt_End.Location = New System.Drawing.Point(104, 135)
+        Me.txt_End.Margin = New System.Windows.Forms.Padding(2)
+        Me.txt_End.Name = "txt_End"
+        Me.txt_End.ReadOnly = True
+        Me.txt_End.Size = New System.Drawing.Size(94, 20)
+        Me.txt_End.TabIndex = 12
         '
-        'FirstComboBox
+        'cboProducts
         '
-        Me.FirstComboBox.FormattingEnabled = True
-        Me.FirstComboBox.Location = New System.Drawing.Point(468, 33)
-        Me.FirstComboBox.Margin = New System.Windows.Forms.Padding(2)
-        Me.FirstComboBox.Name = "cboProducts"
-        Me.FirstComboBox.Size = New System.Drawing.Size(189, 21)
-        Me.FirstComboBox.TabIndex = 0
+        Me.cboProducts.FormattingEnabled = True
+        Me.cboProducts.Location = New System.Drawing.Point(468, 33)
+        Me.cboProducts.Margin = New System.Windows.Forms.Padding(2)
+        Me.cboProducts.Name = "cboProducts"
+        Me.cboProducts.Size = New System.Drawing.Size(189, 21)
+        Me.cboProducts.TabIndex = 0
         '
-        'MainMenuStrip
+        'MenuStrip1
         '
-        Me.MainMenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FirstMenuItem, Me.ThirdMenuItem, Me.WhatToolStripMenuItem, Me.SetFileMenu, Me.SetToolsMenu, Me.SetHelpMenu, Me.SetThemeMenuItem, Me.MenuItem8, Me.MenuItem9, Me.SetEditMenu})
-        Me.MainMenuStrip.Location = New System.Drawing.Point(0, 0)
-        Me.MainMenuStrip.Name = "MenuStrip1"
-        Me.MainMenuStrip.Padding = New System.Windows.Forms.Padding(4, 2, 0, 2)
-        Me.MainMenuStrip.Size = New System.Drawing.Size(676, 24)
-        Me.MainMenuStrip.TabIndex = 14
-        Me.MainMenuStrip.Text = "MenuStrip1"
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.JobToolStripMenuItem, Me.EditToolStripMenuItem, Me.WhatToolStripMenuItem, Me.ImproveLogToolStripMenuItem, Me.SettingsToolStripMenuItem1, Me.PreviewRadioHistoryToolStripMenuItem, Me.MenuItem7, Me.MenuItem8, Me.MenuItem9, Me.ItemsToolStripMenuItem})
+        Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.MenuStrip1.Name = "MenuStrip1"
+        Me.MenuStrip1.Padding = New System.Windows.Forms.Padding(4, 2, 0, 2)
+        Me.MenuStrip1.Size = New System.Drawing.Size(676, 24)
+        Me.MenuStrip1.TabIndex = 14
+        Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'FirstMenuItem
+        'JobToolStripMenuItem
         '
-        Me.FirstMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EleventhMenuItem, Me.SetSeparator3, Me.SetPlayMenuItem, Me.SetSeparator4, Me.SecondMenuItem})
-        Me.FirstMenuItem.Name = "JobToolStripMenuItem"
-        Me.FirstMenuItem.Size = New System.Drawing.Size(37, 20)
-        Me.FirstMenuItem.Text = "Job"
+        Me.JobToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RadioToolStripMenuItem, Me.SetSeparator3, Me.GridToolStripMenuItem, Me.SetSeparator4, Me.mnu_Exit})
+        Me.JobToolStripMenuItem.Name = "JobToolStripMenuItem"
+        Me.JobToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
+        Me.JobToolStripMenuItem.Text = "Job"
         '
-        'EleventhMenuItem
+        'RadioToolStripMenuItem
         '
-        Me.EleventhMenuItem.Name = "RadioToolStripMenuItem"
-        Me.EleventhMenuItem.Size = New System.Drawing.Size(151, 22)
-        Me.EleventhMenuItem.Text = "Radio History"
+        Me.RadioToolStripMenuItem.Name = "RadioToolStripMenuItem"
+        Me.RadioToolStripMenuItem.Size = New System.Drawing.Size(151, 22)
+        Me.RadioToolStripMenuItem.Text = "Radio History"
         '
         'SetSeparator3
         '
         Me.SetSeparator3.Name = "ToolStripSeparator4"
         Me.SetSeparator3.Size = New System.Drawing.Size(148, 6)
         '
-        'SetPlayMenuItem
+        'GridToolStripMenuItem
         '
-        Me.SetPlayMenuItem.Name = "GridToolStripMenuItem"
-        Me.SetPlayMenuItem.Size = New System.Drawing.Size(151, 22)
-        Me.SetPlayMenuItem.Text = "Grid"
+        Me.GridToolStripMenuItem.Name = "GridToolStripMenuItem"
+        Me.GridToolStripMenuItem.Size = New System.Drawing.Size(151, 22)
+        Me.GridToolStripMenuItem.Text = "Grid"
         '
         'SetSeparator4
         '
         Me.SetSeparator4.Name = "ToolStripSeparator1"
         Me.SetSeparator4.Size = New System.Drawing.Size(148, 6)
         '
-        'SecondMenuItem
+        'mnu_Exit
         '
-        Me.SecondMenuItem.Name = "mnu_Exit"
-        Me.SecondMenuItem.Size = New System.Drawing.Size(151, 22)
-        Me.SecondMenuItem.Text = "Exit"
+        Me.mnu_Exit.Name = "mnu_Exit"
+        Me.mnu_Exit.Size = New System.Drawing.Size(151, 22)
+        Me.mnu_Exit.Text = "Exit"
         '
-        'ThirdMenuItem
+        'EditToolStripMenuItem
         '
-        Me.ThirdMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FourthMenuItem, Me.FifthMenuItem, Me.FirstSeparator, Me.SixthMenuItem, Me.SecondSeparator, Me.SeventhMenuItem, Me.EighthMenuItem, Me.NinthMenuItem, Me.ThirdSeparator, Me.SetPauseMenuItem, Me.SetSeparator5, Me.SetRecordMenuItem, Me.SetSeparator6, Me.MenuItem2_14, Me.MenuItem2_15, Me.MenuSeparator2_16, Me.TenthMenuItem})
-        Me.ThirdMenuItem.Name = "EditToolStripMenuItem"
-        Me.ThirdMenuItem.Size = New System.Drawing.Size(49, 20)
-        Me.ThirdMenuItem.Text = "Edit"
+        Me.EditToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnu_EditJob, Me.mnu_EditRadio, Me.FirstSeparator, Me.mnu_EditGrid, Me.SecondSeparator, Me.DeleteCurrentRecordToolStripMenuItem, Me.AddRecordToolStripMenuItem1, Me.MenuItem2_8, Me.ThirdSeparator, Me.MenuItem2_10, Me.SetSeparator5, Me.MenuItem2_12, Me.SetSeparator6, Me.MenuItem2_14, Me.MenuItem2_15, Me.MenuSeparator2_16, Me.MenuItem2_17})
+        Me.EditToolStripMenuItem.Name = "EditToolStripMenuItem"
+        Me.EditToolStripMenuItem.Size = New System.Drawing.Size(49, 20)
+        Me.EditToolStripMenuItem.Text = "Edit"
         '
-        'FourthMenuItem
+        'mnu_EditJob
         '
-        Me.FourthMenuItem.Name = "mnu_EditJob"
-        Me.FourthMenuItem.Size = New System.Drawing.Size(228, 22)
-        Me.FourthMenuItem.Text = "Edit Job Options..."
+        Me.mnu_EditJob.Name = "mnu_EditJob"
+        Me.mnu_EditJob.Size = New System.Drawing.Size(228, 22)
+        Me.mnu_EditJob.Text = "Edit Job Options..."
         '
-        'FifthMenuItem
+        'mnu_EditRadio
         '
-        Me.FifthMenuItem.Name = "mnu_EditRadio"
-        Me.FifthMenuItem.Size = New System.Drawing.Size(228, 22)
-        Me.FifthMenuItem.Text = "Edit Radio Item Options..."
+        Me.mnu_EditRadio.Name = "mnu_EditRadio"
+        Me.mnu_EditRadio.Size = New System.Drawing.Size(228, 22)
+        Me.mnu_EditRadio.Text = "Edit Radio Item Options..."
         '
         'FirstSeparator
         '
         Me.FirstSeparator.Name = "ToolStripSeparator2"
         Me.FirstSeparator.Size = New System.Drawing.Size(225, 6)
         '
-        'SixthMenuItem
+        'mnu_EditGrid
         '
-        Me.SixthMenuItem.Name = "mnu_EditGrid"
-        Me.SixthMenuItem.Size = New System.Drawing.Size(228, 22)
-        Me.SixthMenuItem.Text = "Edit Grid Options..."
+        Me.mnu_EditGrid.Name = "mnu_EditGrid"
+        Me.mnu_EditGrid.Size = New System.Drawing.Size(228, 22)
+        Me.mnu_EditGrid.Text = "Edit Grid Options..."
         '
         'SecondSeparator
         '
         Me.SecondSeparator.Name = "ToolStripSeparator11"
         Me.SecondSeparator.Size = New System.Drawing.Size(225, 6)
         '
-        'SeventhMenuItem
+        'DeleteCurrentRecordToolStripMenuItem
         '
-        Me.SeventhMenuItem.Name = "DeleteCurrentRecordToolStripMenuItem"
-        Me.SeventhMenuItem.Size = New System.Drawing.Size(228, 22)
-        Me.SeventhMenuItem.Text = "Delete Current Radio Record"
+        Me.DeleteCurrentRecordToolStripMenuItem.Name = "DeleteCurrentRecordToolStripMenuItem"
+        Me.DeleteCurrentRecordToolStripMenuItem.Size = New System.Drawing.Size(228, 22)
+        Me.DeleteCurrentRecordToolStripMenuItem.Text = "Delete Current Radio Record"
         '
-        'EighthMenuItem
+        'AddRecordToolStripMenuItem1
         '
-        Me.EighthMenuItem.Name = "AddRecordToolStripMenuItem1"
-        Me.EighthMenuItem.Size = New System.Drawing.Size(228, 22)
-        Me.EighthMenuItem.Text = "Add Radio Record"
+        Me.AddRecordToolStripMenuItem1.Name = "AddRecordToolStripMenuItem1"
+        Me.AddRecordToolStripMenuItem1.Size = New System.Drawing.Size(228, 22)
+        Me.AddRecordToolStripMenuItem1.Text = "Add Radio Record"
         '
-        'NinthMenuItem
+        'MenuItem2_8
         '
-        Me.NinthMenuItem.Name = StringResources.DecodeString(1981838666)
-        Me.NinthMenuItem.Size = New System.Drawing.Size(228, 22)
-        Me.NinthMenuItem.Text = StringResources.DecodeString(1981838690)
+        Me.MenuItem2_8.Name = StringResources.DecodeString(1981838666)
+        Me.MenuItem2_8.Size = New System.Drawing.Size(228, 22)
+        Me.MenuItem2_8.Text = StringResources.DecodeString(1981838690)
         '
         'ThirdSeparator
         '
         Me.ThirdSeparator.Name = StringResources.DecodeString(1981838594)
         Me.ThirdSeparator.Size = New System.Drawing.Size(225, 6)
         '
-        'SetPauseMenuItem
+        'MenuItem2_10
         '
-        Me.SetPauseMenuItem.Name = StringResources.DecodeString(1981838621)
-        Me.SetPauseMenuItem.Size = New System.Drawing.Size(228, 22)
-        Me.SetPauseMenuItem.Text = StringResources.DecodeString(1981838646)
+        Me.MenuItem2_10.Name = StringResources.DecodeString(1981838621)
+        Me.MenuItem2_10.Size = New System.Drawing.Size(228, 22)
+        Me.MenuItem2_10.Text = StringResources.DecodeString(1981838646)
         '
         'SetSeparator5
         '
         Me.SetSeparator5.Name = StringResources.DecodeString(1981838800)
         Me.SetSeparator5.Size = New System.Drawing.Size(225, 6)
         '
-        'SetRecordMenuItem
+        'MenuItem2_12
         '
-        Me.SetRecordMenuItem.Name = StringResources.DecodeString(1981838826)
-        Me.SetRecordMenuItem.Size = New System.Drawing.Size(228, 22)
-        Me.SetRecordMenuItem.Text = "Fax Reports Test"
+        Me.MenuItem2_12.Name = StringResources.DecodeString(1981838826)
+        Me.MenuItem2_12.Size = New System.Drawing.Size(228, 22)
+        Me.MenuItem2_12.Text = "Fax Reports Test"
         '
         'SetSeparator6
         '
@@ -422,11 +422,11 @@ Partial Class frmRadio
         Me.MenuSeparator2_16.Name = StringResources.DecodeString(1981838350)
         Me.MenuSeparator2_16.Size = New System.Drawing.Size(225, 6)
         '
-        'TenthMenuItem
+        'MenuItem2_17
         '
-        Me.TenthMenuItem.Name = StringResources.DecodeString(1981838379)
-        Me.TenthMenuItem.Size = New System.Drawing.Size(228, 22)
-        Me.TenthMenuItem.Text = StringResources.DecodeString(1981838399)
+        Me.MenuItem2_17.Name = StringResources.DecodeString(1981838379)
+        Me.MenuItem2_17.Size = New System.Drawing.Size(228, 22)
+        Me.MenuItem2_17.Text = StringResources.DecodeString(1981838399)
         '
         'WhatToolStripMenuItem
         '
@@ -449,61 +449,61 @@ Partial Class frmRadio
         Me.PreviewStatusReportToolStripMenuItem.Text = "Preview Status Report"
         Me.PreviewStatusReportToolStripMenuItem.ToolTipText = "Preview Location Report of Radios"
         '
-        'SetFileMenu
+        'ImproveLogToolStripMenuItem
         '
-        Me.SetFileMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SetOpenMenuItem, Me.SetRefreshMenuItem})
-        Me.SetFileMenu.Name = "ImproveLogToolStripMenuItem"
-        Me.SetFileMenu.Size = New System.Drawing.Size(85, 20)
-        Me.SetFileMenu.Text = "Improve Log"
+        Me.ImproveLogToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.QuickListReportToolStripMenuItem, Me.FaxMessagesToolStripMenuItem})
+        Me.ImproveLogToolStripMenuItem.Name = "ImproveLogToolStripMenuItem"
+        Me.ImproveLogToolStripMenuItem.Size = New System.Drawing.Size(85, 20)
+        Me.ImproveLogToolStripMenuItem.Text = "Improve Log"
         '
-        'SetOpenMenuItem
+        'QuickListReportToolStripMenuItem
         '
-        Me.SetOpenMenuItem.Name = "QuickListReportToolStripMenuItem"
-        Me.SetOpenMenuItem.Size = New System.Drawing.Size(270, 22)
-        Me.SetOpenMenuItem.Text = "Quick List Report (Options)"
+        Me.QuickListReportToolStripMenuItem.Name = "QuickListReportToolStripMenuItem"
+        Me.QuickListReportToolStripMenuItem.Size = New System.Drawing.Size(270, 22)
+        Me.QuickListReportToolStripMenuItem.Text = "Quick List Report (Options)"
         '
-        'SetRefreshMenuItem
+        'FaxMessagesToolStripMenuItem
         '
-        Me.SetRefreshMenuItem.Name = "FaxMessagesToolStripMenuItem"
-        Me.SetRefreshMenuItem.Size = New System.Drawing.Size(270, 22)
-        Me.SetRefreshMenuItem.Text = "Fax Reports Test"
+        Me.FaxMessagesToolStripMenuItem.Name = "FaxMessagesToolStripMenuItem"
+        Me.FaxMessagesToolStripMenuItem.Size = New System.Drawing.Size(270, 22)
+        Me.FaxMessagesToolStripMenuItem.Text = "Fax Reports Test"
         '
-        'SetToolsMenu
+        'SettingsToolStripMenuItem1
         '
-        Me.SetToolsMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SetSaveMenuItem, Me.SetExitMenuItem, Me.SetCopyMenuItem, Me.SetCutMenuItem, Me.SetRedoMenuItem, Me.ToolStripSeparator9, Me.XMLReportSettingsToolStripMenuItem, Me.ToolStripSeparator8, Me.SetUndoMenuItem, Me.SetPasteMenuItem, Me.MenuItem5_11})
-        Me.SetToolsMenu.Name = "SettingsToolStripMenuItem1"
-        Me.SetToolsMenu.Size = New System.Drawing.Size(59, 20)
-        Me.SetToolsMenu.Text = "Options"
+        Me.SettingsToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnu_EmailOptions, Me.mnu_CertSetup, Me.mnu_Options, Me.DeleterOptionsToolStripMenuItem, Me.MenuItem5_5, Me.ToolStripSeparator9, Me.XMLReportSettingsToolStripMenuItem, Me.ToolStripSeparator8, Me.FormattingToolStripMenuItem, Me.mnu_JobDetailOptions, Me.MenuItem5_11})
+        Me.SettingsToolStripMenuItem1.Name = "SettingsToolStripMenuItem1"
+        Me.SettingsToolStripMenuItem1.Size = New System.Drawing.Size(59, 20)
+        Me.SettingsToolStripMenuItem1.Text = "Options"
         '
-        'SetSaveMenuItem
+        'mnu_EmailOptions
         '
-        Me.SetSaveMenuItem.Name = "mnu_EmailOptions"
-        Me.SetSaveMenuItem.Size = New System.Drawing.Size(185, 22)
-        Me.SetSaveMenuItem.Text = "Fax Options..."
+        Me.mnu_EmailOptions.Name = "mnu_EmailOptions"
+        Me.mnu_EmailOptions.Size = New System.Drawing.Size(185, 22)
+        Me.mnu_EmailOptions.Text = "Fax Options..."
         '
-        'SetExitMenuItem
+        'mnu_CertSetup
         '
-        Me.SetExitMenuItem.Name = "mnu_CertSetup"
-        Me.SetExitMenuItem.Size = New System.Drawing.Size(185, 22)
-        Me.SetExitMenuItem.Text = "Cert Options..."
+        Me.mnu_CertSetup.Name = "mnu_CertSetup"
+        Me.mnu_CertSetup.Size = New System.Drawing.Size(185, 22)
+        Me.mnu_CertSetup.Text = "Cert Options..."
         '
-        'SetCopyMenuItem
+        'mnu_Options
         '
-        Me.SetCopyMenuItem.Name = "mnu_Options"
-        Me.SetCopyMenuItem.Size = New System.Drawing.Size(185, 22)
-        Me.SetCopyMenuItem.Text = "General Options..."
+        Me.mnu_Options.Name = "mnu_Options"
+        Me.mnu_Options.Size = New System.Drawing.Size(185, 22)
+        Me.mnu_Options.Text = "General Options..."
         '
-        'SetCutMenuItem
+        'DeleterOptionsToolStripMenuItem
         '
-        Me.SetCutMenuItem.Name = "DeleterOptionsToolStripMenuItem"
-        Me.SetCutMenuItem.Size = New System.Drawing.Size(185, 22)
-        Me.SetCutMenuItem.Text = "Retention Options..."
+        Me.DeleterOptionsToolStripMenuItem.Name = "DeleterOptionsToolStripMenuItem"
+        Me.DeleterOptionsToolStripMenuItem.Size = New System.Drawing.Size(185, 22)
+        Me.DeleterOptionsToolStripMenuItem.Text = "Retention Options..."
         '
-        'SetRedoMenuItem
+        'MenuItem5_5
         '
-        Me.SetRedoMenuItem.Name = StringResources.DecodeString(1981837583)
-        Me.SetRedoMenuItem.Size = New System.Drawing.Size(185, 22)
-        Me.SetRedoMenuItem.Text = StringResources.DecodeString(1981837609)
+        Me.MenuItem5_5.Name = StringResources.DecodeString(1981837583)
+        Me.MenuItem5_5.Size = New System.Drawing.Size(185, 22)
+        Me.MenuItem5_5.Text = StringResources.DecodeString(1981837609)
         '
         'ToolStripSeparator9
         '
@@ -521,17 +521,17 @@ Partial Class frmRadio
         Me.ToolStripSeparator8.Name = "ToolStripSeparator8"
         Me.ToolStripSeparator8.Size = New System.Drawing.Size(182, 6)
         '
-        'SetUndoMenuItem
+        'FormattingToolStripMenuItem
         '
-        Me.SetUndoMenuItem.Name = "FormattingToolStripMenuItem"
-        Me.SetUndoMenuItem.Size = New System.Drawing.Size(185, 22)
-        Me.SetUndoMenuItem.Text = "Pricing Options..."
+        Me.FormattingToolStripMenuItem.Name = "FormattingToolStripMenuItem"
+        Me.FormattingToolStripMenuItem.Size = New System.Drawing.Size(185, 22)
+        Me.FormattingToolStripMenuItem.Text = "Pricing Options..."
         '
-        'SetPasteMenuItem
+        'mnu_JobDetailOptions
         '
-        Me.SetPasteMenuItem.Name = "mnu_JobDetailOptions"
-        Me.SetPasteMenuItem.Size = New System.Drawing.Size(185, 22)
-        Me.SetPasteMenuItem.Text = "Job Detail Options..."
+        Me.mnu_JobDetailOptions.Name = "mnu_JobDetailOptions"
+        Me.mnu_JobDetailOptions.Size = New System.Drawing.Size(185, 22)
+        Me.mnu_JobDetailOptions.Text = "Job Detail Options..."
         '
         'MenuItem5_11
         '
@@ -539,29 +539,29 @@ Partial Class frmRadio
         Me.MenuItem5_11.Size = New System.Drawing.Size(185, 22)
         Me.MenuItem5_11.Text = StringResources.DecodeString(1981837353)
         '
-        'SetHelpMenu
+        'PreviewRadioHistoryToolStripMenuItem
         '
-        Me.SetHelpMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SetSelectAllMenuItem, Me.SetSeparator7, Me.SetFindMenuItem, Me.MenuItem6_4, Me.SetReplaceMenuItem, Me.MenuItem6_6, Me.SetPrintMenuItem, Me.MenuItem6_8})
-        Me.SetHelpMenu.Name = "PreviewRadioHistoryToolStripMenuItem"
-        Me.SetHelpMenu.Size = New System.Drawing.Size(58, 20)
-        Me.SetHelpMenu.Text = "Tests"
+        Me.PreviewRadioHistoryToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AddEnteryToClientHistoryLogToolStripMenuItem, Me.SetSeparator7, Me.MenuItem6_3, Me.MenuItem6_4, Me.MenuItem6_5, Me.MenuItem6_6, Me.MenuItem6_7, Me.MenuItem6_8})
+        Me.PreviewRadioHistoryToolStripMenuItem.Name = "PreviewRadioHistoryToolStripMenuItem"
+        Me.PreviewRadioHistoryToolStripMenuItem.Size = New System.Drawing.Size(58, 20)
+        Me.PreviewRadioHistoryToolStripMenuItem.Text = "Tests"
         '
-        'SetSelectAllMenuItem
+        'AddEnteryToClientHistoryLogToolStripMenuItem
         '
-        Me.SetSelectAllMenuItem.Name = "AddEnteryToClientHistoryLogToolStripMenuItem"
-        Me.SetSelectAllMenuItem.Size = New System.Drawing.Size(340, 22)
-        Me.SetSelectAllMenuItem.Text = "Add Entery To Client History Log"
+        Me.AddEnteryToClientHistoryLogToolStripMenuItem.Name = "AddEnteryToClientHistoryLogToolStripMenuItem"
+        Me.AddEnteryToClientHistoryLogToolStripMenuItem.Size = New System.Drawing.Size(340, 22)
+        Me.AddEnteryToClientHistoryLogToolStripMenuItem.Text = "Add Entery To Client History Log"
         '
         'SetSeparator7
         '
         Me.SetSeparator7.Name = StringResources.DecodeString(1981837454)
         Me.SetSeparator7.Size = New System.Drawing.Size(337, 6)
         '
-        'SetFindMenuItem
+        'MenuItem6_3
         '
-        Me.SetFindMenuItem.Name = StringResources.DecodeString(1981837480)
-        Me.SetFindMenuItem.Size = New System.Drawing.Size(340, 22)
-        Me.SetFindMenuItem.Text = StringResources.DecodeString(1981838149)
+        Me.MenuItem6_3.Name = StringResources.DecodeString(1981837480)
+        Me.MenuItem6_3.Size = New System.Drawing.Size(340, 22)
+        Me.MenuItem6_3.Text = StringResources.DecodeString(1981838149)
         '
         'MenuItem6_4
         '
@@ -569,11 +569,11 @@ Partial Class frmRadio
         Me.MenuItem6_4.Size = New System.Drawing.Size(340, 22)
         Me.MenuItem6_4.Text = StringResources.DecodeString(1981838206)
         '
-        'SetReplaceMenuItem
+        'MenuItem6_5
         '
-        Me.SetReplaceMenuItem.Name = StringResources.DecodeString(1981838119)
-        Me.SetReplaceMenuItem.Size = New System.Drawing.Size(340, 22)
-        Me.SetReplaceMenuItem.Text = StringResources.DecodeString(1981838275)
+        Me.MenuItem6_5.Name = StringResources.DecodeString(1981838119)
+        Me.MenuItem6_5.Size = New System.Drawing.Size(340, 22)
+        Me.MenuItem6_5.Text = StringResources.DecodeString(1981838275)
         '
         'MenuItem6_6
         '
@@ -581,11 +581,11 @@ Partial Class frmRadio
         Me.MenuItem6_6.Size = New System.Drawing.Size(340, 22)
         Me.MenuItem6_6.Text = StringResources.DecodeString(1981838334)
         '
-        'SetPrintMenuItem
+        'MenuItem6_7
         '
-        Me.SetPrintMenuItem.Name = StringResources.DecodeString(1981838251)
-        Me.SetPrintMenuItem.Size = New System.Drawing.Size(340, 22)
-        Me.SetPrintMenuItem.Text = StringResources.DecodeString(1981837890)
+        Me.MenuItem6_7.Name = StringResources.DecodeString(1981838251)
+        Me.MenuItem6_7.Size = New System.Drawing.Size(340, 22)
+        Me.MenuItem6_7.Text = StringResources.DecodeString(1981837890)
         '
         'MenuItem6_8
         '
@@ -593,18 +593,18 @@ Partial Class frmRadio
         Me.MenuItem6_8.Size = New System.Drawing.Size(340, 22)
         Me.MenuItem6_8.Text = StringResources.DecodeString(1981837838)
         '
-        'SetThemeMenuItem
+        'MenuItem7
         '
-        Me.SetThemeMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SetLogMenuItem, Me.SetSeparator8, Me.MenuItem7_3})
-        Me.SetThemeMenuItem.Name = StringResources.DecodeString(1981838027)
-        Me.SetThemeMenuItem.Size = New System.Drawing.Size(77, 20)
-        Me.SetThemeMenuItem.Text = StringResources.DecodeString(1981838040)
+        Me.MenuItem7.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuItem7_1, Me.SetSeparator8, Me.MenuItem7_3})
+        Me.MenuItem7.Name = StringResources.DecodeString(1981838027)
+        Me.MenuItem7.Size = New System.Drawing.Size(77, 20)
+        Me.MenuItem7.Text = StringResources.DecodeString(1981838040)
         '
-        'SetLogMenuItem
+        'MenuItem7_1
         '
-        Me.SetLogMenuItem.Name = StringResources.DecodeString(1981838056)
-        Me.SetLogMenuItem.Size = New System.Drawing.Size(199, 22)
-        Me.SetLogMenuItem.Text = StringResources.DecodeString(1981838079)
+        Me.MenuItem7_1.Name = StringResources.DecodeString(1981838056)
+        Me.MenuItem7_1.Size = New System.Drawing.Size(199, 22)
+        Me.MenuItem7_1.Text = StringResources.DecodeString(1981838079)
         '
         'SetSeparator8
         '
@@ -619,16 +619,16 @@ Partial Class frmRadio
         '
         'MenuItem8
         '
-        Me.MenuItem8.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SetFavoritesMenuItem, Me.mnu_ByDateDescending, Me.MenuItem8_3, Me.MenuItem8_4})
+        Me.MenuItem8.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnu_ByDateAscending, Me.mnu_ByDateDescending, Me.MenuItem8_3, Me.MenuItem8_4})
         Me.MenuItem8.Name = StringResources.DecodeString(1981836649)
         Me.MenuItem8.Size = New System.Drawing.Size(82, 20)
         Me.MenuItem8.Text = StringResources.DecodeString(1981836660)
         '
-        'SetFavoritesMenuItem
+        'mnu_ByDateAscending
         '
-        Me.SetFavoritesMenuItem.Name = "mnu_ByDateAscending"
-        Me.SetFavoritesMenuItem.Size = New System.Drawing.Size(223, 22)
-        Me.SetFavoritesMenuItem.Text = "GetQuantityOnHandData"
+        Me.mnu_ByDateAscending.Name = "mnu_ByDateAscending"
+        Me.mnu_ByDateAscending.Size = New System.Drawing.Size(223, 22)
+        Me.mnu_ByDateAscending.Text = "GetQuantityOnHandData"
         '
         'mnu_ByDateDescending
         '
@@ -650,56 +650,56 @@ Partial Class frmRadio
         '
         'MenuItem9
         '
-        Me.MenuItem9.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SetSettingsMenuItem, Me.SetSeparator9, Me.SetPreviewMenuItem, Me.SetSeparator10, Me.SetAboutMenuItem, Me.SetHelpMenuItem, Me.SetSeparator11, Me.SetContentsMenuItem, Me.MenuItem9_9, Me.SetSeparator12, Me.MenuItem9_11, Me.MenuItem9_12})
+        Me.MenuItem9.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuItem9_1, Me.SetSeparator9, Me.MenuItem9_3, Me.SetSeparator10, Me.MenuItem9_5, Me.MenuItem9_6, Me.SetSeparator11, Me.MenuItem9_8, Me.MenuItem9_9, Me.SetSeparator12, Me.MenuItem9_11, Me.MenuItem9_12})
         Me.MenuItem9.Name = StringResources.DecodeString(1981836374)
         Me.MenuItem9.Size = New System.Drawing.Size(91, 20)
         Me.MenuItem9.Text = StringResources.DecodeString(1981836410)
         '
-        'SetSettingsMenuItem
+        'MenuItem9_1
         '
-        Me.SetSettingsMenuItem.Name = StringResources.DecodeString(1981836302)
-        Me.SetSettingsMenuItem.Size = New System.Drawing.Size(203, 22)
-        Me.SetSettingsMenuItem.Text = StringResources.DecodeString(1981836329)
+        Me.MenuItem9_1.Name = StringResources.DecodeString(1981836302)
+        Me.MenuItem9_1.Size = New System.Drawing.Size(203, 22)
+        Me.MenuItem9_1.Text = StringResources.DecodeString(1981836329)
         '
         'SetSeparator9
         '
         Me.SetSeparator9.Name = StringResources.DecodeString(1981836346)
         Me.SetSeparator9.Size = New System.Drawing.Size(200, 6)
         '
-        'SetPreviewMenuItem
+        'MenuItem9_3
         '
-        Me.SetPreviewMenuItem.Name = StringResources.DecodeString(1981836500)
-        Me.SetPreviewMenuItem.Size = New System.Drawing.Size(203, 22)
-        Me.SetPreviewMenuItem.Text = StringResources.DecodeString(1981836523)
+        Me.MenuItem9_3.Name = StringResources.DecodeString(1981836500)
+        Me.MenuItem9_3.Size = New System.Drawing.Size(203, 22)
+        Me.MenuItem9_3.Text = StringResources.DecodeString(1981836523)
         '
         'SetSeparator10
         '
         Me.SetSeparator10.Name = StringResources.DecodeString(1981836537)
         Me.SetSeparator10.Size = New System.Drawing.Size(200, 6)
         '
-        'SetAboutMenuItem
+        'MenuItem9_5
         '
-        Me.SetAboutMenuItem.Name = StringResources.DecodeString(1981836435)
-        Me.SetAboutMenuItem.Size = New System.Drawing.Size(203, 22)
-        Me.SetAboutMenuItem.Text = StringResources.DecodeString(1981836458)
+        Me.MenuItem9_5.Name = StringResources.DecodeString(1981836435)
+        Me.MenuItem9_5.Size = New System.Drawing.Size(203, 22)
+        Me.MenuItem9_5.Text = StringResources.DecodeString(1981836458)
         '
-        'SetHelpMenuItem
+        'MenuItem9_6
         '
-        Me.SetHelpMenuItem.Name = StringResources.DecodeString(1981836479)
-        Me.SetHelpMenuItem.Size = New System.Drawing.Size(203, 22)
-        Me.SetHelpMenuItem.Text = StringResources.DecodeString(1981837138)
+        Me.MenuItem9_6.Name = StringResources.DecodeString(1981836479)
+        Me.MenuItem9_6.Size = New System.Drawing.Size(203, 22)
+        Me.MenuItem9_6.Text = StringResources.DecodeString(1981837138)
         '
         'SetSeparator11
         '
         Me.SetSeparator11.Name = StringResources.DecodeString(1981837157)
         Me.SetSeparator11.Size = New System.Drawing.Size(200, 6)
         '
-        'SetContentsMenuItem
+        'MenuItem9_8
         '
-        Me.SetContentsMenuItem.Enabled = False
-        Me.SetContentsMenuItem.Name = StringResources.DecodeString(1981837183)
-        Me.SetContentsMenuItem.Size = New System.Drawing.Size(203, 22)
-        Me.SetContentsMenuItem.Text = StringResources.DecodeString(1981829979)
+        Me.MenuItem9_8.Enabled = False
+        Me.MenuItem9_8.Name = StringResources.DecodeString(1981837183)
+        Me.MenuItem9_8.Size = New System.Drawing.Size(203, 22)
+        Me.MenuItem9_8.Text = StringResources.DecodeString(1981829979)
         '
         'MenuItem9_9
         '
@@ -724,18 +724,18 @@ Partial Class frmRadio
         Me.MenuItem9_12.Size = New System.Drawing.Size(203, 22)
         Me.MenuItem9_12.Text = StringResources.DecodeString(1981837225)
         '
-        'SetEditMenu
+        'ItemsToolStripMenuItem
         '
-        Me.SetEditMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SetIndexMenuItem, Me.SetSeparator1, Me.RadioHistoryOptionsToolStripMenuItem, Me.OPtionsToolStripMenuItem, Me.SetStopMenuItem, Me.MenuSeparator10_6, Me.SetSeparator2, Me.SetStationMenuItem})
-        Me.SetEditMenu.Name = "ItemsToolStripMenuItem"
-        Me.SetEditMenu.Size = New System.Drawing.Size(44, 20)
-        Me.SetEditMenu.Text = "Radios"
+        Me.ItemsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RadioItemsOptionToolStripMenuItem, Me.SetSeparator1, Me.RadioHistoryOptionsToolStripMenuItem, Me.OPtionsToolStripMenuItem, Me.AddUserStampToCheckinToolStripMenuItem, Me.MenuSeparator10_6, Me.SetSeparator2, Me.CheckinToolStripMenuItem1})
+        Me.ItemsToolStripMenuItem.Name = "ItemsToolStripMenuItem"
+        Me.ItemsToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
+        Me.ItemsToolStripMenuItem.Text = "Radios"
         '
-        'SetIndexMenuItem
+        'RadioItemsOptionToolStripMenuItem
         '
-        Me.SetIndexMenuItem.Name = "RadioItemsOptionToolStripMenuItem"
-        Me.SetIndexMenuItem.Size = New System.Drawing.Size(189, 22)
-        Me.SetIndexMenuItem.Text = "Edit Radio Options..."
+        Me.RadioItemsOptionToolStripMenuItem.Name = "RadioItemsOptionToolStripMenuItem"
+        Me.RadioItemsOptionToolStripMenuItem.Size = New System.Drawing.Size(189, 22)
+        Me.RadioItemsOptionToolStripMenuItem.Text = "Edit Radio Options..."
         '
         'SetSeparator1
         '
@@ -754,11 +754,11 @@ Partial Class frmRadio
         Me.OPtionsToolStripMenuItem.Size = New System.Drawing.Size(189, 22)
         Me.OPtionsToolStripMenuItem.Text = "Checkin Options..."
         '
-        'SetStopMenuItem
+        'AddUserStampToCheckinToolStripMenuItem
         '
-        Me.SetStopMenuItem.Name = "AddUserStampToCheckinToolStripMenuItem"
-        Me.SetStopMenuItem.Size = New System.Drawing.Size(189, 22)
-        Me.SetStopMenuItem.Text = "Add User Stamp to Checkin"
+        Me.AddUserStampToCheckinToolStripMenuItem.Name = "AddUserStampToCheckinToolStripMenuItem"
+        Me.AddUserStampToCheckinToolStripMenuItem.Size = New System.Drawing.Size(189, 22)
+        Me.AddUserStampToCheckinToolStripMenuItem.Text = "Add User Stamp to Checkin"
         '
         'MenuSeparator10_6
         '
@@ -770,33 +770,33 @@ Partial Class frmRadio
         Me.SetSeparator2.Name = StringResources.DecodeString(1981836941)
         Me.SetSeparator2.Size = New System.Drawing.Size(186, 6)
         '
-        'SetStationMenuItem
+        'CheckinToolStripMenuItem1
         '
-        Me.SetStationMenuItem.Name = "CheckinToolStripMenuItem1"
-        Me.SetStationMenuItem.Size = New System.Drawing.Size(189, 22)
-        Me.SetStationMenuItem.Text = "Checkin Radios"
+        Me.CheckinToolStripMenuItem1.Name = "CheckinToolStripMenuItem1"
+        Me.CheckinToolStripMenuItem1.Size = New System.Drawing.Size(189, 22)
+        Me.CheckinToolStripMenuItem1.Text = "Checkin Radios"
         '
         'MainGroupBox
         '
-        Me.MainGroupBox.Controls.Add(Me.SetSearchTextBox)
+        Me.MainGroupBox.Controls.Add(Me.txt_MailCode)
         Me.MainGroupBox.Controls.Add(Me.FourteenthLabel)
         Me.MainGroupBox.Controls.Add(Me.FifteenthLabel)
         Me.MainGroupBox.Controls.Add(Me.SixteenthLabel)
         Me.MainGroupBox.Controls.Add(Me.SeventeenthLabel)
         Me.MainGroupBox.Controls.Add(Me.TwelfthLabel)
-        Me.MainGroupBox.Controls.Add(Me.EleventhTextBox)
-        Me.MainGroupBox.Controls.Add(Me.TwelfthTextBox)
-        Me.MainGroupBox.Controls.Add(Me.ThirteenthTextBox)
-        Me.MainGroupBox.Controls.Add(Me.FourteenthTextBox)
+        Me.MainGroupBox.Controls.Add(Me.txt_phone1)
+        Me.MainGroupBox.Controls.Add(Me.txt_phone2)
+        Me.MainGroupBox.Controls.Add(Me.txt_phone3)
+        Me.MainGroupBox.Controls.Add(Me.txt_phone4)
         Me.MainGroupBox.Controls.Add(Me.ThirteenthLabel)
-        Me.MainGroupBox.Controls.Add(Me.SecondButton)
-        Me.MainGroupBox.Controls.Add(Me.NinthLabel)
-        Me.MainGroupBox.Controls.Add(Me.TenthTextBox)
-        Me.MainGroupBox.Controls.Add(Me.TenthLabel)
-        Me.MainGroupBox.Controls.Add(Me.EleventhLabel)
-        Me.MainGroupBox.Controls.Add(Me.SixthTextBox)
-        Me.MainGroupBox.Controls.Add(Me.SeventhTextBox)
-        Me.MainGroupBox.Controls.Add(Me.EighthTextBox)
+        Me.MainGroupBox.Controls.Add(Me.cmdClearAddress2)
+        Me.MainGroupBox.Controls.Add(Me.LocationLabel)
+        Me.MainGroupBox.Controls.Add(Me.CityTextBox)
+        Me.MainGroupBox.Controls.Add(Me.districtLabel1)
+        Me.MainGroupBox.Controls.Add(Me.postal_codeLabel1)
+        Me.MainGroupBox.Controls.Add(Me.StateProvinceTextBox)
+        Me.MainGroupBox.Controls.Add(Me.PostalCodeTextBox)
+        Me.MainGroupBox.Controls.Add(Me.Address2TextBox)
         Me.MainGroupBox.Location = New System.Drawing.Point(9, 192)
         Me.MainGroupBox.Margin = New System.Windows.Forms.Padding(2)
         Me.MainGroupBox.Name = "GroupBox1"
@@ -806,14 +806,14 @@ Partial Class frmRadio
         Me.MainGroupBox.TabStop = False
         Me.MainGroupBox.Text = "Job Location"
         '
-        'SetSearchTextBox
+        'txt_MailCode
         '
-        Me.SetSearchTextBox.Location = New System.Drawing.Point(112, 110)
-        Me.SetSearchTextBox.Margin = New System.Windows.Forms.Padding(2)
-        Me.SetSearchTextBox.MaxLength = 9
-        Me.SetSearchTextBox.Name = "txt_MailCode"
-        Me.SetSearchTextBox.Size = New System.Drawing.Size(60, 20)
-        Me.SetSearchTextBox.TabIndex = 6
+        Me.txt_MailCode.Location = New System.Drawing.Point(112, 110)
+        Me.txt_MailCode.Margin = New System.Windows.Forms.Padding(2)
+        Me.txt_MailCode.MaxLength = 9
+        Me.txt_MailCode.Name = "txt_MailCode"
+        Me.txt_MailCode.Size = New System.Drawing.Size(60, 20)
+        Me.txt_MailCode.TabIndex = 6
         '
         'FourteenthLabel
         '
@@ -865,41 +865,41 @@ Partial Class frmRadio
         Me.TwelfthLabel.TabIndex = 13
         Me.TwelfthLabel.Text = "Client Mail Code"
         '
-        'EleventhTextBox
+        'txt_phone1
         '
-        Me.EleventhTextBox.Location = New System.Drawing.Point(92, 178)
-        Me.EleventhTextBox.Margin = New System.Windows.Forms.Padding(2)
-        Me.EleventhTextBox.MaxLength = 50
-        Me.EleventhTextBox.Name = "txt_phone1"
-        Me.EleventhTextBox.Size = New System.Drawing.Size(366, 20)
-        Me.EleventhTextBox.TabIndex = 9
+        Me.txt_phone1.Location = New System.Drawing.Point(92, 178)
+        Me.txt_phone1.Margin = New System.Windows.Forms.Padding(2)
+        Me.txt_phone1.MaxLength = 50
+        Me.txt_phone1.Name = "txt_phone1"
+        Me.txt_phone1.Size = New System.Drawing.Size(366, 20)
+        Me.txt_phone1.TabIndex = 9
         '
-        'TwelfthTextBox
+        'txt_phone2
         '
-        Me.TwelfthTextBox.Location = New System.Drawing.Point(92, 155)
-        Me.TwelfthTextBox.Margin = New System.Windows.Forms.Padding(2)
-        Me.TwelfthTextBox.MaxLength = 50
-        Me.TwelfthTextBox.Name = "txt_phone2"
-        Me.TwelfthTextBox.Size = New System.Drawing.Size(366, 20)
-        Me.TwelfthTextBox.TabIndex = 8
+        Me.txt_phone2.Location = New System.Drawing.Point(92, 155)
+        Me.txt_phone2.Margin = New System.Windows.Forms.Padding(2)
+        Me.txt_phone2.MaxLength = 50
+        Me.txt_phone2.Name = "txt_phone2"
+        Me.txt_phone2.Size = New System.Drawing.Size(366, 20)
+        Me.txt_phone2.TabIndex = 8
         '
-        'ThirteenthTextBox
+        'txt_phone3
         '
-        Me.ThirteenthTextBox.Location = New System.Drawing.Point(92, 132)
-        Me.ThirteenthTextBox.Margin = New System.Windows.Forms.Padding(2)
-        Me.ThirteenthTextBox.MaxLength = 50
-        Me.ThirteenthTextBox.Name = "txt_phone3"
-        Me.ThirteenthTextBox.Size = New System.Drawing.Size(364, 20)
-        Me.ThirteenthTextBox.TabIndex = 7
+        Me.txt_phone3.Location = New System.Drawing.Point(92, 132)
+        Me.txt_phone3.Margin = New System.Windows.Forms.Padding(2)
+        Me.txt_phone3.MaxLength = 50
+        Me.txt_phone3.Name = "txt_phone3"
+        Me.txt_phone3.Size = New System.Drawing.Size(364, 20)
+        Me.txt_phone3.TabIndex = 7
         '
-        'FourteenthTextBox
+        'txt_phone4
         '
-        Me.FourteenthTextBox.Location = New System.Drawing.Point(92, 110)
-        Me.FourteenthTextBox.Margin = New System.Windows.Forms.Padding(2)
-        Me.FourteenthTextBox.MaxLength = 1
-        Me.FourteenthTextBox.Name = "txt_phone4"
-        Me.FourteenthTextBox.Size = New System.Drawing.Size(20, 20)
-        Me.FourteenthTextBox.TabIndex = 5
+        Me.txt_phone4.Location = New System.Drawing.Point(92, 110)
+        Me.txt_phone4.Margin = New System.Windows.Forms.Padding(2)
+        Me.txt_phone4.MaxLength = 1
+        Me.txt_phone4.Name = "txt_phone4"
+        Me.txt_phone4.Size = New System.Drawing.Size(20, 20)
+        Me.txt_phone4.TabIndex = 5
         '
         'ThirteenthLabel
         '
@@ -911,215 +911,215 @@ Partial Class frmRadio
         Me.ThirteenthLabel.TabIndex = 8
         Me.ThirteenthLabel.Text = "Phone"
         '
-        'SecondButton
+        'cmdClearAddress2
         '
-        Me.SecondButton.Location = New System.Drawing.Point(68, 17)
-        Me.SecondButton.Margin = New System.Windows.Forms.Padding(2)
-        Me.SecondButton.Name = "cmdClearAddress2"
-        Me.SecondButton.Size = New System.Drawing.Size(36, 21)
-        Me.SecondButton.TabIndex = 0
-        Me.SecondButton.Text = "Clear"
-        Me.SecondButton.UseVisualStyleBackColor = True
+        Me.cmdClearAddress2.Location = New System.Drawing.Point(68, 17)
+        Me.cmdClearAddress2.Margin = New System.Windows.Forms.Padding(2)
+        Me.cmdClearAddress2.Name = "cmdClearAddress2"
+        Me.cmdClearAddress2.Size = New System.Drawing.Size(36, 21)
+        Me.cmdClearAddress2.TabIndex = 0
+        Me.cmdClearAddress2.Text = "Clear"
+        Me.cmdClearAddress2.UseVisualStyleBackColor = True
         '
-        'NinthLabel
+        'LocationLabel
         '
-        Me.NinthLabel.AutoSize = True
-        Me.NinthLabel.Location = New System.Drawing.Point(12, 21)
-        Me.NinthLabel.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.NinthLabel.Name = "LocationLabel"
-        Me.NinthLabel.Size = New System.Drawing.Size(61, 13)
-        Me.NinthLabel.TabIndex = 6
-        Me.NinthLabel.Text = "Client_Name"
+        Me.LocationLabel.AutoSize = True
+        Me.LocationLabel.Location = New System.Drawing.Point(12, 21)
+        Me.LocationLabel.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.LocationLabel.Name = "LocationLabel"
+        Me.LocationLabel.Size = New System.Drawing.Size(61, 13)
+        Me.LocationLabel.TabIndex = 6
+        Me.LocationLabel.Text = "Client_Name"
         '
-        'TenthTextBox
+        'CityTextBox
         '
-        Me.TenthTextBox.Location = New System.Drawing.Point(108, 19)
-        Me.TenthTextBox.Margin = New System.Windows.Forms.Padding(2)
-        Me.TenthTextBox.Name = "CityTextBox"
-        Me.TenthTextBox.Size = New System.Drawing.Size(128, 20)
-        Me.TenthTextBox.TabIndex = 1
+        Me.CityTextBox.Location = New System.Drawing.Point(108, 19)
+        Me.CityTextBox.Margin = New System.Windows.Forms.Padding(2)
+        Me.CityTextBox.Name = "CityTextBox"
+        Me.CityTextBox.Size = New System.Drawing.Size(128, 20)
+        Me.CityTextBox.TabIndex = 1
         '
-        'TenthLabel
+        'districtLabel1
         '
-        Me.TenthLabel.AutoSize = True
-        Me.TenthLabel.Location = New System.Drawing.Point(10, 68)
-        Me.TenthLabel.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.TenthLabel.Name = "districtLabel1"
-        Me.TenthLabel.Size = New System.Drawing.Size(61, 13)
-        Me.TenthLabel.TabIndex = 4
-        Me.TenthLabel.Text = "Address # 3"
+        Me.districtLabel1.AutoSize = True
+        Me.districtLabel1.Location = New System.Drawing.Point(10, 68)
+        Me.districtLabel1.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.districtLabel1.Name = "districtLabel1"
+        Me.districtLabel1.Size = New System.Drawing.Size(61, 13)
+        Me.districtLabel1.TabIndex = 4
+        Me.districtLabel1.Text = "Address # 3"
         '
-        'EleventhLabel
+        'postal_codeLabel1
         '
-        Me.EleventhLabel.AutoSize = True
-        Me.EleventhLabel.Location = New System.Drawing.Point(10, 46)
-        Me.EleventhLabel.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.EleventhLabel.Name = "postal_codeLabel1"
-        Me.EleventhLabel.Size = New System.Drawing.Size(60, 13)
-        Me.EleventhLabel.TabIndex = 3
-        Me.EleventhLabel.Text = "Address # 2"
+        Me.postal_codeLabel1.AutoSize = True
+        Me.postal_codeLabel1.Location = New System.Drawing.Point(10, 46)
+        Me.postal_codeLabel1.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.postal_codeLabel1.Name = "postal_codeLabel1"
+        Me.postal_codeLabel1.Size = New System.Drawing.Size(60, 13)
+        Me.postal_codeLabel1.TabIndex = 3
+        Me.postal_codeLabel1.Text = "Address # 2"
         '
-        'SixthTextBox
+        'StateProvinceTextBox
         '
-        Me.SixthTextBox.Location = New System.Drawing.Point(92, 87)
-        Me.SixthTextBox.Margin = New System.Windows.Forms.Padding(2)
-        Me.SixthTextBox.MaxLength = 12
-        Me.SixthTextBox.Name = "StateProvinceTextBox"
-        Me.SixthTextBox.Size = New System.Drawing.Size(76, 20)
-        Me.SixthTextBox.TabIndex = 4
+        Me.StateProvinceTextBox.Location = New System.Drawing.Point(92, 87)
+        Me.StateProvinceTextBox.Margin = New System.Windows.Forms.Padding(2)
+        Me.StateProvinceTextBox.MaxLength = 12
+        Me.StateProvinceTextBox.Name = "StateProvinceTextBox"
+        Me.StateProvinceTextBox.Size = New System.Drawing.Size(76, 20)
+        Me.StateProvinceTextBox.TabIndex = 4
         '
-        'SeventhTextBox
+        'PostalCodeTextBox
         '
-        Me.SeventhTextBox.Location = New System.Drawing.Point(92, 64)
-        Me.SeventhTextBox.Margin = New System.Windows.Forms.Padding(2)
-        Me.SeventhTextBox.MaxLength = 50
-        Me.SeventhTextBox.Name = "PostalCodeTextBox"
-        Me.SeventhTextBox.Size = New System.Drawing.Size(204, 20)
-        Me.SeventhTextBox.TabIndex = 3
+        Me.PostalCodeTextBox.Location = New System.Drawing.Point(92, 64)
+        Me.PostalCodeTextBox.Margin = New System.Windows.Forms.Padding(2)
+        Me.PostalCodeTextBox.MaxLength = 50
+        Me.PostalCodeTextBox.Name = "PostalCodeTextBox"
+        Me.PostalCodeTextBox.Size = New System.Drawing.Size(204, 20)
+        Me.PostalCodeTextBox.TabIndex = 3
         '
-        'EighthTextBox
+        'Address2TextBox
         '
-        Me.EighthTextBox.Location = New System.Drawing.Point(92, 43)
-        Me.EighthTextBox.Margin = New System.Windows.Forms.Padding(2)
-        Me.EighthTextBox.MaxLength = 50
-        Me.EighthTextBox.Name = "Address2TextBox"
-        Me.EighthTextBox.Size = New System.Drawing.Size(204, 20)
-        Me.EighthTextBox.TabIndex = 2
+        Me.Address2TextBox.Location = New System.Drawing.Point(92, 43)
+        Me.Address2TextBox.Margin = New System.Windows.Forms.Padding(2)
+        Me.Address2TextBox.MaxLength = 50
+        Me.Address2TextBox.Name = "Address2TextBox"
+        Me.Address2TextBox.Size = New System.Drawing.Size(204, 20)
+        Me.Address2TextBox.TabIndex = 2
         '
-        'FirstButton
+        'cmdCancel
         '
-        Me.FirstButton.Location = New System.Drawing.Point(104, 469)
-        Me.FirstButton.Margin = New System.Windows.Forms.Padding(2)
-        Me.FirstButton.Name = "Address1TextBox"
-        Me.FirstButton.Size = New System.Drawing.Size(56, 24)
-        Me.FirstButton.TabIndex = 2
-        Me.FirstButton.Text = "Cancel"
-        Me.FirstButton.UseVisualStyleBackColor = True
+        Me.cmdCancel.Location = New System.Drawing.Point(104, 469)
+        Me.cmdCancel.Margin = New System.Windows.Forms.Padding(2)
+        Me.cmdCancel.Name = "Address1TextBox"
+        Me.cmdCancel.Size = New System.Drawing.Size(56, 24)
+        Me.cmdCancel.TabIndex = 2
+        Me.cmdCancel.Text = "Cancel"
+        Me.cmdCancel.UseVisualStyleBackColor = True
         '
         'MainBindingNavigator
         '
         Me.MainBindingNavigator.AddNewItem = Nothing
         Me.MainBindingNavigator.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.MainBindingNavigator.BindingSource = Me.MainBindingSource
-        Me.MainBindingNavigator.CountItem = Me.FirstToolLabel
+        Me.MainBindingNavigator.CountItem = Me.BindingNavigatorCountItem
         Me.MainBindingNavigator.DeleteItem = Nothing
         Me.MainBindingNavigator.Dock = System.Windows.Forms.DockStyle.None
-        Me.MainBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ThirdToolButton, Me.FourthToolButton, Me.FourthSeparator, Me.FirstToolTextBox, Me.FirstToolLabel, Me.FifthSeparator, Me.FifthToolButton, Me.SixthToolButton, Me.SixthSeparator, Me.FirstToolButton, Me.SecondToolButton})
+        Me.MainBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.FourthSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.FifthSeparator, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.SixthSeparator, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem})
         Me.MainBindingNavigator.Location = New System.Drawing.Point(100, 419)
-        Me.MainBindingNavigator.MoveFirstItem = Me.ThirdToolButton
-        Me.MainBindingNavigator.MoveLastItem = Me.SixthToolButton
-        Me.MainBindingNavigator.MoveNextItem = Me.FifthToolButton
-        Me.MainBindingNavigator.MovePreviousItem = Me.FourthToolButton
+        Me.MainBindingNavigator.MoveFirstItem = Me.BindingNavigatorMoveFirstItem
+        Me.MainBindingNavigator.MoveLastItem = Me.BindingNavigatorMoveLastItem
+        Me.MainBindingNavigator.MoveNextItem = Me.BindingNavigatorMoveNextItem
+        Me.MainBindingNavigator.MovePreviousItem = Me.BindingNavigatorMovePreviousItem
         Me.MainBindingNavigator.Name = "RadioRecordsBindingNavigator"
-        Me.MainBindingNavigator.PositionItem = Me.FirstToolTextBox
+        Me.MainBindingNavigator.PositionItem = Me.BindingNavigatorPositionItem
         Me.MainBindingNavigator.Size = New System.Drawing.Size(197, 25)
         Me.MainBindingNavigator.TabIndex = 23
         Me.MainBindingNavigator.Text = "RadioRecordsBindingNavigator"
         '
-        'FirstToolLabel
+        'BindingNavigatorCountItem
         '
-        Me.FirstToolLabel.Name = "BindingNavigatorCountItem"
-        Me.FirstToolLabel.Size = New System.Drawing.Size(35, 22)
-        Me.FirstToolLabel.Text = "of {0}"
-        Me.FirstToolLabel.ToolTipText = "Total number of items"
+        Me.BindingNavigatorCountItem.Name = "BindingNavigatorCountItem"
+        Me.BindingNavigatorCountItem.Size = New System.Drawing.Size(35, 22)
+        Me.BindingNavigatorCountItem.Text = "of {0}"
+        Me.BindingNavigatorCountItem.ToolTipText = "Total number of items"
         '
-        'ThirdToolButton
+        'BindingNavigatorMoveFirstItem
         '
-        Me.ThirdToolButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ThirdToolButton.Image = CType(resources.GetObject("BindingNavigatorMoveFirstItem.Image"), System.Drawing.Image)
-        Me.ThirdToolButton.Name = "BindingNavigatorMoveFirstItem"
-        Me.ThirdToolButton.RightToLeftAutoMirrorImage = True
-        Me.ThirdToolButton.Size = New System.Drawing.Size(23, 22)
-        Me.ThirdToolButton.Text = "Move first"
+        Me.BindingNavigatorMoveFirstItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveFirstItem.Image = CType(resources.GetObject("BindingNavigatorMoveFirstItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMoveFirstItem.Name = "BindingNavigatorMoveFirstItem"
+        Me.BindingNavigatorMoveFirstItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveFirstItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorMoveFirstItem.Text = "Move first"
         '
-        'FourthToolButton
+        'BindingNavigatorMovePreviousItem
         '
-        Me.FourthToolButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.FourthToolButton.Image = CType(resources.GetObject("BindingNavigatorMovePreviousItem.Image"), System.Drawing.Image)
-        Me.FourthToolButton.Name = "BindingNavigatorMovePreviousItem"
-        Me.FourthToolButton.RightToLeftAutoMirrorImage = True
-        Me.FourthToolButton.Size = New System.Drawing.Size(23, 22)
-        Me.FourthToolButton.Text = "Move previous"
+        Me.BindingNavigatorMovePreviousItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMovePreviousItem.Image = CType(resources.GetObject("BindingNavigatorMovePreviousItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMovePreviousItem.Name = "BindingNavigatorMovePreviousItem"
+        Me.BindingNavigatorMovePreviousItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMovePreviousItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorMovePreviousItem.Text = "Move previous"
         '
         'FourthSeparator
         '
         Me.FourthSeparator.Name = "BindingNavigatorSeparator"
         Me.FourthSeparator.Size = New System.Drawing.Size(6, 25)
         '
-        'FirstToolTextBox
+        'BindingNavigatorPositionItem
         '
-        Me.FirstToolTextBox.AccessibleName = "Position"
-        Me.FirstToolTextBox.AutoSize = False
-        Me.FirstToolTextBox.Name = "BindingNavigatorPositionItem"
-        Me.FirstToolTextBox.Size = New System.Drawing.Size(38, 23)
-        Me.FirstToolTextBox.Text = "0"
-        Me.FirstToolTextBox.ToolTipText = "Current position"
+        Me.BindingNavigatorPositionItem.AccessibleName = "Position"
+        Me.BindingNavigatorPositionItem.AutoSize = False
+        Me.BindingNavigatorPositionItem.Name = "BindingNavigatorPositionItem"
+        Me.BindingNavigatorPositionItem.Size = New System.Drawing.Size(38, 23)
+        Me.BindingNavigatorPositionItem.Text = "0"
+        Me.BindingNavigatorPositionItem.ToolTipText = "Current position"
         '
         'FifthSeparator
         '
         Me.FifthSeparator.Name = "BindingNavigatorSeparator1"
         Me.FifthSeparator.Size = New System.Drawing.Size(6, 25)
         '
-        'FifthToolButton
+        'BindingNavigatorMoveNextItem
         '
-        Me.FifthToolButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.FifthToolButton.Image = CType(resources.GetObject("BindingNavigatorMoveNextItem.Image"), System.Drawing.Image)
-        Me.FifthToolButton.Name = "BindingNavigatorMoveNextItem"
-        Me.FifthToolButton.RightToLeftAutoMirrorImage = True
-        Me.FifthToolButton.Size = New System.Drawing.Size(23, 22)
-        Me.FifthToolButton.Text = "Move next"
+        Me.BindingNavigatorMoveNextItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveNextItem.Image = CType(resources.GetObject("BindingNavigatorMoveNextItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMoveNextItem.Name = "BindingNavigatorMoveNextItem"
+        Me.BindingNavigatorMoveNextItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveNextItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorMoveNextItem.Text = "Move next"
         '
-        'SixthToolButton
+        'BindingNavigatorMoveLastItem
         '
-        Me.SixthToolButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.SixthToolButton.Image = CType(resources.GetObject("BindingNavigatorMoveLastItem.Image"), System.Drawing.Image)
-        Me.SixthToolButton.Name = "BindingNavigatorMoveLastItem"
-        Me.SixthToolButton.RightToLeftAutoMirrorImage = True
-        Me.SixthToolButton.Size = New System.Drawing.Size(23, 22)
-        Me.SixthToolButton.Text = "Move last"
+        Me.BindingNavigatorMoveLastItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveLastItem.Image = CType(resources.GetObject("BindingNavigatorMoveLastItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMoveLastItem.Name = "BindingNavigatorMoveLastItem"
+        Me.BindingNavigatorMoveLastItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveLastItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorMoveLastItem.Text = "Move last"
         '
         'SixthSeparator
         '
         Me.SixthSeparator.Name = "BindingNavigatorSeparator2"
         Me.SixthSeparator.Size = New System.Drawing.Size(6, 25)
         '
-        'FirstToolButton
+        'BindingNavigatorAddNewItem
         '
-        Me.FirstToolButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.FirstToolButton.Image = CType(resources.GetObject("BindingNavigatorAddNewItem.Image"), System.Drawing.Image)
-        Me.FirstToolButton.Name = "BindingNavigatorAddNewItem"
-        Me.FirstToolButton.RightToLeftAutoMirrorImage = True
-        Me.FirstToolButton.Size = New System.Drawing.Size(23, 22)
-        Me.FirstToolButton.Text = "Add new"
-        Me.FirstToolButton.Visible = False
+        Me.BindingNavigatorAddNewItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorAddNewItem.Image = CType(resources.GetObject("BindingNavigatorAddNewItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorAddNewItem.Name = "BindingNavigatorAddNewItem"
+        Me.BindingNavigatorAddNewItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorAddNewItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorAddNewItem.Text = "Add new"
+        Me.BindingNavigatorAddNewItem.Visible = False
         '
-        'SecondToolButton
+        'BindingNavigatorDeleteItem
         '
-        Me.SecondToolButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.SecondToolButton.Image = CType(resources.GetObject("BindingNavigatorDeleteItem.Image"), System.Drawing.Image)
-        Me.SecondToolButton.Name = "BindingNavigatorDeleteItem"
-        Me.SecondToolButton.RightToLeftAutoMirrorImage = True
-        Me.SecondToolButton.Size = New System.Drawing.Size(23, 22)
-        Me.SecondToolButton.Text = "Delete"
-        Me.SecondToolButton.Visible = False
+        Me.BindingNavigatorDeleteItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorDeleteItem.Image = CType(resources.GetObject("BindingNavigatorDeleteItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorDeleteItem.Name = "BindingNavigatorDeleteItem"
+        Me.BindingNavigatorDeleteItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorDeleteItem.Size = New System.Drawing.Size(23, 22)
+        Me.BindingNavigatorDeleteItem.Text = "Delete"
+        Me.BindingNavigatorDeleteItem.Visible = False
         '
-        'NinthTextBox
+        'txt_JobNo
         '
-        Me.NinthTextBox.Location = New System.Drawing.Point(9, 479)
-        Me.NinthTextBox.Margin = New System.Windows.Forms.Padding(2)
-        Me.NinthTextBox.Name = "txt_JobNo"
-        Me.NinthTextBox.ReadOnly = True
-        Me.NinthTextBox.Size = New System.Drawing.Size(34, 20)
-        Me.NinthTextBox.TabIndex = 24
+        Me.txt_JobNo.Location = New System.Drawing.Point(9, 479)
+        Me.txt_JobNo.Margin = New System.Windows.Forms.Padding(2)
+        Me.txt_JobNo.Name = "txt_JobNo"
+        Me.txt_JobNo.ReadOnly = True
+        Me.txt_JobNo.Size = New System.Drawing.Size(34, 20)
+        Me.txt_JobNo.TabIndex = 24
         '
-        'SecondComboBox
+        'cboClient
         '
-        Me.SecondComboBox.FormattingEnabled = True
-        Me.SecondComboBox.Location = New System.Drawing.Point(470, 63)
-        Me.SecondComboBox.Margin = New System.Windows.Forms.Padding(2)
-        Me.SecondComboBox.Name = "cboClient"
-        Me.SecondComboBox.Size = New System.Drawing.Size(187, 21)
-        Me.SecondComboBox.TabIndex = 4
+        Me.cboClient.FormattingEnabled = True
+        Me.cboClient.Location = New System.Drawing.Point(470, 63)
+        Me.cboClient.Margin = New System.Windows.Forms.Padding(2)
+        Me.cboClient.Name = "cboClient"
+        Me.cboClient.Size = New System.Drawing.Size(187, 21)
+        Me.cboClient.TabIndex = 4
         '
         'SeventhLabel
         '
@@ -1141,15 +1141,15 @@ Partial Class frmRadio
         Me.EighthLabel.TabIndex = 27
         Me.EighthLabel.Text = "Search Clients:"
         '
-        'SetStartButton
+        'cmdFindRadio
         '
-        Me.SetStartButton.Location = New System.Drawing.Point(194, 469)
-        Me.SetStartButton.Margin = New System.Windows.Forms.Padding(2)
-        Me.SetStartButton.Name = "cmdFindRadio"
-        Me.SetStartButton.Size = New System.Drawing.Size(74, 24)
-        Me.SetStartButton.TabIndex = 3
-        Me.SetStartButton.Text = "cmdFind"
-        Me.SetStartButton.UseVisualStyleBackColor = True
+        Me.cmdFindRadio.Location = New System.Drawing.Point(194, 469)
+        Me.cmdFindRadio.Margin = New System.Windows.Forms.Padding(2)
+        Me.cmdFindRadio.Name = "cmdFindRadio"
+        Me.cmdFindRadio.Size = New System.Drawing.Size(74, 24)
+        Me.cmdFindRadio.TabIndex = 3
+        Me.cmdFindRadio.Text = "cmdFind"
+        Me.cmdFindRadio.UseVisualStyleBackColor = True
         '
         'SetStatusLabel
         '
@@ -1161,65 +1161,65 @@ Partial Class frmRadio
         Me.SetStatusLabel.TabIndex = 30
         Me.SetStatusLabel.Text = "Checked in By Userstamp:"
         '
-        'SetSourceComboBox
+        'cboUserStamp
         '
-        Me.SetSourceComboBox.DropDownWidth = 275
-        Me.SetSourceComboBox.FormattingEnabled = True
-        Me.SetSourceComboBox.Location = New System.Drawing.Point(470, 93)
-        Me.SetSourceComboBox.Margin = New System.Windows.Forms.Padding(2)
-        Me.SetSourceComboBox.Name = "cboUserStamp"
-        Me.SetSourceComboBox.Size = New System.Drawing.Size(187, 21)
-        Me.SetSourceComboBox.TabIndex = 5
+        Me.cboUserStamp.DropDownWidth = 275
+        Me.cboUserStamp.FormattingEnabled = True
+        Me.cboUserStamp.Location = New System.Drawing.Point(470, 93)
+        Me.cboUserStamp.Margin = New System.Windows.Forms.Padding(2)
+        Me.cboUserStamp.Name = "cboUserStamp"
+        Me.cboUserStamp.Size = New System.Drawing.Size(187, 21)
+        Me.cboUserStamp.TabIndex = 5
         '
-        'SetSourceLabel
+        'lbl_Total
         '
-        Me.SetSourceLabel.AutoSize = True
-        Me.SetSourceLabel.Location = New System.Drawing.Point(352, 124)
-        Me.SetSourceLabel.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.SetSourceLabel.Name = "lbl_Total"
-        Me.SetSourceLabel.Size = New System.Drawing.Size(116, 13)
-        Me.SetSourceLabel.TabIndex = 32
-        Me.SetSourceLabel.Text = "Sort By Check-In Date?"
+        Me.lbl_Total.AutoSize = True
+        Me.lbl_Total.Location = New System.Drawing.Point(352, 124)
+        Me.lbl_Total.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.lbl_Total.Name = "lbl_Total"
+        Me.lbl_Total.Size = New System.Drawing.Size(116, 13)
+        Me.lbl_Total.TabIndex = 32
+        Me.lbl_Total.Text = "Sort By Check-In Date?"
         '
-        'SetTargetComboBox
+        'cbo_Sortquestion
         '
-        Me.SetTargetComboBox.DropDownWidth = 275
-        Me.SetTargetComboBox.FormattingEnabled = True
-        Me.SetTargetComboBox.Location = New System.Drawing.Point(470, 121)
-        Me.SetTargetComboBox.Margin = New System.Windows.Forms.Padding(2)
-        Me.SetTargetComboBox.Name = "lbl_Sortquestion"
-        Me.SetTargetComboBox.Size = New System.Drawing.Size(187, 21)
-        Me.SetTargetComboBox.TabIndex = 6
+        Me.cbo_Sortquestion.DropDownWidth = 275
+        Me.cbo_Sortquestion.FormattingEnabled = True
+        Me.cbo_Sortquestion.Location = New System.Drawing.Point(470, 121)
+        Me.cbo_Sortquestion.Margin = New System.Windows.Forms.Padding(2)
+        Me.cbo_Sortquestion.Name = "lbl_Sortquestion"
+        Me.cbo_Sortquestion.Size = New System.Drawing.Size(187, 21)
+        Me.cbo_Sortquestion.TabIndex = 6
         '
-        'SetVolumeLabel
+        'lblUserstamp
         '
-        Me.SetVolumeLabel.AutoSize = True
-        Me.SetVolumeLabel.Location = New System.Drawing.Point(424, 479)
-        Me.SetVolumeLabel.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.SetVolumeLabel.Name = "lblUserstamp"
-        Me.SetVolumeLabel.Size = New System.Drawing.Size(233, 13)
-        Me.SetVolumeLabel.TabIndex = 34
-        Me.SetVolumeLabel.Text = "The highlighted fields above represent the userstamp"
+        Me.lblUserstamp.AutoSize = True
+        Me.lblUserstamp.Location = New System.Drawing.Point(424, 479)
+        Me.lblUserstamp.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.lblUserstamp.Name = "lblUserstamp"
+        Me.lblUserstamp.Size = New System.Drawing.Size(233, 13)
+        Me.lblUserstamp.TabIndex = 34
+        Me.lblUserstamp.Text = "The highlighted fields above represent the userstamp"
         '
-        'SetPlayButton
+        'cmdSorting1
         '
-        Me.SetPlayButton.Location = New System.Drawing.Point(355, 469)
-        Me.SetPlayButton.Margin = New System.Windows.Forms.Padding(2)
-        Me.SetPlayButton.Name = "cmbSorting1"
-        Me.SetPlayButton.Size = New System.Drawing.Size(56, 24)
-        Me.SetPlayButton.TabIndex = 35
-        Me.SetPlayButton.Text = "Sort By"
-        Me.SetPlayButton.UseVisualStyleBackColor = True
+        Me.cmdSorting1.Location = New System.Drawing.Point(355, 469)
+        Me.cmdSorting1.Margin = New System.Windows.Forms.Padding(2)
+        Me.cmdSorting1.Name = "cmbSorting1"
+        Me.cmdSorting1.Size = New System.Drawing.Size(56, 24)
+        Me.cmdSorting1.TabIndex = 35
+        Me.cmdSorting1.Text = "Sort By"
+        Me.cmdSorting1.UseVisualStyleBackColor = True
         '
-        'SetNameTextBox
+        'txtSorting2
         '
-        Me.SetNameTextBox.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.SetNameTextBox.Location = New System.Drawing.Point(104, 158)
-        Me.SetNameTextBox.Margin = New System.Windows.Forms.Padding(2)
-        Me.SetNameTextBox.Name = "cmbSorting2"
-        Me.SetNameTextBox.ReadOnly = True
-        Me.SetNameTextBox.Size = New System.Drawing.Size(94, 20)
-        Me.SetNameTextBox.TabIndex = 37
+        Me.txtSorting2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.txtSorting2.Location = New System.Drawing.Point(104, 158)
+        Me.txtSorting2.Margin = New System.Windows.Forms.Padding(2)
+        Me.txtSorting2.Name = "cmbSorting2"
+        Me.txtSorting2.ReadOnly = True
+        Me.txtSorting2.Size = New System.Drawing.Size(94, 20)
+        Me.txtSorting2.TabIndex = 37
         '
         'SetNameLabel
         '
@@ -1231,27 +1231,27 @@ Partial Class frmRadio
         Me.SetNameLabel.TabIndex = 36
         Me.SetNameLabel.Text = "Item Detailed:"
         '
-        'SetFrequencyLabel
+        'lblAdvancedQuery
         '
-        Me.SetFrequencyLabel.AutoSize = True
-        Me.SetFrequencyLabel.Location = New System.Drawing.Point(202, 160)
-        Me.SetFrequencyLabel.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.SetFrequencyLabel.Name = "cmdAdvancedQuery"
-        Me.SetFrequencyLabel.Size = New System.Drawing.Size(27, 13)
-        Me.SetFrequencyLabel.TabIndex = 38
-        Me.SetFrequencyLabel.Text = "Next"
+        Me.lblAdvancedQuery.AutoSize = True
+        Me.lblAdvancedQuery.Location = New System.Drawing.Point(202, 160)
+        Me.lblAdvancedQuery.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.lblAdvancedQuery.Name = "cmdAdvancedQuery"
+        Me.lblAdvancedQuery.Size = New System.Drawing.Size(27, 13)
+        Me.lblAdvancedQuery.TabIndex = 38
+        Me.lblAdvancedQuery.Text = "Next"
         '
-        'SetFrequencyTextBox
+        'txt_JobCount
         '
-        Me.SetFrequencyTextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.8!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SetFrequencyTextBox.ForeColor = System.Drawing.Color.Red
-        Me.SetFrequencyTextBox.Location = New System.Drawing.Point(153, 54)
-        Me.SetFrequencyTextBox.Margin = New System.Windows.Forms.Padding(2)
-        Me.SetFrequencyTextBox.Name = "txt_JobCount"
-        Me.SetFrequencyTextBox.Size = New System.Drawing.Size(57, 19)
-        Me.SetFrequencyTextBox.TabIndex = 39
-        Me.SetFrequencyTextBox.Text = "Count"
-        Me.SetFrequencyTextBox.Visible = False
+        Me.txt_JobCount.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.8!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txt_JobCount.ForeColor = System.Drawing.Color.Red
+        Me.txt_JobCount.Location = New System.Drawing.Point(153, 54)
+        Me.txt_JobCount.Margin = New System.Windows.Forms.Padding(2)
+        Me.txt_JobCount.Name = "txt_JobCount"
+        Me.txt_JobCount.Size = New System.Drawing.Size(57, 19)
+        Me.txt_JobCount.TabIndex = 39
+        Me.txt_JobCount.Text = "Count"
+        Me.txt_JobCount.Visible = False
         '
         'lbl_AdvancedQuery
         '
@@ -1285,47 +1285,47 @@ Partial Class frmRadio
         Me.ClientSize = New System.Drawing.Size(676, 505)
         Me.Controls.Add(Me.txt_ResultsCount)
         Me.Controls.Add(Me.lbl_AdvancedQuery)
-        Me.Controls.Add(Me.SetFrequencyTextBox)
-        Me.Controls.Add(Me.SetFrequencyLabel)
-        Me.Controls.Add(Me.SetNameTextBox)
+        Me.Controls.Add(Me.txt_JobCount)
+        Me.Controls.Add(Me.lblAdvancedQuery)
+        Me.Controls.Add(Me.txtSorting2)
         Me.Controls.Add(Me.SetNameLabel)
-        Me.Controls.Add(Me.SetPlayButton)
-        Me.Controls.Add(Me.SetVolumeLabel)
-        Me.Controls.Add(Me.SetSourceLabel)
-        Me.Controls.Add(Me.SetTargetComboBox)
+        Me.Controls.Add(Me.cmdSorting1)
+        Me.Controls.Add(Me.lblUserstamp)
+        Me.Controls.Add(Me.lbl_Total)
+        Me.Controls.Add(Me.cbo_Sortquestion)
         Me.Controls.Add(Me.SetStatusLabel)
-        Me.Controls.Add(Me.SetSourceComboBox)
-        Me.Controls.Add(Me.SetStartButton)
+        Me.Controls.Add(Me.cboUserStamp)
+        Me.Controls.Add(Me.cmdFindRadio)
         Me.Controls.Add(Me.EighthLabel)
         Me.Controls.Add(Me.SeventhLabel)
-        Me.Controls.Add(Me.SecondComboBox)
-        Me.Controls.Add(Me.NinthTextBox)
+        Me.Controls.Add(Me.cboClient)
+        Me.Controls.Add(Me.txt_JobNo)
         Me.Controls.Add(Me.MainGroupBox)
-        Me.Controls.Add(Me.FirstButton)
-        Me.Controls.Add(Me.FirstComboBox)
+        Me.Controls.Add(Me.cmdCancel)
+        Me.Controls.Add(Me.cboProducts)
         Me.Controls.Add(Me.MainBindingNavigator)
-        Me.Controls.Add(Me.FifthTextBox)
-        Me.Controls.Add(Me.FourthTextBox)
-        Me.Controls.Add(Me.ThirdTextBox)
-        Me.Controls.Add(Me.SecondTextBox)
-        Me.Controls.Add(Me.FirstTextBox)
-        Me.Controls.Add(Me.SixthLabel)
-        Me.Controls.Add(Me.FifthLabel)
-        Me.Controls.Add(Me.FourthLabel)
-        Me.Controls.Add(Me.ThirdLabel)
-        Me.Controls.Add(Me.SecondLabel)
-        Me.Controls.Add(Me.FirstLabel)
-        Me.Controls.Add(Me.MainMenuStrip)
+        Me.Controls.Add(Me.txt_End)
+        Me.Controls.Add(Me.txt_Serial)
+        Me.Controls.Add(Me.txt_StyleID)
+        Me.Controls.Add(Me.txt_UnitNo)
+        Me.Controls.Add(Me.txt_Client)
+        Me.Controls.Add(Me.lblend)
+        Me.Controls.Add(Me.lblread)
+        Me.Controls.Add(Me.lblserial)
+        Me.Controls.Add(Me.lblstyle)
+        Me.Controls.Add(Me.lblunit)
+        Me.Controls.Add(Me.lblclient)
+        Me.Controls.Add(Me.MenuStrip1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
-        MyBase.MainMenuStrip = Me.MainMenuStrip
+        Me.MainMenuStrip = Me.MenuStrip1
         Me.Margin = New System.Windows.Forms.Padding(2)
         Me.MaximizeBox = False
         Me.Name = "frmRadio"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Radio Cache Inventory Management"
-        Me.MainMenuStrip.ResumeLayout(False)
-        Me.MainMenuStrip.PerformLayout()
+        Me.MenuStrip1.ResumeLayout(False)
+        Me.MenuStrip1.PerformLayout()
         Me.MainGroupBox.ResumeLayout(False)
         Me.MainGroupBox.PerformLayout()
         CType(Me.MainBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
@@ -1336,148 +1336,139 @@ Partial Class frmRadio
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents FirstLabel As System.Windows.Forms.Label
-    Friend WithEvents SecondLabel As System.Windows.Forms.Label
-    Friend WithEvents ThirdLabel As System.Windows.Forms.Label
-    Friend WithEvents FourthLabel As System.Windows.Forms.Label
-    Friend WithEvents FifthLabel As System.Windows.Forms.Label
-    Friend WithEvents SixthLabel As System.Windows.Forms.Label
-    Friend WithEvents FirstTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents SecondTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents ThirdTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents FourthTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents FifthTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents FirstComboBox As System.Windows.Forms.ComboBox
-    Friend Shadows WithEvents MainMenuStrip As System.Windows.Forms.MenuStrip
-    Friend WithEvents FirstMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents EleventhMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lblclient As System.Windows.Forms.Label
+    Friend WithEvents lblunit As System.Windows.Forms.Label
+    Friend WithEvents lblstyle As System.Windows.Forms.Label
+    Friend WithEvents lblserial As System.Windows.Forms.Label
+    Friend WithEvents lblread As System.Windows.Forms.Label
+    Friend WithEvents lblend As System.Windows.Forms.Label
+    Friend WithEvents txt_Client As System.Windows.Forms.TextBox
+    Friend WithEvents txt_UnitNo As System.Windows.Forms.TextBox
+    Friend WithEvents txt_StyleID As System.Windows.Forms.TextBox
+    Friend WithEvents txt_Serial As System.Windows.Forms.TextBox
+    Friend WithEvents txt_End As System.Windows.Forms.TextBox
+    Friend WithEvents cboProducts As System.Windows.Forms.ComboBox
+    Friend WithEvents JobToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RadioToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SetSeparator3 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents SetPlayMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GridToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SetSeparator4 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents SecondMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ThirdMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FourthMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FifthMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_Exit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_EditJob As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_EditRadio As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FirstSeparator As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents SixthMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_EditGrid As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SecondSeparator As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents SeventhMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents EighthMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents NinthMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeleteCurrentRecordToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddRecordToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem2_8 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ThirdSeparator As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents SetPauseMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem2_10 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SetSeparator5 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents SetRecordMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem2_12 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SetSeparator6 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MenuItem2_14 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem2_15 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuSeparator2_16 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents TenthMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem2_17 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WhatToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnu_PreviewClientReport As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PreviewStatusReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SetFileMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SetOpenMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SetRefreshMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SetToolsMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SetSaveMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SetExitMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SetCopyMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SetCutMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SetRedoMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImproveLogToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents QuickListReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FaxMessagesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SettingsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_EmailOptions As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_CertSetup As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_Options As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeleterOptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem5_5 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents XMLReportSettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SetUndoMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SetPasteMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FormattingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_JobDetailOptions As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem5_11 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SetHelpMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SetSelectAllMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PreviewRadioHistoryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddEnteryToClientHistoryLogToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SetSeparator7 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents SetFindMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem6_3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem6_4 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SetReplaceMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem6_5 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem6_6 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SetPrintMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem6_7 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem6_8 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SetThemeMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SetLogMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem7_1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SetSeparator8 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MenuItem7_3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem8 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SetFavoritesMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_ByDateAscending As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnu_ByDateDescending As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem8_3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem8_4 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem9 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SetSettingsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem9_1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SetSeparator9 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents SetPreviewMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem9_3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SetSeparator10 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents SetAboutMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SetHelpMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem9_5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem9_6 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SetSeparator11 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents SetContentsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem9_8 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem9_9 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SetSeparator12 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MenuItem9_11 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuItem9_12 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SetEditMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SetIndexMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ItemsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RadioItemsOptionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SetSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents RadioHistoryOptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OPtionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SetStopMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddUserStampToCheckinToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuSeparator10_6 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SetSeparator2 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents SetStationMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CheckinToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MainGroupBox As System.Windows.Forms.GroupBox
-    Friend WithEvents SetSearchTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents txt_MailCode As System.Windows.Forms.TextBox
     Friend WithEvents FourteenthLabel As System.Windows.Forms.Label
     Friend WithEvents FifteenthLabel As System.Windows.Forms.Label
     Friend WithEvents SixteenthLabel As System.Windows.Forms.Label
     Friend WithEvents SeventeenthLabel As System.Windows.Forms.Label
     Friend WithEvents TwelfthLabel As System.Windows.Forms.Label
-    Friend WithEvents EleventhTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents TwelfthTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents ThirteenthTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents FourteenthTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents txt_phone1 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_phone2 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_phone3 As System.Windows.Forms.TextBox
+    Friend WithEvents txt_phone4 As System.Windows.Forms.TextBox
     Friend WithEvents ThirteenthLabel As System.Windows.Forms.Label
-    Friend WithEvents SecondButton As System.Windows.Forms.Button
-    Friend WithEvents NinthLabel As System.Windows.Forms.Label
-    Friend WithEvents TenthTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents TenthLabel As System.Windows.Forms.Label
-    Friend WithEvents EleventhLabel As System.Windows.Forms.Label
-    Friend WithEvents SixthTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents SeventhTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents EighthTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents FirstButton As System.Windows.Forms.Button
+    Friend WithEvents cmdClearAddress2 As System.Windows.Forms.Button
+    Friend WithEvents LocationLabel As System.Windows.Forms.Label
+    Friend WithEvents CityTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents districtLabel1 As System.Windows.Forms.Label
+    Friend WithEvents postal_codeLabel1 As System.Windows.Forms.Label
+    Friend WithEvents StateProvinceTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PostalCodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Address2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents cmdCancel As System.Windows.Forms.Button
     Friend WithEvents MainBindingNavigator As System.Windows.Forms.BindingNavigator
     Friend WithEvents MainBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents FirstToolLabel As System.Windows.Forms.ToolStripLabel
-    Friend WithEvents ThirdToolButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents FourthToolButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents FourthSeparator As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents FirstToolTextBox As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents FifthSeparator As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents FifthToolButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents SixthToolButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents SixthSeparator As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents FirstToolButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents SecondToolButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents NinthTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents SecondComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents txt_JobNo As System.Windows.Forms.TextBox
+    Friend WithEvents cboClient As System.Windows.Forms.ComboBox
     Friend WithEvents SeventhLabel As System.Windows.Forms.Label
     Friend WithEvents EighthLabel As System.Windows.Forms.Label
-    Friend WithEvents SetStartButton As System.Windows.Forms.Button
+    Friend WithEvents cmdFindRadio As System.Windows.Forms.Button
     Friend WithEvents SetStatusLabel As System.Windows.Forms.Label
-    Friend WithEvents SetSourceComboBox As System.Windows.Forms.ComboBox
-    Friend WithEvents SetSourceLabel As System.Windows.Forms.Label
-    Friend WithEvents SetTargetComboBox As System.Windows.Forms.ComboBox
-    Friend WithEvents SetVolumeLabel As System.Windows.Forms.Label
-    Friend WithEvents SetPlayButton As System.Windows.Forms.Button
-    Friend WithEvents SetNameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents cboUserStamp As System.Windows.Forms.ComboBox
+    Friend WithEvents lbl_Total As System.Windows.Forms.Label
+    Friend WithEvents cbo_Sortquestion As System.Windows.Forms.ComboBox
+    Friend WithEvents lblUserstamp As System.Windows.Forms.Label
+    Friend WithEvents cmdSorting1 As System.Windows.Forms.Button
+    Friend WithEvents txtSorting2 As System.Windows.Forms.TextBox
     Friend WithEvents SetNameLabel As System.Windows.Forms.Label
-    Friend WithEvents SetFrequencyLabel As System.Windows.Forms.Label
-    Friend WithEvents SetFrequencyTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents lblAdvancedQuery As System.Windows.Forms.Label
+    Friend WithEvents txt_JobCount As System.Windows.Forms.TextBox
     Friend WithEvents lbl_AdvancedQuery As System.Windows.Forms.TextBox
     Friend WithEvents txt_ResultsCount As System.Windows.Forms.Label
 End Class

@@ -42,7 +42,7 @@ Partial Public Class frmRadio
     ''' is only caught at that cast, not when it is added.
     ''' </summary>
     Private RadioKeys As New ArrayList
-    ''' <summary>The keys of SecondComboBox's items, in item order.</summary>
+    ''' <summary>The keys of cboClient's items, in item order.</summary>
     Private EnameKeys As New ArrayList
     ''' <summary>
     ''' Starts as an empty string rather than Nothing, so string methods called on it cannot throw
@@ -77,7 +77,7 @@ Partial Public Class frmRadio
     ''' <summary>
     ''' Asks for the incident to work on; frmIncident sets AppState.incidentId.
     ''' </summary>
-    Private Sub ShowIncidentForm() Handles FourthMenuItem.Click
+    Private Sub ShowIncidentForm() Handles mnu_EditJob.Click
         Dim frm As New frmIncident
         frm.ShowDialog()
     End Sub
@@ -122,16 +122,16 @@ Partial Public Class frmRadio
     ''' <summary>
     ''' Opens frmAddRadio in the mode of the menu item chosen: add, delete, edit, view or transfer.
     ''' </summary>
-    Private Sub ShowAddRadio(ByVal sender As Object, ByVal e As EventArgs) Handles EighthMenuItem.Click, SeventhMenuItem.Click, SetIndexMenuItem.Click, RadioHistoryOptionsToolStripMenuItem.Click, SetStationMenuItem.Click
+    Private Sub ShowAddRadio(ByVal sender As Object, ByVal e As EventArgs) Handles AddRecordToolStripMenuItem1.Click, DeleteCurrentRecordToolStripMenuItem.Click, RadioItemsOptionToolStripMenuItem.Click, RadioHistoryOptionsToolStripMenuItem.Click, CheckinToolStripMenuItem1.Click
         Dim frm As New frmAddRadio
-        If sender Is SeventhMenuItem Then frm.parmEditMode = "DELETE"
-        If sender Is SetIndexMenuItem Then frm.parmEditMode = "EDIT"
+        If sender Is DeleteCurrentRecordToolStripMenuItem Then frm.parmEditMode = "DELETE"
+        If sender Is RadioItemsOptionToolStripMenuItem Then frm.parmEditMode = "EDIT"
         If sender Is RadioHistoryOptionsToolStripMenuItem Then frm.parmEditMode = "VIEW"
-        If sender Is SetStationMenuItem Then frm.parmEditMode = "TRANSFER"
+        If sender Is CheckinToolStripMenuItem1 Then frm.parmEditMode = "TRANSFER"
         frm.ShowDialog()
     End Sub
 
-    Private Sub ShowEquipList(ByVal sender As Object, ByVal e As EventArgs) Handles SixthMenuItem.Click
+    Private Sub ShowEquipList(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_EditGrid.Click
         Dim frm As New frmEquipList
         frm.ShowDialog()
     End Sub
@@ -139,14 +139,14 @@ Partial Public Class frmRadio
     ''' <summary>
     ''' Opens frmCell to update the radios of the current radio cache.
     ''' </summary>
-    Private Sub ShowCell(ByVal sender As Object, ByVal e As EventArgs) Handles FifthMenuItem.Click
+    Private Sub ShowCell(ByVal sender As Object, ByVal e As EventArgs) Handles mnu_EditRadio.Click
         Dim frm As New frmCell
         frm.parmUpdateCell = True
-        frm.parmRadioCache = FirstTextBox.Text
+        frm.parmRadioCache = txt_Client.Text
         frm.ShowDialog()
     End Sub
 
-    Private Sub ShowPrintRadioTypeSelection(ByVal sender As Object, ByVal e As EventArgs) Handles SetOpenMenuItem.Click
+    Private Sub ShowPrintRadioTypeSelection(ByVal sender As Object, ByVal e As EventArgs) Handles QuickListReportToolStripMenuItem.Click
         Dim frm As New frmPrintRadioTypeSelection
         frm.ShowDialog()
     End Sub

@@ -19,48 +19,48 @@ Partial Class frmRadioSummary
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.SetDataGrid = New System.Windows.Forms.DataGridView()
-        Me.SetCloseButton = New System.Windows.Forms.Button()
-        CType(Me.SetDataGrid, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.dg1 = New System.Windows.Forms.DataGridView()
+        Me.btnClose = New System.Windows.Forms.Button()
+        CType(Me.dg1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'SetDataGrid
+        'dg1
         '
-        Me.SetDataGrid.AllowUserToAddRows = False
-        Me.SetDataGrid.AllowUserToDeleteRows = False
-        Me.SetDataGrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.SetDataGrid.Location = New System.Drawing.Point(12, 12)
-        Me.SetDataGrid.Name = "dg1"
-        Me.SetDataGrid.ReadOnly = True
-        Me.SetDataGrid.RowTemplate.Height = 24
-        Me.SetDataGrid.Size = New System.Drawing.Size(636, 403)
-        Me.SetDataGrid.TabIndex = 0
+        Me.dg1.AllowUserToAddRows = False
+        Me.dg1.AllowUserToDeleteRows = False
+        Me.dg1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.dg1.Location = New System.Drawing.Point(12, 12)
+        Me.dg1.Name = "dg1"
+        Me.dg1.ReadOnly = True
+        Me.dg1.RowTemplate.Height = 24
+        Me.dg1.Size = New System.Drawing.Size(636, 403)
+        Me.dg1.TabIndex = 0
         '
-        'SetCloseButton
+        'btnClose
         '
-        Me.SetCloseButton.Location = New System.Drawing.Point(208, 439)
-        Me.SetCloseButton.Name = "btnClose"
-        Me.SetCloseButton.Size = New System.Drawing.Size(75, 29)
-        Me.SetCloseButton.TabIndex = 1
-        Me.SetCloseButton.Text = "Close"
-        Me.SetCloseButton.UseVisualStyleBackColor = True
+        Me.btnClose.Location = New System.Drawing.Point(208, 439)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(75, 29)
+        Me.btnClose.TabIndex = 1
+        Me.btnClose.Text = "Close"
+        Me.btnClose.UseVisualStyleBackColor = True
         '
         'frmRadioSummary
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(672, 494)
-        Me.Controls.Add(Me.SetCloseButton)
-        Me.Controls.Add(Me.SetDataGrid)
+        Me.Controls.Add(Me.btnClose)
+        Me.Controls.Add(Me.dg1)
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "frmRadioSummary"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Radio summary"
-        CType(Me.SetDataGrid, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dg1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents SetDataGrid As System.Windows.Forms.DataGridView
-    Friend WithEvents SetCloseButton As System.Windows.Forms.Button
+    Friend WithEvents dg1 As System.Windows.Forms.DataGridView
+    Friend WithEvents btnClose As System.Windows.Forms.Button
 End Class

@@ -90,15 +90,15 @@ Partial Public Class frmRadioSummary
         End Try
 
         Try
-            SetDataGrid.DataSource = Ds
-            SetDataGrid.DataMember = Ds.Tables(4).TableName
-            SetDataGrid.Columns(0).Visible = False
+            dg1.DataSource = Ds
+            dg1.DataMember = Ds.Tables(4).TableName
+            dg1.Columns(0).Visible = False
 
-            SetDataGrid.AutoResizeColumn(1)
-            SetDataGrid.AutoResizeColumn(2)
-            SetDataGrid.AutoResizeColumn(3)
-            SetDataGrid.AutoResizeColumn(4)
-            SetDataGrid.AutoResizeColumn(5)
+            dg1.AutoResizeColumn(1)
+            dg1.AutoResizeColumn(2)
+            dg1.AutoResizeColumn(3)
+            dg1.AutoResizeColumn(4)
+            dg1.AutoResizeColumn(5)
 
         Catch ex As Exception
             Dim ErrorMsg As String = Nothing
@@ -107,7 +107,7 @@ Partial Public Class frmRadioSummary
         End Try
     End Sub
 
-    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetCloseButton.Click
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
 
