@@ -19,7 +19,7 @@ Public Class frmActivation
             ActivationCodeBox.Visible = False
             FreeTextBox.Visible = False
         Else
-            temp += StringResources.DecodeString(1981832986) & CStr(TrialDays) & StringResources.DecodeString(1981832996)
+            temp += StringResources.DecodeString(1981832986) & TrialDays & StringResources.DecodeString(1981832996)
             temp += StringResources.DecodeString(1981833022)
         End If
         InstallDateBox.Text = CStr(InstallDate)

@@ -149,9 +149,9 @@ Public Class frmAddRadio
 
         Dim sqlstr As String = "INSERT INTO RADIO (CREATE_USER,RADIO_CACHE,RADIO_NBR,MODEL_CODE) VALUES ("
         sqlstr += CStr(USERROLE_CACHE_OWNER)
-        sqlstr = sqlstr & ",'" & Me.txtRadioCache.Text.ToString().ToUpper().Replace("'", "''") & "'"
-        sqlstr = sqlstr & "," & CStr(radioNbr) & ""
-        sqlstr = sqlstr & "," & CStr(index_of_sel_cache_code)
+        sqlstr = sqlstr & ",'" & Me.txtRadioCache.Text.ToUpper().Replace("'", "''") & "'"
+        sqlstr = sqlstr & "," & radioNbr
+        sqlstr = sqlstr & "," & index_of_sel_cache_code
         sqlstr += ")"
         Try
             Dim Sql As New PageDataAccess
@@ -180,10 +180,10 @@ Public Class frmAddRadio
         ' have array of record with same cache code 
         For i = 0 To 15
             strArray(i) = "INSERT INTO RADIO (CREATE_USER,RADIO_CACHE,RADIO_NBR,MODEL_CODE) VALUES ("
-            strArray(i) = strArray(i) & CStr(USERROLE_CACHE_OWNER)
-            strArray(i) = strArray(i) & ",'" & Me.txtRadioCache.Text.ToString().ToUpper().Replace("'", "''") & "'"
-            strArray(i) = strArray(i) & "," & CStr(i + 1) & ""
-            strArray(i) = strArray(i) & "," & CStr(index_of_sel_cache_code)
+            strArray(i) = strArray(i) & USERROLE_CACHE_OWNER
+            strArray(i) = strArray(i) & ",'" & Me.txtRadioCache.Text.ToUpper().Replace("'", "''") & "'"
+            strArray(i) = strArray(i) & "," & (i + 1)
+            strArray(i) = strArray(i) & "," & index_of_sel_cache_code
             strArray(i) = strArray(i) & ")"
         Next
         Try
@@ -210,10 +210,10 @@ Public Class frmAddRadio
         Dim Sql As PageDataAccess
         Dim ErrormsgToDisplay As String = Nothing
         Dim sqls As String = "UPDATE RADIO SET ACTIVE = 0"
-        sqls = sqls & ", CHNG_USER = '" & CStr(USERROLE_CACHE_OWNER) & "'"
+        sqls = sqls & ", CHNG_USER = '" & USERROLE_CACHE_OWNER & "'"
         sqls = sqls & " WHERE RADIO_CACHE = '" & Me.txtRadioCache.Text.Replace("'", "''") & "'"
         sqls = sqls & " AND RADIO_NBR = '" & Me.txtRadioNbr.Text.Replace("'", "''") & "'"
-        sqls = sqls & " AND MODEL_CODE = " & CStr(index_of_sel_cache_code)
+        sqls = sqls & " AND MODEL_CODE = " & index_of_sel_cache_code
         Sql = New PageDataAccess
         Try
             Sql.ExecuteNonQuery(sqls, RowsAffected)
@@ -235,9 +235,9 @@ Public Class frmAddRadio
         Dim Sql As PageDataAccess
         Dim ErrormsgToDisplay As String = Nothing
         Dim sqls As String = "UPDATE RADIO SET ACTIVE = 0"
-        sqls = sqls & ", CHNG_USER = '" & CStr(USERROLE_CACHE_OWNER) & "'"
+        sqls = sqls & ", CHNG_USER = '" & USERROLE_CACHE_OWNER & "'"
         sqls = sqls & " WHERE RADIO_CACHE = '" & Me.txtRadioCache.Text.Replace("'", "''") & "'"
-        sqls = sqls & " AND MODEL_CODE = " & CStr(index_of_sel_cache_code)
+        sqls = sqls & " AND MODEL_CODE = " & index_of_sel_cache_code
         Sql = New PageDataAccess
         Try
             Sql.ExecuteNonQuery(sqls, RowsAffected)
@@ -291,7 +291,7 @@ Public Class frmAddRadio
                 If IsDBNull(radioSearchDS.Tables(0).Rows(i)("PENDING_DELETION")) Then
                     SearchArray(0) = SearchArray(0) & ",NULL"
                 Else
-                    SearchArray(0) = SearchArray(0) & "," & radioSearchDS.Tables(0).Rows(i)("PENDING_DELETION") & ""
+                    SearchArray(0) = SearchArray(0) & "," & radioSearchDS.Tables(0).Rows(i)("PENDING_DELETION")
                 End If
                 SearchArray(0) = SearchArray(0) & ",'" & KILL_QUOTES(radioSearchDS.Tables(0).Rows(i)("CHNG_DT").ToString()) & "'"
                 SearchArray(0) = SearchArray(0) & ",'" & KILL_QUOTES(radioSearchDS.Tables(0).Rows(i)("CHNG_USER").ToString()) & "'"
@@ -310,9 +310,9 @@ Public Class frmAddRadio
             Next
 
             SearchArray(0) = "UPDATE RADIO SET RADIO_CACHE = '" & UCase(Me.txtRadioNbr.Text).Replace("'", "''") & "', CHNG_DT = GETDATE()"
-            SearchArray(0) = SearchArray(0) & ", CHNG_USER = '" & CStr(USERROLE_CACHE_OWNER) & "'"
+            SearchArray(0) = SearchArray(0) & ", CHNG_USER = '" & USERROLE_CACHE_OWNER & "'"
             SearchArray(0) = SearchArray(0) & " WHERE RADIO_CACHE = '" & Me.txtRadioCache.Text.Replace("'", "''") & "'"
-            SearchArray(0) = SearchArray(0) & " AND MODEL_CODE = " & CStr(index_of_sel_cache_code)
+            SearchArray(0) = SearchArray(0) & " AND MODEL_CODE = " & index_of_sel_cache_code
             slSQLStatus = CInt(slq_obj.ExecuteBatch(SearchArray))
             If slSQLStatus = 0 Then
                 transferFailed = True

@@ -70,7 +70,7 @@ Public Class frmIncidentEdit
             ' Prepare your SQL insert string
             sql = " INSERT INTO Incident (incident_name,incident_date,incident_location,incident_comments) VALUES ("
             sql = sql & "'" & safeString(IncidentName.Text) & "'"
-            sql = sql & ", '" & safeString(IncidentDate.Text.ToString) & "'"
+            sql = sql & ", '" & safeString(IncidentDate.Text) & "'"
             sql = sql & ", '" & safeString(IncidentLocation.Text) & "'"
             sql = sql & ", '" & safeString(Comments.Text) & "'"
             sql = sql & ") "
@@ -113,7 +113,7 @@ Public Class frmIncidentEdit
 
             ' Prepare your SQL update string
             sql = "UPDATE Incident SET incident_name = '" & safeString(IncidentName.Text) & "'"
-            sql = sql & ", incident_date ='" & safeString(IncidentDate.Text.ToString) & "'"
+            sql = sql & ", incident_date ='" & safeString(IncidentDate.Text) & "'"
             If IncidentLocation.Text.Length = 0 Then
                 sql = sql & ", incident_location='none listed'"
             Else
@@ -168,7 +168,7 @@ Public Class frmIncidentEdit
 
 
         myMsg = "Delete incident"
-        myMsg = myMsg & " " & IncidentName.Text.ToString
+        myMsg = myMsg & " " & IncidentName.Text
         iResult = MessageBox.Show(myMsg, TXT_APPNAME, MessageBoxButtons.YesNo, _
                                   MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
 

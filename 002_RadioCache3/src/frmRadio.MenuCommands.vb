@@ -22,11 +22,11 @@ Partial Public Class frmRadio
 
             Sql = StringResources.DecodeString(1981815195)
             Sql &= DbId
-            Sql = Sql & StringResources.DecodeString(1981830645) & txt_Client.Text.ToString & StringResources.DecodeString(1981830652)
-            Sql = Sql & StringResources.DecodeString(1981830645) & txt_UnitNo.Text.ToString & StringResources.DecodeString(1981830652)
+            Sql = Sql & StringResources.DecodeString(1981830645) & txt_Client.Text & StringResources.DecodeString(1981830652)
+            Sql = Sql & StringResources.DecodeString(1981830645) & txt_UnitNo.Text & StringResources.DecodeString(1981830652)
             Sql = Sql & StringResources.DecodeString(1981830645) & RadioDataSet.Tables(0).Rows(MainBindingSource.Position).Item(4) & StringResources.DecodeString(1981830652)
-            Sql = Sql & StringResources.DecodeString(1981830645) & txt_Serial.Text.ToString & StringResources.DecodeString(1981830652)
-            Sql = Sql & StringResources.DecodeString(1981830645) & txt_End.Text.ToString & StringResources.DecodeString(1981830652)
+            Sql = Sql & StringResources.DecodeString(1981830645) & txt_Serial.Text & StringResources.DecodeString(1981830652)
+            Sql = Sql & StringResources.DecodeString(1981830645) & txt_End.Text & StringResources.DecodeString(1981830652)
             Sql &= StringResources.DecodeString(1981833816)
             Sql = Sql & StringResources.DecodeString(1981830645) & TP & StringResources.DecodeString(1981830652)
             Sql &= StringResources.DecodeString(1981814836)
