@@ -25,8 +25,8 @@ Partial Class frmPurchaseReminder
         Me.components = New System.ComponentModel.Container
         Me.CountdownTimer = New System.Windows.Forms.Timer(Me.components)
         Me.WarningLabel = New System.Windows.Forms.Label
-        Me.MessageBox1 = New System.Windows.Forms.TextBox
-        Me.MessageBox2 = New System.Windows.Forms.TextBox
+        Me.txtMsg1 = New System.Windows.Forms.TextBox
+        Me.txtMsg2 = New System.Windows.Forms.TextBox
         Me.OkButton = New System.Windows.Forms.Button
         Me.CounterBox = New System.Windows.Forms.TextBox
         Me.SuspendLayout()
@@ -46,27 +46,27 @@ Partial Class frmPurchaseReminder
         Me.WarningLabel.TabIndex = 2
         Me.WarningLabel.Text = "0"
         '
-        'MessageBox1
+        'txtMsg1
         '
-        Me.MessageBox1.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MessageBox1.Location = New System.Drawing.Point(61, 83)
-        Me.MessageBox1.Multiline = True
-        Me.MessageBox1.Name = "txtMsg1"
-        Me.MessageBox1.ReadOnly = True
-        Me.MessageBox1.Size = New System.Drawing.Size(818, 113)
-        Me.MessageBox1.TabIndex = 3
-        Me.MessageBox1.Text = "1"
+        Me.txtMsg1.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtMsg1.Location = New System.Drawing.Point(61, 83)
+        Me.txtMsg1.Multiline = True
+        Me.txtMsg1.Name = "txtMsg1"
+        Me.txtMsg1.ReadOnly = True
+        Me.txtMsg1.Size = New System.Drawing.Size(818, 113)
+        Me.txtMsg1.TabIndex = 3
+        Me.txtMsg1.Text = "1"
         '
-        'MessageBox2
+        'txtMsg2
         '
-        Me.MessageBox2.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MessageBox2.Location = New System.Drawing.Point(61, 202)
-        Me.MessageBox2.Multiline = True
-        Me.MessageBox2.Name = "txtMsg2"
-        Me.MessageBox2.ReadOnly = True
-        Me.MessageBox2.Size = New System.Drawing.Size(818, 113)
-        Me.MessageBox2.TabIndex = 4
-        Me.MessageBox2.Text = "1"
+        Me.txtMsg2.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtMsg2.Location = New System.Drawing.Point(61, 202)
+        Me.txtMsg2.Multiline = True
+        Me.txtMsg2.Name = "txtMsg2"
+        Me.txtMsg2.ReadOnly = True
+        Me.txtMsg2.Size = New System.Drawing.Size(818, 113)
+        Me.txtMsg2.TabIndex = 4
+        Me.txtMsg2.Text = "1"
         '
         'OkButton
         '
@@ -94,8 +94,8 @@ Partial Class frmPurchaseReminder
         Me.ControlBox = False
         Me.Controls.Add(Me.CounterBox)
         Me.Controls.Add(Me.OkButton)
-        Me.Controls.Add(Me.MessageBox2)
-        Me.Controls.Add(Me.MessageBox1)
+        Me.Controls.Add(Me.txtMsg2)
+        Me.Controls.Add(Me.txtMsg1)
         Me.Controls.Add(Me.WarningLabel)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
@@ -108,8 +108,8 @@ Partial Class frmPurchaseReminder
     End Sub
     Friend WithEvents CountdownTimer As System.Windows.Forms.Timer
     Friend WithEvents WarningLabel As System.Windows.Forms.Label
-    Friend WithEvents MessageBox1 As System.Windows.Forms.TextBox
-    Friend WithEvents MessageBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtMsg1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtMsg2 As System.Windows.Forms.TextBox
     Friend WithEvents OkButton As System.Windows.Forms.Button
     Friend WithEvents CounterBox As System.Windows.Forms.TextBox
 End Class

@@ -21,7 +21,7 @@ Public Class frmPurchaseReminder
         WarningLabel.Text = msg
 
 
-        MessageBox2.Text = "            Retrieved documents can either be encrypted or unencrypted.  The original author of the document determines the initial encryption setting. " _
+        txtMsg2.Text = "            Retrieved documents can either be encrypted or unencrypted.  The original author of the document determines the initial encryption setting. " _
                     & "The current encryption setting can be changed using document control applications like Microsoft SharePoint Services.  The most common reason for a deleted encrypted file is not that someone intended to hide an encrypted file but that a Word, Excel or Powerpoint document was renamed as a .zip file and then deleted.  This is a very effective way of protecting sensitive information from unintended disclosure. "
 
 
