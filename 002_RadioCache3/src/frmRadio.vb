@@ -51,7 +51,7 @@ Partial Public Class frmRadio
     Private SearchKeyword As String = String.Empty
 
     ''' <summary>
-    ''' InitializeComponent creates every control declared above. Until it returns, each WithEvents
+    ''' InitializeComponent creates the controls of frmRadio.designer.vb. Until it returns, each WithEvents
     ''' field is Nothing, so any setup that touches a control must go after the call.
     ''' </summary>
     Public Sub New()
